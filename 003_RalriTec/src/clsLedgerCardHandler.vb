@@ -1,0 +1,2 @@
+Public Class clsLedgerCardHandler
+End Class

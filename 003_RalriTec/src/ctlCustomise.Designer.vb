@@ -1,0 +1,46 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ctlCustomise
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnCustomise = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'btnCustomise
+        '
+        Me.btnCustomise.Location = New System.Drawing.Point(0, 0)
+        Me.btnCustomise.Name = "btnCustomise"
+        Me.btnCustomise.Size = New System.Drawing.Size(75, 23)
+        Me.btnCustomise.TabIndex = 0
+        Me.btnCustomise.Text = "Customise"
+        Me.btnCustomise.UseVisualStyleBackColor = True
+        '
+        'ctlCustomise
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.btnCustomise)
+        Me.Name = "ctlCustomise"
+        Me.Size = New System.Drawing.Size(97, 28)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents btnCustomise As System.Windows.Forms.Button
+
+End Class

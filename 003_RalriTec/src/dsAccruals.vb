@@ -1,0 +1,4 @@
+Partial Class dsAccruals
+
+
+End Class

@@ -1,0 +1,7 @@
+Imports System.Data.Sql
+Imports System.Data.SqlClient
+
+Partial Class dsNominalCodes
+
+
+End Class

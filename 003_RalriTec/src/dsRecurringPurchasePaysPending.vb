@@ -1,0 +1,6 @@
+Partial Class dsRecurringPurchasePaysPending
+    Partial Class RECURRINGPURCHASESDUEDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' This form has no code. Its layout is all in the designer file.
+''' </summary>
+Public Class frmTest
+
+End Class
