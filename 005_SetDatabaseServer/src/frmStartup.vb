@@ -8,12 +8,16 @@ Public Class frmStartup
 
     Private Sub frmStartup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim sPath As String = Application.StartupPath
-        Dim directoryInfo As New DirectoryInfo(sPath)
-        Dim directorySecurity As New DirectorySecurity(sPath, AccessControlSections.Access)
-        directorySecurity.AddAccessRule(New FileSystemAccessRule(New System.Security.Principal.SecurityIdentifier(System.Security.Principal.WellKnownSidType.BuiltinUsersSid, Nothing), FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
-        directoryInfo.SetAccessControl(directorySecurity)
-        directorySecurity = Nothing
-        directoryInfo = Nothing
+        'Windows ACLs: where the platform has none (Mono on Linux), the folder keeps its own rights.
+        Try
+            Dim directoryInfo As New DirectoryInfo(sPath)
+            Dim directorySecurity As New DirectorySecurity(sPath, AccessControlSections.Access)
+            directorySecurity.AddAccessRule(New FileSystemAccessRule(New System.Security.Principal.SecurityIdentifier(System.Security.Principal.WellKnownSidType.BuiltinUsersSid, Nothing), FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
+            directoryInfo.SetAccessControl(directorySecurity)
+            directorySecurity = Nothing
+            directoryInfo = Nothing
+        Catch ex As PlatformNotSupportedException
+        End Try
 
         Dim bInit As Boolean = InitForm()
     End Sub
@@ -142,7 +146,7 @@ Public Class frmStartup
         Me.Hide()
     End Sub
 
-    Private Sub chkAttach_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkAttach_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAttach.CheckedChanged
         txtAttachDBFileName.Enabled = chkAttach.Checked
     End Sub
 
