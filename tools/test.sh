@@ -5,6 +5,7 @@ set -uo pipefail
 cd "$(dirname "$0")/.."
 bash tools/build.sh || { echo "0 passed, 1 failed"; exit 1; }
 bash tools/services.sh start || { echo "0 passed, 1 failed"; exit 1; }
+bash tools/db.sh reset || { echo "0 passed, 1 failed"; exit 1; }   # the tests start from a fresh database
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 export MONO_IOMAP=all DISPLAY="${DISPLAY:-:99}"
 log=$(mktemp)

@@ -15,7 +15,7 @@ Public Class clsClientBal
     Optional ByVal bSilent As Boolean = False) As Boolean
 
         Dim lngDataID As Long, sFormat As String, sOur As String
-        Dim ConfigSettings As Object = New clsConfigSettings
+        Dim ConfigSettings As Object = New clsConfigSettings(System.IO.Path.GetDirectoryName(GetType(clsClientBal).Assembly.Location))
         ' Overwrites the shared silent flag on every call, with False as the default, and does not
         ' restore it afterwards.
         g_lSilent = bSilent
