@@ -45,7 +45,8 @@ load_file() {   # load_file FILE : run one file against Pribetia, report errors 
     local f="$1" out
     [ -f "$f" ] || { echo "db.sh: no such file: $f" >&2; return 1; }
     if ! out=$(user_sql --database="$DB" < "$f" 2>&1); then
-        echo "db.sh: SQL error in ${f#$ROOT/}: $out" >&2
+        local err; err=$(printf '%s\n' "$out" | grep -E '^ERROR' || true)
+        echo "db.sh: SQL error in ${f#$ROOT/}: ${err:-$out}" >&2
         return 1
     fi
     return 0
@@ -81,7 +82,7 @@ start_server() {
         --lower-case-table-names=1 --sql-mode="$SQL_MODE" \
         --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
         --log-bin-trust-function-creators=1 --innodb-buffer-pool-size=64M \
-        --max-connections=200 --log-error="$LOG" </dev/null >/dev/null 2>&1 &
+        --max-connections=200 --group-concat-max-len=1048576 --max-allowed-packet=64M --log-error="$LOG" </dev/null >/dev/null 2>&1 &
     local i
     for i in $(seq 1 120); do
         running && break

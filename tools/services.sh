@@ -7,7 +7,7 @@ cd "$(dirname "$0")/.."
 cmd="${1:-start}"
 export DISPLAY="${DISPLAY:-:99}"
 if [ "$cmd" = stop ]; then
-  pkill -f 'SqlServerStandIn' || true
+  pkill -f 'stubs/SqlServer/bin' || true
   pkill -f 'PribetiaWebServiceStandIn' || true
   bash tools/db.sh stop >/dev/null 2>&1 || true
   exit 0
@@ -17,7 +17,12 @@ if ! xdpyinfo -display "$DISPLAY" >/dev/null 2>&1; then
 fi
 bash tools/db.sh start
 wait_port() { for _ in $(seq 1 100); do (echo >"/dev/tcp/127.0.0.1/$1") 2>/dev/null && return 0; sleep 0.2; done; echo "services: nothing answers on port $1" >&2; return 1; }
-if ! pgrep -f 'PribetiaWebServiceStandIn' >/dev/null; then
+up() { (echo >"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
+if ! up 1433; then
+  (nohup dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll 1433 127.0.0.1 3306 >/tmp/ralritec-sqlserver.log 2>&1 &)
+fi
+wait_port 1433
+if ! up 8085; then
   (nohup dotnet stubs/PribetiaWebService/bin/Debug/net10.0/PribetiaWebServiceStandIn.dll 8085 /tmp/ralritec-ws >/tmp/ralritec-ws.log 2>&1 &)
 fi
 wait_port 8085

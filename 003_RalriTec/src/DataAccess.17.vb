@@ -334,7 +334,7 @@ Partial Public Class DataAccess
                 ' by.
                 lID = objResult("ID")
                 objResultNode.Tag = lID
-                objResultNode.ToolTipText = IIf(Not objResult.IsDBNull(objResult.GetOrdinal("Browser")), objResult.GetOrdinal("Browser"), False)
+                objResultNode.ToolTipText = IIf(Not objResult.IsDBNull(objResult.GetOrdinal("Browser")), objResult("Browser"), False)
                 ' A node is checked only when Granted is non-NULL and True, so NULL counts as not
                 ' granted.
                 If (Not objResult.IsDBNull(objResult.GetOrdinal("Granted"))) AndAlso objResult("Granted") = True Then objResultNode.Checked = True
@@ -388,7 +388,7 @@ Partial Public Class DataAccess
                 ' untouched.
                 lID = objResult("ID")
                 objResultNode.Tag = lID
-                objResultNode.ToolTipText = IIf(Not objResult.IsDBNull(objResult.GetOrdinal("Browser")), objResult.GetOrdinal("Browser"), False)
+                objResultNode.ToolTipText = IIf(Not objResult.IsDBNull(objResult.GetOrdinal("Browser")), objResult("Browser"), False)
                 If (Not objResult.IsDBNull(objResult.GetOrdinal("Granted"))) AndAlso objResult("Granted") = True Then objResultNode.Checked = True
                 bResult = dbGetPermissions(objDBConn, objResultNode, lID, sUserID)
                 objParentNode.Nodes.Add(objResultNode)

@@ -1,7 +1,7 @@
 Imports System.Threading
 Imports ReportsLib
 
-Module General
+Public Module General
 
 #Region "Public Declarations"
 
@@ -34,6 +34,7 @@ Module General
 #Region "Run time objects"
 
     Public gobjUser As clsUser
+    Public g_lSilent As Boolean
     Public gobjVersion As clsVersion
     Public gobjRegistration As clsRegistration
     Public gobjLicence As clsLicence
@@ -72,7 +73,7 @@ Module General
         gobjModuleManager = New clsModuleManager
 
         Dim frmStartupForm As New frmStartup
-        frmStartupForm.Show()
+        Application.Run(frmStartupForm)
 
     End Sub
 

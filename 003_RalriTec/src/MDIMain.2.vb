@@ -317,6 +317,10 @@ Partial Public Class MDIMain
         CtlPermissions1.SetPermissions()
     End Sub
 
+    Private Sub MDIMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        CtlPermissions1.SetPermissions()
+    End Sub
+
     ''' <summary>
     ''' Runs the nominal check only after confirmation. A False result is reported as a warning, not
     ''' raised as an error.

@@ -6,7 +6,7 @@ Public Class clsAllSystemSettings
         colSystemSettings = dbGetAllSystemSettings()
     End Sub
 
-    Default Public ReadOnly Property Setting(sSearchKey As String) As clsSystemSetting
+    Default Public ReadOnly Property Item(sSearchKey As String) As clsSystemSetting
         Get
             For Each theSetting In colSystemSettings
                 If theSetting.sKey = sSearchKey Then

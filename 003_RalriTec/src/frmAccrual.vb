@@ -99,7 +99,7 @@ Public Class frmAccrual
     ''' field unhooks the previous form, so an older add form still open no longer refreshes this
     ''' list.
     ''' </summary>
-    Private Sub objfrmAccrualAdd_UpdateGrid() Handles objfrmAccrualAdd.UpdateGrid
+    Private Sub objfrmAccrualAdd_UpdateGrid() Handles objfrmAccrualAdd.UpdateGrid, Me.Load
         Select Case FormType
             Case enumFORMTYPE.enumFORMTYPE_ACCRUALS
                 ' With ClearBeforeFill set, the table is replaced, and the letter picks the rows

@@ -108,6 +108,8 @@ Public Class frmCashReceipt
     End Sub
 
     Private Sub frmCashReceipt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        VwCashReceiptTableAdapter.Fill(CashReceiptDataSet1.vwCashReceipt)
+        grdCashReceipt.Sort(grdCashReceipt.Columns(0), System.ComponentModel.ListSortDirection.Descending)
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click

@@ -41,6 +41,9 @@ Public Class frmCashReceiptsPayment
     '
     '   Event Handlers
     '
+    Private Sub frmCashReceiptsPayment_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        RefreshGrid()
+    End Sub
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' The form is hidden rather than closed, so it is not disposed.
         Me.Hide()

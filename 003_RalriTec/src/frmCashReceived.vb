@@ -4,9 +4,16 @@ Public Class frmCashReceived
 
     Public Sub New()
         InitializeComponent()
-        Me.Show()
         AddHandler Me.Load, AddressOf frmCashReceived_Load
+        Me.Show()
     End Sub
+    Private Sub frmCashReceived_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        ViewCashReceivedTableAdapter.Fill(Me.PribetiaDataSet1.viewCashReceived)
+        If grdCashReceived.SelectedRows IsNot Nothing AndAlso grdCashReceived.SelectedRows.Count > 0 AndAlso grdCashReceived.SelectedRows(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = CStr(CLng(Val(grdCashReceived.SelectedRows(0).Cells("TransNo").Value)))
+        End If
+    End Sub
+
     Private Sub btnAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnAdd.Click
         objfrmCashReceivedAdd = New frmCashReceivedAdd
     End Sub

@@ -6,10 +6,18 @@ Partial Public Class frmChequePayment
         ' This call is required by the designer.
         InitializeComponent()
 
+        AddHandler Me.Load, AddressOf frmChequePayment_Load
+
         ' Add any initialization after the InitializeComponent() call.
         Me.Show()
+    End Sub
 
-        AddHandler Me.Load, AddressOf frmChequePayment_Load
+    Private Sub frmChequePayment_Load(ByVal sender As Object, ByVal e As EventArgs)
+        VwChequePaymentTableAdapter.Fill(ChequePaymentDataSet1.vwChequePayment)
+        grdChequePayment.Sort(grdChequePayment.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        If Not grdChequePayment.SelectedRows Is Nothing AndAlso grdChequePayment.SelectedRows.Count > 0 AndAlso Not grdChequePayment.SelectedRows(0) Is Nothing Then
+            txtSelectedTransNo.Text = CStr(grdChequePayment.SelectedRows(0).Cells(0).Value)
+        End If
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

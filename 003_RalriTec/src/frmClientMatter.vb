@@ -124,6 +124,19 @@ Public Class frmClientMatter
 
         mbInitDone = True
     End Sub
+    ''' <summary>
+    ''' Plain browsing, as Client › Clients opens it: the split area is out of view as in
+    ''' LoadForLookup, and the client and matter buttons take the place of Select.
+    ''' </summary>
+    Public Function LoadForm() As Boolean
+        SplitContainer2.SplitterDistance = 0
+        Panel1.Visible = False
+        btnSelect.Visible = False
+        pnlClientControls.Visible = True
+        pnlMatterControls.Visible = True
+        Me.Show()
+        Return True
+    End Function
     Public Sub LoadForLookup(ByRef ctlLookupClientMatter1 As ctlLookupClientMatter, ByVal sClient As String)
         mctlLookupClientMatter1 = ctlLookupClientMatter1
         ' Collapsing the splitter and hiding Panel1 takes the split entry area out of view for a

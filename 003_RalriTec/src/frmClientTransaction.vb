@@ -35,6 +35,19 @@ Public Class frmClientTransaction
     End Sub
 
 
+    Private Sub frmClientTransaction_Load(ByVal sender As Object, ByVal e As EventArgs)
+        Me.PribetiaDataSet2.EnforceConstraints = False
+        If bCBCategoryAllocate Then
+            Me.CLIENTBANKTableAdapter.FillForCBCategoryAllocate(Me.PribetiaDataSet2.CLIENTBANK, sCBMatter, sCBCategory)
+        Else
+            Me.CLIENTBANKTableAdapter.Fill(Me.PribetiaDataSet2.CLIENTBANK)
+        End If
+        Me.grdClientTrans.Sort(grdClientTrans.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        If grdClientTrans.SelectedRows IsNot Nothing AndAlso grdClientTrans.SelectedRows.Count > 0 AndAlso grdClientTrans.SelectedRows(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = grdClientTrans.SelectedRows(0).Cells(0).Value
+        End If
+    End Sub
+
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' Assigning to the WithEvents field moves the UpdateGrid and OpenAgain handlers to the new
         ' form, and events from any earlier form stop being handled.

@@ -16,6 +16,14 @@ Public Class frmClientTransfer
         AddHandler Load, AddressOf frmClientTransfer_Load
     End Sub
 
+    Private Sub frmClientTransfer_Load(ByVal sender As Object, ByVal e As EventArgs)
+        Me.VwClientTransferTableAdapter.Fill(Me.PribetiaDataSet3.vwClientTransfer)
+        grdClientTransfer.Sort(grdClientTransfer.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        If Me.grdClientTransfer.SelectedRows IsNot Nothing AndAlso Me.grdClientTransfer.SelectedRows.Count > 0 AndAlso Me.grdClientTransfer.SelectedRows(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = CLng(Val(Me.grdClientTransfer.SelectedRows(0).Cells("TransNo").Value))
+        End If
+    End Sub
+
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' MousePosition is in screen coordinates, which is what Show(Point) expects.
         Me.ContextMenuStrip1.Show(MousePosition)

@@ -8,6 +8,13 @@ Public Class frmDirectBilling
         AddHandler Me.Load, AddressOf frmDirectBilling_Load
     End Sub
 
+    Private Sub frmDirectBilling_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.DEBTORSTableAdapter.Fill(Me.DirectBillingDataSet1.DEBTORS)
+        If Me.grdDirectBilling.SelectedRows IsNot Nothing AndAlso Me.grdDirectBilling.SelectedRows.Count > 0 AndAlso Me.grdDirectBilling.SelectedRows(0) IsNot Nothing Then
+            Me.txtSelectedTransNo.Text = Me.grdDirectBilling.SelectedRows(0).Cells(0).Value
+        End If
+    End Sub
+
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Me.objfrmDirectBillingAdd = New RalriTec.frmDirectBillngAdd
     End Sub

@@ -14,6 +14,12 @@ Public Class frmJournal
 
     End Sub
 
+    Private Sub frmJournal_Load(ByVal sender As Object, ByVal e As EventArgs)
+        Me.JournalDataSet1.EnforceConstraints = False
+        Me.JOURNALTableAdapter.Fill(Me.JournalDataSet1.JOURNAL)
+        grdJournal.Sort(grdJournal.Columns(0), ListSortDirection.Descending)
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' Hidden, not closed, so the instance is kept.
         Me.Hide()

@@ -645,6 +645,46 @@ Public Class frmLawSocietyForm
     End Sub
 
     ' <summary>
+    ' btnCalculate_Click runs the form's stored procedure for the date range and puts each value it
+    ' returns in the entry whose ParameterName names the column (ParameterName & "_BACK" for the
+    ' 6 months back value)
+    ' </summary>
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim objDBConn As SqlClient.SqlConnection = DataAccess.OpenDBConn()
+        Dim objCmd As New SqlClient.SqlCommand(udtLawSocietyForm.StoredProcedure, objDBConn)
+        Dim objReader As SqlClient.SqlDataReader
+        Dim udtLawSocietyFormEntrySingle As clsLawSocietyFormEntrySingle
+
+        objCmd.CommandType = CommandType.StoredProcedure
+        objCmd.Parameters.Add(New SqlClient.SqlParameter("@FromDate", SqlDbType.DateTime)).Value = dteNFromDate.DateValue.Date
+        objCmd.Parameters.Add(New SqlClient.SqlParameter("@ToDate", SqlDbType.DateTime)).Value = dteNToDate.DateValue.Date
+        Me.Cursor = Cursors.WaitCursor
+        Try
+            objReader = objCmd.ExecuteReader()
+            If objReader.Read() Then
+                For iColumn As Integer = 0 To objReader.FieldCount - 1
+                    For Each udtLawSocietyFormEntry As clsLawSocietyFormEntry In udtLawSocietyForm.udtEntries
+                        If TypeOf udtLawSocietyFormEntry Is clsLawSocietyFormEntrySingle AndAlso udtLawSocietyFormEntry.ParameterName <> "" Then
+                            udtLawSocietyFormEntrySingle = CType(udtLawSocietyFormEntry, clsLawSocietyFormEntrySingle)
+                            If String.Equals(objReader.GetName(iColumn), udtLawSocietyFormEntry.ParameterName, StringComparison.OrdinalIgnoreCase) Then
+                                udtLawSocietyFormEntrySingle.TextBox.Text = objReader(iColumn).ToString
+                            ElseIf udtLawSocietyFormEntrySingle.ShowBackDateValue AndAlso String.Equals(objReader.GetName(iColumn), udtLawSocietyFormEntry.ParameterName & TO_DATE_BACK_TOKEN_SUFFIX, StringComparison.OrdinalIgnoreCase) Then
+                                udtLawSocietyFormEntrySingle.TextBox_Back.Text = objReader(iColumn).ToString
+                            End If
+                        End If
+                    Next
+                Next
+            End If
+            objReader.Close()
+        Catch ex As Exception
+            LogError(ex)
+        Finally
+            objDBConn.Close()
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    ' <summary>
     ' btnGenerate_Click generates the Word document from the template and the values entered on the screen
     ' </summary>
     ' <param name="sender">The button</param>

@@ -17,6 +17,15 @@ Partial Public Class frmLinkedDisbursement
 
     End Sub
 
+    Private Sub frmLinkedDisbursement_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.DISBURSEMENTSTableAdapter.Fill(Me.LinkedDisbursementDataSet1.DISBURSEMENTS)
+        If Not DataGridView1.SelectedRows Is Nothing _
+           AndAlso DataGridView1.SelectedRows.Count > 0 _
+           AndAlso Not DataGridView1.SelectedRows(0) Is Nothing Then
+            Me.txtTransNo.Text = (DataGridView1.SelectedRows(0).Cells(0).Value)
+        End If
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
 
         Me.Hide()

@@ -7,12 +7,19 @@ Partial Public Class frmLodgement
         ' This call is required by the designer.
         InitializeComponent()
 
+        AddHandler Load, AddressOf frmLodgement_Load
+
         Me.Show()
 
         lupBankCode.Value = gsBank
 
-        AddHandler Load, AddressOf frmLodgement_Load
+    End Sub
 
+    ''' <summary>
+    ''' Lists the cash receipts not yet lodged.
+    ''' </summary>
+    Private Sub frmLodgement_Load(ByVal sender As Object, ByVal e As EventArgs)
+        SpGetLodgementItemsTableAdapter.Fill(DsLodgementItems.spGetLodgementItems)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

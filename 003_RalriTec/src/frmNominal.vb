@@ -94,6 +94,7 @@ Public Class frmNominal
     End Sub
 
     Private Sub frmNominal_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Me.SpGetNominalCodesTableAdapter.Fill(Me.DsNominalCodes.spGetNominalCodes)
 
     End Sub
 

@@ -141,6 +141,7 @@ Partial Class frmNominalBudget
         '
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle7.Format = "C2"
+        Me.CurrentDataGridViewTextBoxColumn.DataPropertyName = "Current"
         Me.CurrentDataGridViewTextBoxColumn.DefaultCellStyle = DataGridViewCellStyle7
         Me.CurrentDataGridViewTextBoxColumn.HeaderText = "Budget"
         Me.CurrentDataGridViewTextBoxColumn.Name = "CurrentDataGridViewTextBoxColumn"

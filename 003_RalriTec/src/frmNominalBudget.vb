@@ -7,8 +7,8 @@ Public Class frmNominalBudget
             ' 3 Budget, 4 to 15 the months. Reordering columns shifts them.
             For Each oRow As DataGridViewRow In grdJournal.Rows
                 Dim oNominal As New clsNominal(oRow.Cells(0).Value.ToString)
-                oNominal.fCurrent = oRow.Cells(2).Value
-                oNominal.fComparative = oRow.Cells(3).Value
+                oNominal.fComparative = oRow.Cells(2).Value
+                oNominal.fCurrent = oRow.Cells(3).Value
                 oNominal.fMonth1 = oRow.Cells(4).Value
                 oNominal.fMonth2 = oRow.Cells(5).Value
                 oNominal.fMonth3 = oRow.Cells(6).Value
@@ -37,8 +37,8 @@ Public Class frmNominalBudget
     End Sub
 
     Private Sub frmNominalBudget_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' ClearBeforeFill replaces the rows on each load. The Budget column is unbound, so it
-        ' stays empty until a month is edited.
+        ' ClearBeforeFill replaces the rows on each load. The Budget column shows the saved total
+        ' (Current) and is summed again when a month is edited.
         Me.SpGetNominalCodesTableAdapter.Fill(Me.DsNominalCodes.spGetNominalCodes)
     End Sub
 

@@ -23,6 +23,11 @@ Partial Public Class frmPurchaseInvoice
     ''' <summary>
     ''' Hiding keeps this instance and its loaded data for reuse.
     ''' </summary>
+    Private Sub frmPurchaseInvoice_Load(ByVal sender As Object, ByVal e As EventArgs)
+        VwPurchaseInvoiceTableAdapter.Fill(PInvoiceDataSet1.vwPurchaseInvoice)
+        grdPurchaseInvoice.Sort(grdPurchaseInvoice.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         'close form
         Me.Hide()

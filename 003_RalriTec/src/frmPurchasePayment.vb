@@ -10,6 +10,12 @@ Partial Public Class frmPurchasePayment
     End Sub
 
 
+    Private Sub frmPurchasePayment_Load(ByVal sender As Object, ByVal e As EventArgs)
+        Me.PPaymentDataSet1.EnforceConstraints = False
+        VwPurchasePaymentTableAdapter.Fill(PPaymentDataSet1.vwPurchasePayment)
+        grdPurchasePayment.Sort(grdPurchasePayment.Columns.Item(0), System.ComponentModel.ListSortDirection.Descending)
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' Hides rather than closes, so the instance and its loaded data stay alive for reuse.
         Me.Hide()

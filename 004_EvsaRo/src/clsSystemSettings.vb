@@ -95,7 +95,7 @@ Public Class clsSystemSettings
 
     End Sub
 
-    Private Function LoadAllSettings() As Boolean
+    Public Function LoadAllSettings() As Boolean
 
         Return DataAccess.dbSystemSettingsLoad(Me)
 
@@ -103,7 +103,7 @@ Public Class clsSystemSettings
 
     Public dTransactionDate As Date
 
-    ReadOnly Property GetSetting(ByVal sKey As String) As clsSystemSetting
+    Default ReadOnly Property Item(ByVal sKey As String) As clsSystemSetting
 
         Get
 

@@ -15,6 +15,9 @@ Namespace PribetiaWebService
     Public Delegate Sub MarkLicenceDownloadedCompletedEventHandler(ByVal sender As Object, ByVal e As MarkLicenceDownloadedCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")> _
+    Public Delegate Sub RegisterCompletedEventHandler(ByVal sender As Object, ByVal e As RegisterCompletedEventArgs)
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")> _
     Public Delegate Sub RegisterUpdateCompletedEventHandler(ByVal sender As Object, ByVal e As RegisterUpdateCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")> _
