@@ -1,0 +1,40 @@
+'Answers the program's message boxes (frmMessage, modal) as a user would press OK, so that a test can go
+'through a path that shows one; Shown holds the messages in the order they came.
+Public Class Messages
+    Implements IDisposable
+
+    Public ReadOnly Shown As New List(Of String)
+    Private ReadOnly objAnswered As New HashSet(Of Form)
+    Private ReadOnly objTimer As Threading.Timer
+
+    Public Sub New()
+        objTimer = New Threading.Timer(AddressOf Answer, Nothing, 100, 100)
+    End Sub
+
+    Private Sub Answer(ByVal state As Object)
+        Dim aForms As Form()
+        Try
+            aForms = Application.OpenForms.Cast(Of Form)().ToArray()
+        Catch ex As InvalidOperationException
+            Return
+        End Try
+        For Each frm As Form In aForms
+            If TypeOf frm Is RalriTec.frmMessage AndAlso frm.Visible AndAlso frm.IsHandleCreated Then
+                SyncLock objAnswered
+                    If Not objAnswered.Add(frm) Then Continue For
+                    Shown.Add(frm.Controls.Find("lblMsg", True)(0).Text)
+                End SyncLock
+                Dim frmAnswer As Form = frm
+                frmAnswer.BeginInvoke(New MethodInvoker(Sub()
+                                                            frmAnswer.DialogResult = DialogResult.OK
+                                                            frmAnswer.Hide()
+                                                        End Sub))
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        objTimer.Dispose()
+    End Sub
+
+End Class
