@@ -114,7 +114,7 @@ Partial Class Reconciliation
         Me.curOpeningBal.Location = New System.Drawing.Point(130, 75)
         Me.curOpeningBal.Name = "curOpeningBal"
         Me.curOpeningBal.ShowForeignCurr = False
-        Me.curOpeningBal.Size = New System.Drawing.Size(94, 20)
+        Me.curOpeningBal.Size = New System.Drawing.Size(100, 20)
         Me.curOpeningBal.TabIndex = 5
         Me.curOpeningBal.Value = 0.0R
         '
@@ -151,7 +151,7 @@ Partial Class Reconciliation
         Me.curClosingBal.Location = New System.Drawing.Point(130, 135)
         Me.curClosingBal.Name = "curClosingBal"
         Me.curClosingBal.ShowForeignCurr = False
-        Me.curClosingBal.Size = New System.Drawing.Size(94, 20)
+        Me.curClosingBal.Size = New System.Drawing.Size(100, 20)
         Me.curClosingBal.TabIndex = 9
         Me.curClosingBal.Value = 0.0R
         '
@@ -250,7 +250,7 @@ Partial Class Reconciliation
         Me.curTickedTotal.Location = New System.Drawing.Point(130, 505)
         Me.curTickedTotal.Name = "curTickedTotal"
         Me.curTickedTotal.ShowForeignCurr = False
-        Me.curTickedTotal.Size = New System.Drawing.Size(94, 20)
+        Me.curTickedTotal.Size = New System.Drawing.Size(100, 20)
         Me.curTickedTotal.TabIndex = 13
         Me.curTickedTotal.Value = 0.0R
         '
@@ -271,7 +271,7 @@ Partial Class Reconciliation
         Me.curCalculatedBal.Location = New System.Drawing.Point(130, 535)
         Me.curCalculatedBal.Name = "curCalculatedBal"
         Me.curCalculatedBal.ShowForeignCurr = False
-        Me.curCalculatedBal.Size = New System.Drawing.Size(94, 20)
+        Me.curCalculatedBal.Size = New System.Drawing.Size(100, 20)
         Me.curCalculatedBal.TabIndex = 15
         Me.curCalculatedBal.Value = 0.0R
         '
@@ -292,7 +292,7 @@ Partial Class Reconciliation
         Me.curDifference.Location = New System.Drawing.Point(130, 565)
         Me.curDifference.Name = "curDifference"
         Me.curDifference.ShowForeignCurr = False
-        Me.curDifference.Size = New System.Drawing.Size(94, 20)
+        Me.curDifference.Size = New System.Drawing.Size(100, 20)
         Me.curDifference.TabIndex = 17
         Me.curDifference.Value = 0.0R
         '

@@ -13,6 +13,7 @@ Public Class Reconciliation
 
     Private iType As enumRECONCILIATIONTYPE
     Private bLoadingItems As Boolean
+    Private sLoadedBank As String
 
     Public Sub New(ByVal iType As enumRECONCILIATIONTYPE)
         InitializeComponent()
@@ -46,6 +47,7 @@ Public Class Reconciliation
     End Function
 
     Private Sub LoadLastReconciliation()
+        sLoadedBank = lupBankCode.Value
         grdItems.Rows.Clear()
         Dim objLast As clsReconciliation = Nothing
         If lupBankCode.Value <> "" Then objLast = dbGetLastReconciliation(RecType())
@@ -64,7 +66,8 @@ Public Class Reconciliation
     End Sub
 
     Private Sub lupBankCode_BoxLostFocus() Handles lupBankCode.BoxLostFocus
-        LoadLastReconciliation()
+        ' Another bank starts from its own last reconciliation.
+        If lupBankCode.Value <> sLoadedBank Then LoadLastReconciliation()
     End Sub
 
     Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click

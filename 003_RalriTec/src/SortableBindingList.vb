@@ -37,6 +37,8 @@ Public Class SortableBindingList(Of T)
 
     Protected Overrides Sub ApplySortCore(ByVal prop As PropertyDescriptor, ByVal direction As ListSortDirection)
         Dim lstItems As List(Of T) = CType(Me.Items, List(Of T))
+        ' A column bound to no property of T gives no descriptor: there is nothing to sort on.
+        If prop Is Nothing Then Exit Sub
         lstItems.Sort(Function(a As T, b As T) CompareValues(prop.GetValue(a), prop.GetValue(b), direction))
         mSortProperty = prop
         mSortDirection = direction

@@ -124,7 +124,7 @@ Partial Class frmAccrualAdd
         Me.curAmount.IsReadOnly = False
         Me.curAmount.Location = New System.Drawing.Point(130, 135)
         Me.curAmount.Name = "curAmount"
-        Me.curAmount.Size = New System.Drawing.Size(94, 20)
+        Me.curAmount.Size = New System.Drawing.Size(120, 20)
         Me.curAmount.TabIndex = 9
         Me.curAmount.Value = 0.0R
         '

@@ -180,7 +180,7 @@ Partial Class frmClientAdd
         Me.txtPhoneH.Location = New System.Drawing.Point(420, 15)
         Me.txtPhoneH.MaxLength = 20
         Me.txtPhoneH.Name = "txtPhoneH"
-        Me.txtPhoneH.Size = New System.Drawing.Size(200, 20)
+        Me.txtPhoneH.Size = New System.Drawing.Size(180, 20)
         Me.txtPhoneH.TabIndex = 14
         '
         'lblPhoneW
@@ -197,7 +197,7 @@ Partial Class frmClientAdd
         Me.txtPhoneW.Location = New System.Drawing.Point(420, 43)
         Me.txtPhoneW.MaxLength = 20
         Me.txtPhoneW.Name = "txtPhoneW"
-        Me.txtPhoneW.Size = New System.Drawing.Size(200, 20)
+        Me.txtPhoneW.Size = New System.Drawing.Size(180, 20)
         Me.txtPhoneW.TabIndex = 16
         '
         'lblPhoneM
@@ -214,7 +214,7 @@ Partial Class frmClientAdd
         Me.txtPhoneM.Location = New System.Drawing.Point(420, 71)
         Me.txtPhoneM.MaxLength = 20
         Me.txtPhoneM.Name = "txtPhoneM"
-        Me.txtPhoneM.Size = New System.Drawing.Size(200, 20)
+        Me.txtPhoneM.Size = New System.Drawing.Size(180, 20)
         Me.txtPhoneM.TabIndex = 18
         '
         'lblFax
@@ -231,7 +231,7 @@ Partial Class frmClientAdd
         Me.txtFax.Location = New System.Drawing.Point(420, 99)
         Me.txtFax.MaxLength = 25
         Me.txtFax.Name = "txtFax"
-        Me.txtFax.Size = New System.Drawing.Size(200, 20)
+        Me.txtFax.Size = New System.Drawing.Size(180, 20)
         Me.txtFax.TabIndex = 20
         '
         'lblEmail
@@ -248,7 +248,7 @@ Partial Class frmClientAdd
         Me.txtEmail.Location = New System.Drawing.Point(420, 127)
         Me.txtEmail.MaxLength = 25
         Me.txtEmail.Name = "txtEmail"
-        Me.txtEmail.Size = New System.Drawing.Size(200, 20)
+        Me.txtEmail.Size = New System.Drawing.Size(180, 20)
         Me.txtEmail.TabIndex = 22
         '
         'lblFeeEarner

@@ -33,9 +33,11 @@ Public Class frmClientAdd
     Public Function LoadForm(ByVal sAccountNo As String) As Boolean
         miFormMode = Enums.enumFORMMODE.enumFORMMODE_EDIT
         Me.Text = "Edit Client"
-        If Not LoadClient(sAccountNo) Then Return False
-        txtAccountNo.ReadOnly = True
+        Dim objClient As clsClient = LoadClient(sAccountNo)
+        If objClient Is Nothing Then Return False
         Me.Show()
+        ShowClient(objClient)
+        txtAccountNo.ReadOnly = True
         txtSurname.Select()
         Return True
     End Function
@@ -46,23 +48,35 @@ Public Class frmClientAdd
     Public Function LoadFormForView(ByVal sAccountNo As String) As Boolean
         miFormMode = Enums.enumFORMMODE.enumFORMMODE_VIEW
         Me.Text = "View Client"
-        If Not LoadClient(sAccountNo) Then Return False
+        Dim objClient As clsClient = LoadClient(sAccountNo)
+        If objClient Is Nothing Then Return False
+        Me.Show()
+        ShowClient(objClient)
         ' Locks the controls beside txtAccountNo, i.e. every entry control of the form.
         DisableForView(txtAccountNo)
         btnOK.Visible = False
         btnCancel.Text = "Close"
-        Me.Show()
         Return True
     End Function
 
-    Private Function LoadClient(ByVal sAccountNo As String) As Boolean
+    ''' <summary>
+    ''' The client sAccountNo, or Nothing (with a warning) when there is no such client.
+    ''' </summary>
+    Private Function LoadClient(ByVal sAccountNo As String) As clsClient
         Dim objClient As New clsClient
 
         If sAccountNo = vbNullString OrElse Not objClient.Load(sAccountNo) Then
             clsMessage.ShowWarning("Invalid Client", "The client code entered is not valid")
-            Return False
+            Return Nothing
         End If
+        Return objClient
+    End Function
 
+    ''' <summary>
+    ''' Fills the form from objClient; the form must be shown, as the lookups fill their lists when
+    ''' they load.
+    ''' </summary>
+    Private Sub ShowClient(ByVal objClient As clsClient)
         txtAccountNo.Text = objClient.sAccountNo
         txtSurname.Text = objClient.sSurname
         txtForename.Text = objClient.sForename
@@ -81,8 +95,7 @@ Public Class frmClientAdd
         If objClient.dTakeOn > dteTakeOn.MinDate Then dteTakeOn.Value = objClient.dTakeOn
         txtComments.Text = objClient.sComments
         btnExtraDetails.Enabled = DataAccess.dbGetSettingBoolean("EXTRADETAILS")
-        Return True
-    End Function
+    End Sub
 
 #End Region
 

@@ -170,7 +170,7 @@ Partial Class frmClientAddressAdd
         Me.txtPhoneH.Location = New System.Drawing.Point(100, 239)
         Me.txtPhoneH.MaxLength = 20
         Me.txtPhoneH.Name = "txtPhoneH"
-        Me.txtPhoneH.Size = New System.Drawing.Size(200, 20)
+        Me.txtPhoneH.Size = New System.Drawing.Size(180, 20)
         Me.txtPhoneH.TabIndex = 14
         '
         'lblPhoneW
@@ -187,7 +187,7 @@ Partial Class frmClientAddressAdd
         Me.txtPhoneW.Location = New System.Drawing.Point(100, 267)
         Me.txtPhoneW.MaxLength = 20
         Me.txtPhoneW.Name = "txtPhoneW"
-        Me.txtPhoneW.Size = New System.Drawing.Size(200, 20)
+        Me.txtPhoneW.Size = New System.Drawing.Size(180, 20)
         Me.txtPhoneW.TabIndex = 16
         '
         'lblPhoneM
@@ -204,7 +204,7 @@ Partial Class frmClientAddressAdd
         Me.txtPhoneM.Location = New System.Drawing.Point(100, 295)
         Me.txtPhoneM.MaxLength = 20
         Me.txtPhoneM.Name = "txtPhoneM"
-        Me.txtPhoneM.Size = New System.Drawing.Size(200, 20)
+        Me.txtPhoneM.Size = New System.Drawing.Size(180, 20)
         Me.txtPhoneM.TabIndex = 18
         '
         'lblFax
@@ -221,7 +221,7 @@ Partial Class frmClientAddressAdd
         Me.txtFax.Location = New System.Drawing.Point(100, 323)
         Me.txtFax.MaxLength = 25
         Me.txtFax.Name = "txtFax"
-        Me.txtFax.Size = New System.Drawing.Size(200, 20)
+        Me.txtFax.Size = New System.Drawing.Size(180, 20)
         Me.txtFax.TabIndex = 20
         '
         'lblEmail
@@ -238,7 +238,7 @@ Partial Class frmClientAddressAdd
         Me.txtEmail.Location = New System.Drawing.Point(100, 351)
         Me.txtEmail.MaxLength = 25
         Me.txtEmail.Name = "txtEmail"
-        Me.txtEmail.Size = New System.Drawing.Size(200, 20)
+        Me.txtEmail.Size = New System.Drawing.Size(180, 20)
         Me.txtEmail.TabIndex = 22
         '
         'btnOK

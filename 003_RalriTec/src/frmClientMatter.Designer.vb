@@ -977,6 +977,7 @@ Partial Class frmClientMatter
         Me.grdMatter.MultiSelect = False
         Me.grdMatter.Name = "grdMatter"
         Me.grdMatter.ReadOnly = True
+        Me.grdMatter.AllowUserToAddRows = False
         DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle11.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

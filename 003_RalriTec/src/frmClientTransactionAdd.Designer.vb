@@ -124,6 +124,7 @@ Partial Class frmClientTransactionAdd
         Me.ctlClientMatter.Name = "ctlClientMatter"
         Me.ctlClientMatter.Size = New System.Drawing.Size(440, 26)
         Me.ctlClientMatter.TabIndex = 7
+        Me.ctlClientMatter.HideSplitLookup = True
         '
         'lblStaff
         '

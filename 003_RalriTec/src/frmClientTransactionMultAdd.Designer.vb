@@ -140,7 +140,7 @@ Partial Class frmClientTransactionMultAdd
         Me.curTotalAmount.Location = New System.Drawing.Point(130, 135)
         Me.curTotalAmount.Name = "curTotalAmount"
         Me.curTotalAmount.ShowForeignCurr = False
-        Me.curTotalAmount.Size = New System.Drawing.Size(94, 20)
+        Me.curTotalAmount.Size = New System.Drawing.Size(100, 20)
         Me.curTotalAmount.TabIndex = 9
         Me.curTotalAmount.Value = 0.0R
         '

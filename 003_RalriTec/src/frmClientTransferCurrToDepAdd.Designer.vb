@@ -69,6 +69,7 @@ Partial Class frmClientTransferCurrToDepAdd
         Me.ctlClientMatter.Name = "ctlClientMatter"
         Me.ctlClientMatter.Size = New System.Drawing.Size(440, 26)
         Me.ctlClientMatter.TabIndex = 3
+        Me.ctlClientMatter.HideSplitLookup = True
         '
         'lblFromCorD
         '

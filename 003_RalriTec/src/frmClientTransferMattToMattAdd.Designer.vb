@@ -71,6 +71,7 @@ Partial Class frmClientTransferMattToMattAdd
         Me.ctlFromClientMatter.Name = "ctlFromClientMatter"
         Me.ctlFromClientMatter.Size = New System.Drawing.Size(440, 26)
         Me.ctlFromClientMatter.TabIndex = 3
+        Me.ctlFromClientMatter.HideSplitLookup = True
         '
         'lblFromCorD
         '
@@ -106,6 +107,7 @@ Partial Class frmClientTransferMattToMattAdd
         Me.ctlToClientMatter.Name = "ctlToClientMatter"
         Me.ctlToClientMatter.Size = New System.Drawing.Size(440, 26)
         Me.ctlToClientMatter.TabIndex = 7
+        Me.ctlToClientMatter.HideSplitLookup = True
         '
         'lblToCorD
         '

@@ -82,14 +82,14 @@ Public Class frmDirectBillngAdd
     ''' <summary>
     ''' Replaces the disbursement lines with the unbilled disbursements of the chosen matter.
     ''' </summary>
-    Private Sub LoadUnbilledDisbs()
+    Private Sub LoadUnbilledDisbs(ByVal sClient As String, ByVal sMatter As String)
         Dim colUnbilled As List(Of clsUnbilledItem)
 
         For i As Integer = dtItems.Rows.Count - 1 To 0 Step -1
             If dtItems.Rows(i)("Type").ToString <> FEES_TYPE Then dtItems.Rows.RemoveAt(i)
         Next
-        sLoadedClient = ctlClientMatter.Client
-        sLoadedMatter = ctlClientMatter.Matter
+        sLoadedClient = sClient
+        sLoadedMatter = sMatter
 
         colUnbilled = DataAccess.dbGetUnbilledDisbs(sLoadedClient, sLoadedMatter)
         If colUnbilled IsNot Nothing Then
@@ -149,11 +149,18 @@ Public Class frmDirectBillngAdd
         e.Cancel = True
     End Sub
 
+    ''' <summary>
+    ''' Changed follows every edit of the client/matter box; the unbilled disbursements are loaded
+    ''' once it holds a valid client/matter other than the one loaded.
+    ''' </summary>
     Private Sub ctlClientMatter_Changed() Handles ctlClientMatter.Changed
+        Dim sClientMatter As String = ctlClientMatter.ClientMatter
         If bEdit Or bView Then Exit Sub
-        If ctlClientMatter.Client <> "" AndAlso (ctlClientMatter.Client <> sLoadedClient Or ctlClientMatter.Matter <> sLoadedMatter) Then
-            LoadUnbilledDisbs()
-        End If
+        If sClientMatter Is Nothing OrElse sClientMatter.LastIndexOf("/") < 1 Then Exit Sub
+        Dim sClient As String = sClientMatter.Substring(0, sClientMatter.LastIndexOf("/"))
+        Dim sMatter As String = sClientMatter.Substring(sClientMatter.LastIndexOf("/") + 1)
+        If sClient = sLoadedClient And sMatter = sLoadedMatter Then Exit Sub
+        If ctlClientMatter.ValidateTextbox() Then LoadUnbilledDisbs(sClient, sMatter)
     End Sub
 #End Region
 

@@ -67,7 +67,7 @@ Partial Public Class frmDisbursement
         Dim lTransNo As Long = Val(Me.txtTransNo.Text)
         If lTransNo = 0 Then Exit Sub
         If Not DataAccess.dbValidateDisbursementEdit(lTransNo) Then
-            clsMessage.ShowWarning("Cannot edit disbursement", "Disbursement " & lTransNo & " has been billed, cancelled, transferred or written off and cannot be edited.")
+            clsMessage.ShowWarning("Cannot edit disbursement", "Disbursement " & lTransNo & " is billed, cancelled or written off, or is a linked disbursement, and cannot be edited.")
             Exit Sub
         End If
         objfrmDisbursementAdd = New frmDisbursementAdd(lTransNo, False)
@@ -82,7 +82,7 @@ Partial Public Class frmDisbursement
         objDisbCancel.lTransNo = Val(Me.txtTransNo.Text)
         If objDisbCancel.lTransNo = 0 Then Exit Sub
         If Not DataAccess.dbValidateDisbursementEdit(objDisbCancel.lTransNo) Then
-            clsMessage.ShowWarning("Cannot cancel disbursement", "Disbursement " & objDisbCancel.lTransNo & " has been billed, cancelled, transferred or written off and cannot be cancelled.")
+            clsMessage.ShowWarning("Cannot cancel disbursement", "Disbursement " & objDisbCancel.lTransNo & " is billed, cancelled or written off, or is a linked disbursement, and cannot be cancelled.")
             Exit Sub
         End If
         If clsMessage.ShowQuestion("Confirm action", "Are you sure you wish to cancel disbursement " & objDisbCancel.lTransNo & "?") Then
@@ -99,7 +99,7 @@ Partial Public Class frmDisbursement
         Dim lTransNo As Long = Val(Me.txtTransNo.Text)
         If lTransNo = 0 Then Exit Sub
         If Not DataAccess.dbValidateDisbursementEdit(lTransNo) Then
-            clsMessage.ShowWarning("Cannot transfer disbursement", "Disbursement " & lTransNo & " has been billed, cancelled, transferred or written off and cannot be transferred.")
+            clsMessage.ShowWarning("Cannot transfer disbursement", "Disbursement " & lTransNo & " is billed, cancelled or written off, or is a linked disbursement, and cannot be transferred.")
             Exit Sub
         End If
         objfrmDisbursementTransfer = New frmDisbursementTransfer(lTransNo)
@@ -109,7 +109,7 @@ Partial Public Class frmDisbursement
         Dim lTransNo As Long = Val(Me.txtTransNo.Text)
         If lTransNo = 0 Then Exit Sub
         If Not DataAccess.dbValidateDisbursementEdit(lTransNo) Then
-            clsMessage.ShowWarning("Cannot write off disbursement", "Disbursement " & lTransNo & " has been billed, cancelled, transferred or written off and cannot be written off.")
+            clsMessage.ShowWarning("Cannot write off disbursement", "Disbursement " & lTransNo & " is billed, cancelled or written off, or is a linked disbursement, and cannot be written off.")
             Exit Sub
         End If
         objfrmDisbursementWriteoff = New frmDisbursementWriteoff(lTransNo)

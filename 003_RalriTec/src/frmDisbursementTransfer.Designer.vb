@@ -63,7 +63,7 @@ Partial Class frmDisbursementTransfer
         Me.lblFromClientMatter.Name = "lblFromClientMatter"
         Me.lblFromClientMatter.Size = New System.Drawing.Size(100, 13)
         Me.lblFromClientMatter.TabIndex = 2
-        Me.lblFromClientMatter.Text = "From Client"
+        Me.lblFromClientMatter.Text = "From Client/Matter"
         '
         'txtFromClientMatter
         '

@@ -93,7 +93,7 @@ Public Class frmLookup
             ' Setting SelectedValue to a different entry raises SelectedIndexChanged, which
             ' re-enters this setter with the same value. On that second pass the combo is already
             ' on that entry, so the recursion stops, but SetupForm runs once per pass.
-            cboLookupGroup.SelectedValue = mLookupGroup
+            cboLookupGroup.SelectedValue = CInt(mLookupGroup)
             SetupForm()
 
         End Set

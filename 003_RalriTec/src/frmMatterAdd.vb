@@ -40,8 +40,10 @@ Public Class frmMatterAdd
     Public Function LoadForEdit(ByVal sMatterNo As String) As Boolean
         miFormMode = Enums.enumFORMMODE.enumFORMMODE_EDIT
         Me.Text = "Edit Matter"
-        If Not LoadMatter(sMatterNo) Then Return False
+        Dim objMatter As clsMatter = LoadMatter(sMatterNo)
+        If objMatter Is Nothing Then Return False
         Me.Show()
+        ShowMatter(objMatter)
         txtDescription.Select()
         Return True
     End Function
@@ -52,26 +54,39 @@ Public Class frmMatterAdd
     Public Function LoadForView(ByVal sMatterNo As String) As Boolean
         miFormMode = Enums.enumFORMMODE.enumFORMMODE_VIEW
         Me.Text = "View Matter"
-        If Not LoadMatter(sMatterNo) Then Return False
+        Dim objMatter As clsMatter = LoadMatter(sMatterNo)
+        If objMatter Is Nothing Then Return False
+        Me.Show()
+        ShowMatter(objMatter)
         ' Locks the controls beside txtMatterNo, i.e. every entry control of the form.
         DisableForView(txtMatterNo)
         btnOK.Visible = False
         btnCancel.Text = "Close"
-        Me.Show()
         Return True
     End Function
 
-    Private Function LoadMatter(ByVal sMatterNo As String) As Boolean
+    ''' <summary>
+    ''' The matter sMatterNo, or Nothing (with a warning) when there is no such matter.
+    ''' </summary>
+    Private Function LoadMatter(ByVal sMatterNo As String) As clsMatter
         Dim objMatter As New clsMatter
-        Dim sClientName As String = Nothing
         Dim sClient As String = Nothing
 
         ' spMatterLoad succeeds even for an unknown number, so the number is checked first.
         If sMatterNo = vbNullString OrElse Not DataAccess.dbValidateMatter(sMatterNo, sClient) Then
             clsMessage.ShowWarning("Invalid Matter", "The matter code entered is not valid")
-            Return False
+            Return Nothing
         End If
         objMatter.Load(sMatterNo)
+        Return objMatter
+    End Function
+
+    ''' <summary>
+    ''' Fills the form from objMatter; the form must be shown, as the lookups fill their lists when
+    ''' they load.
+    ''' </summary>
+    Private Sub ShowMatter(ByVal objMatter As clsMatter)
+        Dim sClientName As String = Nothing
 
         txtClient.Text = objMatter.sAccountNo
         If DataAccess.dbValidateClient(objMatter.sAccountNo, sClientName) Then lblClientName.Text = sClientName
@@ -90,8 +105,7 @@ Public Class frmMatterAdd
         If objMatter.dCreate > dteCreate.MinDate Then dteCreate.Value = objMatter.dCreate
         txtComments.Text = objMatter.sComments
         btnExtraDetails.Enabled = DataAccess.dbGetSettingBoolean("EXTRADETAILS")
-        Return True
-    End Function
+    End Sub
 
 #End Region
 

@@ -150,7 +150,7 @@ Partial Class frmPurchaseInvoiceAdd
         Me.curAmount.IsReadOnly = False
         Me.curAmount.Location = New System.Drawing.Point(130, 135)
         Me.curAmount.Name = "curAmount"
-        Me.curAmount.Size = New System.Drawing.Size(94, 20)
+        Me.curAmount.Size = New System.Drawing.Size(120, 20)
         Me.curAmount.TabIndex = 9
         Me.curAmount.Value = 0.0R
         '
@@ -194,7 +194,7 @@ Partial Class frmPurchaseInvoiceAdd
         Me.curVat.IsReadOnly = False
         Me.curVat.Location = New System.Drawing.Point(130, 195)
         Me.curVat.Name = "curVat"
-        Me.curVat.Size = New System.Drawing.Size(94, 20)
+        Me.curVat.Size = New System.Drawing.Size(120, 20)
         Me.curVat.TabIndex = 13
         Me.curVat.Value = 0.0R
         '
@@ -213,7 +213,7 @@ Partial Class frmPurchaseInvoiceAdd
         Me.curTotal.IsReadOnly = True
         Me.curTotal.Location = New System.Drawing.Point(130, 225)
         Me.curTotal.Name = "curTotal"
-        Me.curTotal.Size = New System.Drawing.Size(94, 20)
+        Me.curTotal.Size = New System.Drawing.Size(120, 20)
         Me.curTotal.TabIndex = 15
         Me.curTotal.Value = 0.0R
         '

@@ -148,7 +148,7 @@ Partial Class frmPurchasePaymentAdd
         Me.curAmount.IsReadOnly = False
         Me.curAmount.Location = New System.Drawing.Point(130, 135)
         Me.curAmount.Name = "curAmount"
-        Me.curAmount.Size = New System.Drawing.Size(94, 20)
+        Me.curAmount.Size = New System.Drawing.Size(120, 20)
         Me.curAmount.TabIndex = 9
         Me.curAmount.Value = 0.0R
         '
@@ -167,7 +167,7 @@ Partial Class frmPurchasePaymentAdd
         Me.curDiscount.IsReadOnly = False
         Me.curDiscount.Location = New System.Drawing.Point(130, 165)
         Me.curDiscount.Name = "curDiscount"
-        Me.curDiscount.Size = New System.Drawing.Size(94, 20)
+        Me.curDiscount.Size = New System.Drawing.Size(120, 20)
         Me.curDiscount.TabIndex = 11
         Me.curDiscount.Value = 0.0R
         '

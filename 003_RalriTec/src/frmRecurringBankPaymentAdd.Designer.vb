@@ -186,7 +186,7 @@ Partial Class frmRecurringBankPaymentAdd
         Me.curAmount.Location = New System.Drawing.Point(130, 195)
         Me.curAmount.Name = "curAmount"
         Me.curAmount.ShowForeignCurr = False
-        Me.curAmount.Size = New System.Drawing.Size(94, 20)
+        Me.curAmount.Size = New System.Drawing.Size(100, 20)
         Me.curAmount.TabIndex = 13
         Me.curAmount.Value = 0.0R
         '

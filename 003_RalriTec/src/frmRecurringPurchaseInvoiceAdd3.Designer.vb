@@ -205,7 +205,7 @@ Partial Class frmRecurringPurchaseInvoiceAdd3
         Me.curAmount.IsReadOnly = False
         Me.curAmount.Location = New System.Drawing.Point(130, 225)
         Me.curAmount.Name = "curAmount"
-        Me.curAmount.Size = New System.Drawing.Size(94, 20)
+        Me.curAmount.Size = New System.Drawing.Size(120, 20)
         Me.curAmount.TabIndex = 15
         Me.curAmount.Value = 0.0R
         '

@@ -127,7 +127,7 @@ Partial Class frmTimeAdd
         Me.curControlUnits.IsReadOnly = False
         Me.curControlUnits.Location = New System.Drawing.Point(130, 105)
         Me.curControlUnits.Name = "curControlUnits"
-        Me.curControlUnits.Size = New System.Drawing.Size(94, 20)
+        Me.curControlUnits.Size = New System.Drawing.Size(120, 20)
         Me.curControlUnits.TabIndex = 7
         Me.curControlUnits.Value = 0.0R
         '
@@ -204,7 +204,7 @@ Partial Class frmTimeAdd
         Me.curRateAmount.IsReadOnly = False
         Me.curRateAmount.Location = New System.Drawing.Point(130, 235)
         Me.curRateAmount.Name = "curRateAmount"
-        Me.curRateAmount.Size = New System.Drawing.Size(94, 20)
+        Me.curRateAmount.Size = New System.Drawing.Size(120, 20)
         Me.curRateAmount.TabIndex = 15
         Me.curRateAmount.Value = 0.0R
         '
@@ -223,7 +223,7 @@ Partial Class frmTimeAdd
         Me.curUnits.IsReadOnly = False
         Me.curUnits.Location = New System.Drawing.Point(130, 265)
         Me.curUnits.Name = "curUnits"
-        Me.curUnits.Size = New System.Drawing.Size(94, 20)
+        Me.curUnits.Size = New System.Drawing.Size(120, 20)
         Me.curUnits.TabIndex = 17
         Me.curUnits.Value = 0.0R
         '

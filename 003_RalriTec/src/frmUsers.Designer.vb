@@ -68,6 +68,7 @@ Partial Class frmUsers
         Me.grdUserGroups.Location = New System.Drawing.Point(15, 32)
         Me.grdUserGroups.Name = "grdUserGroups"
         Me.grdUserGroups.ReadOnly = True
+        Me.grdUserGroups.AllowUserToAddRows = False
         Me.grdUserGroups.RowHeadersVisible = False
         Me.grdUserGroups.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdUserGroups.Size = New System.Drawing.Size(418, 142)
@@ -111,6 +112,7 @@ Partial Class frmUsers
         Me.grdUsers.Location = New System.Drawing.Point(15, 233)
         Me.grdUsers.Name = "grdUsers"
         Me.grdUsers.ReadOnly = True
+        Me.grdUsers.AllowUserToAddRows = False
         Me.grdUsers.RowHeadersVisible = False
         Me.grdUsers.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdUsers.Size = New System.Drawing.Size(418, 142)

@@ -17,7 +17,7 @@
 '     <Parameter Name="CutoffLimit" Table="RPTX" Field="Balance" Type="Number" Operator="&gt;=" />
 '     <Parameter Name="Check1" Type="Boolean" Table="RPTX" Field="Balance" Operator="&lt;&gt;"
 '                Value="0" Apply="WhenTrue" />               a tick that adds a fixed condition
-'     <Parameter Name="SessionID" Table="RPTX" Field="SessionID" Type="Number" Ignore="0" />
+'     <Parameter Name="SessionID" Table="RPTX" Field="SessionID" Type="Number" Ignore="0" Show="false" />
 '     <Parameter Name="OrderType" />                         no column: shown in the heading only
 '     <Select Table="RPTX" Field="Kind" Value="TRIALBALANCE" />  a condition always applied
 '     <Sort Table="RPTTRIALBALANCE" Field="NominalCode" Descending="false" />
@@ -26,7 +26,7 @@
 '
 ' A range value filters Field between its start and end (a Date range takes whole days); a
 ' discrete value filters Field with Operator (default "="); an empty value, or one equal to
-' Ignore, filters nothing. Tables are read through System.Data.SqlClient with the logon applied to
+' Ignore, filters nothing. The heading shows the values set, unless Show="false". Tables are read through System.Data.SqlClient with the logon applied to
 ' them, at the location set on them (ReportsLib sets "<database>.dbo.<table>").
 
 Imports System.Data
@@ -130,6 +130,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                         p.Apply = Attr(x, "Apply")
                         p.IgnoreValue = x.GetAttributeNode("Ignore")?.Value
                         p.Caption = If(Attr(x, "Caption") = "", p.Name, Attr(x, "Caption"))
+                        p.Shown = Attr(x, "Show").ToLower <> "false"
                         _dataDefinition.ParameterFields.Add(p)
                     Case "Select"
                         Dim p As New ParameterFieldDefinition("")
@@ -257,7 +258,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Using
 
             For Each p As ParameterFieldDefinition In _dataDefinition.ParameterFields
-                Dim sText As String = p.DisplayText()
+                Dim sText As String = If(p.Shown, p.DisplayText(), "")
                 If sText <> "" Then data.Heading.Add(p.Caption & ": " & sText)
             Next
             Return data
@@ -615,6 +616,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Friend Apply As String = ""
         Friend IgnoreValue As String
         Friend Caption As String = ""
+        Friend Shown As Boolean = True
 
         Friend Sub New(ByVal sName As String)
             _name = sName

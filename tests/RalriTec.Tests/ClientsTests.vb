@@ -265,15 +265,15 @@ Public Class ClientsTests
         ' Up to the as-at date only.
         Dim lSession As Long = DataAccess.dbLedgerCard(sClient, objMatter.sMatterNo, Nothing, New Date(2024, 3, 31), False)
         Assert.True(lSession > 0)
-        Assert.Equal(3L, CLng(Scalar("SELECT COUNT(*) FROM LEDGERCARD WHERE SessionID = @p0", lSession)))
-        Assert.Equal(300D, CDec(Scalar("SELECT ClientBalance FROM LEDGERCARD WHERE SessionID = @p0 ORDER BY Date DESC, ID DESC LIMIT 1", lSession)))
-        Assert.Equal(120D, CDec(Scalar("SELECT OfficeBalance FROM LEDGERCARD WHERE SessionID = @p0 ORDER BY Date DESC, ID DESC LIMIT 1", lSession)))
+        Assert.Equal(3L, CLng(Scalar("SELECT COUNT(*) FROM RPTLEDGER WHERE SessionID = @p0", lSession)))
+        Assert.Equal(300D, CDec(Scalar("SELECT ClientBalance FROM RPTLEDGER WHERE SessionID = @p0 ORDER BY LineNo DESC LIMIT 1", lSession)))
+        Assert.Equal(120D, CDec(Scalar("SELECT OfficeBalance FROM RPTLEDGER WHERE SessionID = @p0 ORDER BY LineNo DESC LIMIT 1", lSession)))
 
-        ' Client account only, from a date: what came before is one opening balance row.
+        ' Client account only, from a date: what came before is one opening balance line.
         lSession = DataAccess.dbClientBankLedger(sClient, objMatter.sMatterNo, New Date(2024, 3, 4).ToString, New Date(2024, 12, 31))
         Assert.True(lSession > 0)
-        Assert.Equal(500D, CDec(Scalar("SELECT ClientCr FROM LEDGERCARD WHERE SessionID = @p0 AND Detail = 'Opening balance'", lSession)))
-        Assert.Equal(350D, CDec(Scalar("SELECT ClientBalance FROM LEDGERCARD WHERE SessionID = @p0 ORDER BY Date DESC, ID DESC LIMIT 1", lSession)))
+        Assert.Equal(500D, CDec(Scalar("SELECT ClientCredit FROM RPTLEDGER WHERE SessionID = @p0 AND Detail = 'Opening balance'", lSession)))
+        Assert.Equal(350D, CDec(Scalar("SELECT ClientBalance FROM RPTLEDGER WHERE SessionID = @p0 ORDER BY LineNo DESC LIMIT 1", lSession)))
     End Sub
 #End Region
 

@@ -169,19 +169,25 @@ Public Class ReportsTests
 #End Region
 
 #Region "Report families"
-    'Nominal ledger: a bill, cash received and an office payment posted on one day give a trial
-    'balance of that day that balances, fees and VAT on the credit side.
+    'Nominal ledger: a bill and cash received posted on one day add their double entry to the trial
+    'balance of that day, which balances (fees and VAT on the credit side, debtors and cash debit).
     <Fact>
     Public Sub TrialBalanceOfTheDayBalances()
         Dim dDay As New Date(2001, 2, 10)
+        Dim objParams = Prep(frmReports.enumREPORTPREPROCESS.enumREPORTPREPROCESS_TRIALBALANCE, dDay, dDay)
+        Dim Balance = Function(colReport As List(Of Dictionary(Of String, String)), sCode As String) _
+            colReport.Where(Function(r) r("Code") = sCode).Sum(Function(r) Num(r("Debit")) - Num(r("Credit")))
+        Assert.True(DataAccess.dbReportPrep(objParams))
+        Dim colBefore = Rows("trialbalance", "DateRange", Range(dDay, dDay))
+
         Bill(dDay, 400)
         CashReceived(dDay, 200)
-        Assert.True(DataAccess.dbReportPrep(Prep(frmReports.enumREPORTPREPROCESS.enumREPORTPREPROCESS_TRIALBALANCE, dDay, dDay)))
-
+        Assert.True(DataAccess.dbReportPrep(objParams))
         Dim colRows = Rows("trialbalance", "DateRange", Range(dDay, dDay))
-        Assert.Equal(400D, Num(colRows.Single(Function(r) r("Code") = "100")("Credit")))
-        Assert.Equal(92D, Num(colRows.Single(Function(r) r("Code") = "720")("Credit")))
-        Assert.Equal(292D, Num(colRows.Single(Function(r) r("Code") = "700")("Debit")))
+        Assert.Equal(-400D, Balance(colRows, "100") - Balance(colBefore, "100"))
+        Assert.Equal(-92D, Balance(colRows, "720") - Balance(colBefore, "720"))
+        Assert.Equal(292D, Balance(colRows, "700") - Balance(colBefore, "700"))
+        Assert.Equal(200D, Balance(colRows, "770") - Balance(colBefore, "770"))
         Assert.Equal(colRows.Sum(Function(r) Num(r("Debit"))), colRows.Sum(Function(r) Num(r("Credit"))))
     End Sub
 

@@ -1,41 +1,11 @@
 -- 003_RalriTec/Database/procs/clients.sql
 -- Clients and matters: add / edit / load / delete, archive, unique checks, validation, matter
--- transfer, alternative addresses, extra detail fields, matter allocations, the ledger card data
--- (spLedgerCard, spClientBankLedger) and the Law Society form definitions.
+-- transfer, alternative addresses, extra detail fields, matter allocations and the Law Society form
+-- definitions. The ledger card data (spLedgerCard, spClientBankLedger) is in reports.sql, beside the
+-- detailed client balances that share its work table and report files.
 -- MariaDB dialect; parameters p_X for the code's @X, NULL = not given. Each procedure returns one
 -- result set at most, in the columns its caller reads. A refusal the user should read is raised
 -- as 'message|procedure' (clsError shows the text before the "|").
-
--- Ledger card work table, read by the ledgermatterN.rpt reports: the rows of one ledger card
--- share a SessionID (spLedgerCard / spClientBankLedger return it); the detailed client balances
--- report fills rows with SessionID 0 and a GroupSessionID.
-CREATE TABLE IF NOT EXISTS LEDGERCARDSESSIONS (
-    ID              INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    CreateDate      DATETIME NULL DEFAULT CURRENT_TIMESTAMP
-);
-
-CREATE TABLE IF NOT EXISTS LEDGERCARD (
-    ID              INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    SessionID       INT NOT NULL DEFAULT 0,
-    GroupSessionID  INT NOT NULL DEFAULT 0,
-    AccNo           VARCHAR(10) NULL,
-    ClientName      VARCHAR(110) NULL,
-    MatterNo        VARCHAR(10) NULL,
-    MatterDescription VARCHAR(60) NULL,
-    OurRef          VARCHAR(20) NULL,
-    Date            DATETIME NULL,
-    RefNo           VARCHAR(25) NULL,
-    Detail          VARCHAR(255) NULL,
-    OfficeDr        DECIMAL(19,4) NOT NULL DEFAULT 0,
-    OfficeCr        DECIMAL(19,4) NOT NULL DEFAULT 0,
-    OfficeBalance   DECIMAL(19,4) NOT NULL DEFAULT 0,
-    ClientDr        DECIMAL(19,4) NOT NULL DEFAULT 0,
-    ClientCr        DECIMAL(19,4) NOT NULL DEFAULT 0,
-    ClientBalance   DECIMAL(19,4) NOT NULL DEFAULT 0,
-    AsAt            DATETIME NULL,
-    KEY IX_LEDGERCARD_Session (SessionID),
-    KEY IX_LEDGERCARD_Group (GroupSessionID)
-);
 
 DELIMITER $$
 
@@ -277,6 +247,40 @@ BEGIN
     FROM DUAL
     WHERE NOT EXISTS (SELECT OurRef FROM MATTERS WHERE COALESCE(OurRef, '') <> ''
                       GROUP BY OurRef HAVING COUNT(*) > 1);
+END $$
+
+-- -----------------------------------------------------------------------------------------
+-- The lookups of the client and matter forms (ctlLookup): a row when the code is in the list.
+-- -----------------------------------------------------------------------------------------
+
+DROP PROCEDURE IF EXISTS spValidateFeeEarner $$
+CREATE PROCEDURE spValidateFeeEarner(IN p_Code VARCHAR(5))
+BEGIN
+    SELECT Code FROM STAFF WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateClientType $$
+CREATE PROCEDURE spValidateClientType(IN p_Code VARCHAR(5))
+BEGIN
+    SELECT Code FROM CLIENTTYPE WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateMatterType $$
+CREATE PROCEDURE spValidateMatterType(IN p_Code VARCHAR(5))
+BEGIN
+    SELECT Code FROM MATTERTYPE WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateMatterSubType $$
+CREATE PROCEDURE spValidateMatterSubType(IN p_Code VARCHAR(5))
+BEGIN
+    SELECT Code FROM MATTERSUBTYPES WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateClientBank $$
+CREATE PROCEDURE spValidateClientBank(IN p_Code VARCHAR(10))
+BEGIN
+    SELECT Code FROM BANK WHERE Code = p_Code;
 END $$
 
 -- -----------------------------------------------------------------------------------------
@@ -523,126 +527,6 @@ BEGIN
      WHERE r.MatterNo = p_Matter;
     UPDATE DEBTORS SET Allocated = 0 WHERE MatterNo = p_Matter AND Type IN ('I', 'R');
     SELECT fnBit(1) AS Reset;
-END $$
-
--- -----------------------------------------------------------------------------------------
--- Ledger card data (LEDGERCARD): one row per posting to the matter up to the as-at date with
--- running office and client balances per matter. The session number is returned.
--- Office account: bills and disbursements debit, cash received credits, office bank payments
--- for the matter debit and receipts credit. Client account (CLIENTBANK): payments debit,
--- receipts credit.
--- -----------------------------------------------------------------------------------------
-
-DROP PROCEDURE IF EXISTS spLedgerCard $$
-CREATE PROCEDURE spLedgerCard(
-    IN p_Client VARCHAR(10), IN p_Matter VARCHAR(10), IN p_POurRef VARCHAR(20),
-    IN p_SuppressAllocated TINYINT, IN p_dAsAt DATETIME)
-BEGIN
-    DECLARE v_Session INT;
-    DECLARE v_AsAt DATETIME DEFAULT COALESCE(p_dAsAt, NOW());
-    DECLARE v_Suppress TINYINT DEFAULT COALESCE(p_SuppressAllocated, 0);
-    -- The whole as-at day counts.
-    DECLARE v_Until DATETIME DEFAULT DATE_ADD(DATE(COALESCE(p_dAsAt, NOW())), INTERVAL 1 DAY);
-
-    INSERT INTO LEDGERCARDSESSIONS (CreateDate) VALUES (NOW());
-    SET v_Session = LAST_INSERT_ID();
-
-    DROP TEMPORARY TABLE IF EXISTS tmpLedgerMatters;
-    CREATE TEMPORARY TABLE tmpLedgerMatters AS
-    SELECT m.AccountNo, m.MatterNo, m.Description, m.OurRef,
-           LEFT(COALESCE(NULLIF(TRIM(CONCAT_WS(' ', NULLIF(c.Forename, ''), NULLIF(c.Surname, ''))), ''), c.AccountNo), 110) AS ClientName
-    FROM MATTERS m JOIN CLIENTS c ON c.AccountNo = m.AccountNo
-    WHERE (NULLIF(p_POurRef, '') IS NULL OR m.OurRef = p_POurRef)
-      AND (NULLIF(p_Matter, '') IS NULL OR m.MatterNo = p_Matter)
-      AND (NULLIF(p_Client, '') IS NULL OR m.AccountNo = p_Client);
-
-    INSERT INTO LEDGERCARD (SessionID, AccNo, ClientName, MatterNo, MatterDescription, OurRef, Date, RefNo,
-                            Detail, OfficeDr, OfficeCr, ClientDr, ClientCr, AsAt)
-    SELECT v_Session, t.AccountNo, t.ClientName, t.MatterNo, t.Description, t.OurRef, p.Date, p.RefNo,
-           p.Detail, p.OfficeDr, p.OfficeCr, p.ClientDr, p.ClientCr, v_AsAt
-    FROM tmpLedgerMatters t
-    JOIN (
-        SELECT MatterNo, Date, RefNo, LEFT(COALESCE(Detail1, 'Disbursement'), 255) AS Detail,
-               COALESCE(TotalAmount, 0) AS OfficeDr, 0 AS OfficeCr, 0 AS ClientDr, 0 AS ClientCr
-        FROM DISBURSEMENTS WHERE COALESCE(Cancelled, 0) = 0 AND COALESCE(IsMemo, 0) = 0 AND Date < v_Until
-        UNION ALL
-        SELECT MatterNo, Date, RefNo, LEFT(COALESCE(Detail1, IF(Type = 'I', 'Bill', 'Cash received')), 255),
-               IF(Type = 'I', COALESCE(TotalAmount, 0), 0), IF(Type = 'I', 0, COALESCE(TotalAmount, 0)), 0, 0
-        FROM DEBTORS
-        WHERE COALESCE(Cancelled, 0) = 0 AND Date < v_Until
-          AND (v_Suppress = 0 OR COALESCE(Allocated, 0) < COALESCE(TotalAmount, 0))
-        UNION ALL
-        SELECT MatterNo, Date, RefNo, LEFT(COALESCE(Detail, Payee, ''), 255),
-               IF(Type = 'P', COALESCE(Amount, 0), 0), IF(Type = 'P', 0, COALESCE(Amount, 0)), 0, 0
-        FROM CASH WHERE MatterNo IS NOT NULL AND COALESCE(Cancel, 'N') <> 'Y' AND Date < v_Until
-        UNION ALL
-        SELECT MatterNo, Date, RefNo, LEFT(CONCAT_WS(' ', Detail, NULLIF(Detail2, '')), 255), 0, 0,
-               IF(Type = 'P', COALESCE(Amount, 0), 0), IF(Type = 'P', 0, COALESCE(Amount, 0))
-        FROM CLIENTBANK WHERE COALESCE(Cancelled, 0) = 0 AND Date < v_Until
-    ) p ON p.MatterNo = t.MatterNo
-    ORDER BY t.AccountNo, t.MatterNo, p.Date;
-
-    CALL spLedgerCardBalances(v_Session);
-    DROP TEMPORARY TABLE IF EXISTS tmpLedgerMatters;
-    SELECT v_Session AS SessionID;
-END $$
-
--- Client account only (the client bank ledger), from p_dFrom (an opening balance row carries
--- what came before) to p_dTo.
-DROP PROCEDURE IF EXISTS spClientBankLedger $$
-CREATE PROCEDURE spClientBankLedger(IN p_Client VARCHAR(10), IN p_Matter VARCHAR(10), IN p_dFrom DATETIME, IN p_dTo DATETIME)
-BEGIN
-    DECLARE v_Session INT;
-    DECLARE v_From DATETIME DEFAULT DATE(p_dFrom);
-    DECLARE v_Until DATETIME DEFAULT DATE_ADD(DATE(COALESCE(p_dTo, NOW())), INTERVAL 1 DAY);
-
-    INSERT INTO LEDGERCARDSESSIONS (CreateDate) VALUES (NOW());
-    SET v_Session = LAST_INSERT_ID();
-
-    DROP TEMPORARY TABLE IF EXISTS tmpLedgerMatters;
-    CREATE TEMPORARY TABLE tmpLedgerMatters AS
-    SELECT m.AccountNo, m.MatterNo, m.Description, m.OurRef,
-           LEFT(COALESCE(NULLIF(TRIM(CONCAT_WS(' ', NULLIF(c.Forename, ''), NULLIF(c.Surname, ''))), ''), c.AccountNo), 110) AS ClientName
-    FROM MATTERS m JOIN CLIENTS c ON c.AccountNo = m.AccountNo
-    WHERE (NULLIF(p_Matter, '') IS NULL OR m.MatterNo = p_Matter)
-      AND (NULLIF(p_Client, '') IS NULL OR m.AccountNo = p_Client);
-
-    IF v_From IS NOT NULL THEN
-        INSERT INTO LEDGERCARD (SessionID, AccNo, ClientName, MatterNo, MatterDescription, OurRef, Date, Detail,
-                                ClientDr, ClientCr, AsAt)
-        SELECT v_Session, t.AccountNo, t.ClientName, t.MatterNo, t.Description, t.OurRef, v_From, 'Opening balance',
-               GREATEST(-SUM(IF(b.Type = 'P', -b.Amount, b.Amount)), 0), GREATEST(SUM(IF(b.Type = 'P', -b.Amount, b.Amount)), 0),
-               p_dTo
-        FROM tmpLedgerMatters t
-        JOIN CLIENTBANK b ON b.MatterNo = t.MatterNo AND COALESCE(b.Cancelled, 0) = 0 AND b.Date < v_From
-        GROUP BY t.AccountNo, t.ClientName, t.MatterNo, t.Description, t.OurRef;
-    END IF;
-
-    INSERT INTO LEDGERCARD (SessionID, AccNo, ClientName, MatterNo, MatterDescription, OurRef, Date, RefNo, Detail,
-                            ClientDr, ClientCr, AsAt)
-    SELECT v_Session, t.AccountNo, t.ClientName, t.MatterNo, t.Description, t.OurRef, b.Date, b.RefNo,
-           LEFT(CONCAT_WS(' ', b.Detail, NULLIF(b.Detail2, '')), 255),
-           IF(b.Type = 'P', COALESCE(b.Amount, 0), 0), IF(b.Type = 'P', 0, COALESCE(b.Amount, 0)), p_dTo
-    FROM tmpLedgerMatters t
-    JOIN CLIENTBANK b ON b.MatterNo = t.MatterNo
-    WHERE COALESCE(b.Cancelled, 0) = 0 AND b.Date < v_Until AND (v_From IS NULL OR b.Date >= v_From)
-    ORDER BY t.AccountNo, t.MatterNo, b.Date, b.Number;
-
-    CALL spLedgerCardBalances(v_Session);
-    DROP TEMPORARY TABLE IF EXISTS tmpLedgerMatters;
-    SELECT v_Session AS SessionID;
-END $$
-
--- Running office and client balances of a ledger card session, per matter in date order.
-DROP PROCEDURE IF EXISTS spLedgerCardBalances $$
-CREATE PROCEDURE spLedgerCardBalances(IN p_Session INT)
-BEGIN
-    UPDATE LEDGERCARD l
-      JOIN (SELECT ID,
-                   SUM(OfficeDr - OfficeCr) OVER (PARTITION BY MatterNo ORDER BY Date, ID) AS OfficeBal,
-                   SUM(ClientCr - ClientDr) OVER (PARTITION BY MatterNo ORDER BY Date, ID) AS ClientBal
-            FROM LEDGERCARD WHERE SessionID = p_Session) b ON b.ID = l.ID
-       SET l.OfficeBalance = b.OfficeBal, l.ClientBalance = b.ClientBal;
 END $$
 
 -- -----------------------------------------------------------------------------------------

@@ -276,13 +276,14 @@ BEGIN
             SET v_Fees = v_Fees + v_Amt;
         ELSEIF p_CheckDisbs = 1 THEN
             SET v_Free = NULL;
-            SELECT d.Amount - COALESCE(d.Allocated, 0)
+            -- What is left of a disbursement whose rest was written off is only what this bill had.
+            SELECT IF(COALESCE(d.WrittenOff, 0) = 1, 0, d.Amount - COALESCE(d.Allocated, 0))
                    + COALESCE((SELECT SUM(x.Amount) FROM DEBTORSITEMS x WHERE x.InvoiceNo = p_Excluding AND x.Proforma = 0 AND x.DisbNo = d.Number), 0)
               INTO v_Free
               FROM DISBURSEMENTS d
-             WHERE d.Number = v_DisbNo AND d.AccNo = p_Client AND d.MatterNo = p_Matter
-               AND COALESCE(d.Cancelled, 0) = 0 AND COALESCE(d.WrittenOff, 0) = 0
-               AND (COALESCE(d.Billed, 0) = 0 OR EXISTS (SELECT 1 FROM DEBTORSITEMS x WHERE x.InvoiceNo = p_Excluding AND x.Proforma = 0 AND x.DisbNo = d.Number));
+             WHERE d.Number = v_DisbNo AND d.AccNo = p_Client AND d.MatterNo = p_Matter AND COALESCE(d.Cancelled, 0) = 0
+               AND ((COALESCE(d.Billed, 0) = 0 AND COALESCE(d.WrittenOff, 0) = 0)
+                    OR EXISTS (SELECT 1 FROM DEBTORSITEMS x WHERE x.InvoiceNo = p_Excluding AND x.Proforma = 0 AND x.DisbNo = d.Number));
             IF v_Free IS NULL OR v_Amt < 0 OR v_Amt > v_Free + 0.005 THEN
                 SET p_OK = 0;
             END IF;

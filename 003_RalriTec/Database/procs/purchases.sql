@@ -111,6 +111,26 @@ BEGIN
     SELECT COALESCE(Name, '') AS Name FROM SUPPLIERS WHERE Code = p_Code;
 END $$
 
+-- Lookup checks of the codes the purchase and time forms take (ctlLookup VATCODE, THIRDPARTY,
+-- WORKTYPE): a row (the description) when the code exists.
+DROP PROCEDURE IF EXISTS spValidateVatCode $$
+CREATE PROCEDURE spValidateVatCode(IN p_Code VARCHAR(1))
+BEGIN
+    SELECT COALESCE(Description, '') AS Description FROM VATRATES WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateThirdParty $$
+CREATE PROCEDURE spValidateThirdParty(IN p_Code VARCHAR(10))
+BEGIN
+    SELECT COALESCE(Description, '') AS Description FROM THIRDPARTY WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateWorkType $$
+CREATE PROCEDURE spValidateWorkType(IN p_Code VARCHAR(5))
+BEGIN
+    SELECT COALESCE(Description, '') AS Description FROM WORKTYPES WHERE Code = p_Code;
+END $$
+
 -- -----------------------------------------------------------------------------------------
 -- Posting helpers (called only from procedures)
 -- -----------------------------------------------------------------------------------------

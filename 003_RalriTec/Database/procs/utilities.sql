@@ -20,13 +20,19 @@ BEGIN
     ORDER BY ID;
 END $$
 
--- 1 when the key exists (and was set), 0 for an unknown key.
+-- 1 when the key exists (and was set), 0 for an unknown key. clsSystemSetting writes a date as
+-- the short date of the program's culture (MM/dd/yyyy here); a DATE setting is stored as
+-- yyyy-mm-dd, the form the procedures read, and the program reads either.
 DROP PROCEDURE IF EXISTS spSaveSystemSetting $$
 CREATE PROCEDURE spSaveSystemSetting(
     IN p_Key   VARCHAR(50),
     IN p_Value VARCHAR(255))
 BEGIN
-    UPDATE SYSTEMSETTINGS SET CurrentValue = p_Value WHERE SettingKey = p_Key;
+    DECLARE v_Value VARCHAR(255) DEFAULT p_Value;
+    IF (SELECT SettingType FROM SYSTEMSETTINGS WHERE SettingKey = p_Key) = 'DATE' THEN
+        SET v_Value = IFNULL(DATE_FORMAT(COALESCE(STR_TO_DATE(p_Value, '%Y-%m-%d'), STR_TO_DATE(p_Value, '%m/%d/%Y')), '%Y-%m-%d'), p_Value);
+    END IF;
+    UPDATE SYSTEMSETTINGS SET CurrentValue = v_Value WHERE SettingKey = p_Key;
     SELECT fnBit(COUNT(*)) AS Saved FROM SYSTEMSETTINGS WHERE SettingKey = p_Key;
 END $$
 
