@@ -27,15 +27,17 @@ PIDF="$DIR/mariadb.pid"
 LOG="$DIR/mariadb.log"
 # SQL Server converts '' and over-long parameter values without raising errors: no STRICT mode.
 SQL_MODE="NO_ENGINE_SUBSTITUTION,NO_AUTO_CREATE_USER"
+# The server runs as the user who starts it; that user is also its socket-authenticated admin account.
+OS_USER="$(id -un)"
 
 die() { echo "db.sh: $*" >&2; exit 1; }
 
-# root over the private socket (server admin only)
-root_sql() { mariadb --no-defaults -uroot --socket="$SOCK" --default-character-set=utf8mb4 "$@"; }
+# the admin account over the private socket (server admin only)
+root_sql() { mariadb --no-defaults -u"$OS_USER" --socket="$SOCK" --default-character-set=utf8mb4 "$@"; }
 # the application user over TCP
 user_sql() { mariadb --no-defaults -h127.0.0.1 -P"$PORT" -u"$USER_NAME" -p"$USER_PASS" --default-character-set=utf8mb4 "$@"; }
 
-running() { mariadb-admin --no-defaults -uroot --socket="$SOCK" ping >/dev/null 2>&1; }
+running() { mariadb-admin --no-defaults -u"$OS_USER" --socket="$SOCK" ping >/dev/null 2>&1; }
 
 db_exists() {
     [ "$(root_sql -N -B -e "SELECT COUNT(*) FROM information_schema.SCHEMATA WHERE SCHEMA_NAME='$DB'")" = "1" ]
@@ -70,14 +72,14 @@ start_server() {
     mkdir -p "$DIR"
     if [ ! -d "$DATA/mysql" ]; then
         mkdir -p "$DATA"
-        mariadb-install-db --no-defaults --user=root --datadir="$DATA" --lower-case-table-names=1 \
+        mariadb-install-db --no-defaults --user="$OS_USER" --datadir="$DATA" --lower-case-table-names=1 \
             --auth-root-authentication-method=socket --skip-test-db >"$DIR/install.log" 2>&1 \
             || { cat "$DIR/install.log" >&2; die "mariadb-install-db failed (log: $DIR/install.log)"; }
     fi
     if (exec 3<>"/dev/tcp/127.0.0.1/$PORT") 2>/dev/null; then
         die "port $PORT on 127.0.0.1 is already in use by another server (set RALRITEC_DB_PORT or stop it)"
     fi
-    setsid mariadbd --no-defaults --user=root --datadir="$DATA" --socket="$SOCK" --pid-file="$PIDF" \
+    setsid mariadbd --no-defaults --user="$OS_USER" --datadir="$DATA" --socket="$SOCK" --pid-file="$PIDF" \
         --port="$PORT" --bind-address=127.0.0.1 --skip-name-resolve \
         --lower-case-table-names=1 --sql-mode="$SQL_MODE" \
         --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \

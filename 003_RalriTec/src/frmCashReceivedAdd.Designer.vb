@@ -90,7 +90,7 @@ Partial Class frmCashReceivedAdd
         '
         'ctlClientMatter
         '
-        Me.ctlClientMatter.EnableSplit = True
+        Me.ctlClientMatter.EnableSplit = False
         Me.ctlClientMatter.Location = New System.Drawing.Point(130, 75)
         Me.ctlClientMatter.Name = "ctlClientMatter"
         Me.ctlClientMatter.Size = New System.Drawing.Size(440, 26)

@@ -153,7 +153,8 @@ Public Class frmClientTransactionAdd
     ''' Checks the entries and returns the account and amount posted.
     ''' </summary>
     Private Function ValidateForm(ByRef sCorD As String, ByRef fAmount As Double) As Boolean
-        If ctlClientMatter.Client = "" Then
+        ' A transfer between two client banks has no client or matter.
+        If ctlClientMatter.Client = "" AndAlso Not (objClientTran.bIsTransfer AndAlso objClientTran.sClient_save = "") Then
             clsMessage.ShowWarning("Invalid CLIENT/MATTER", "Please select the client and matter of the transaction")
             Return False
         End If
@@ -195,7 +196,7 @@ Public Class frmClientTransactionAdd
             End Select
             fOut -= IIf(objClientTran.sType_save = "P", fOld, -fOld)
         End If
-        If fOut <= 0 Then Return True
+        If fOut <= 0 OrElse objClientTran.sClient = "" Then Return True
 
         If DataAccess.dbCheckClientBankOverdrawn(objClientTran.sClient, objClientTran.sMatter, sCorD, fOut) Then
             If gobjSystemSettings("ALLOWOVERDRAWNCLIENT").BooleanValue Then

@@ -41,7 +41,9 @@ Public Class frmDataBackup
         objDataBackup = New clsDataBackup(txtBackupName.Text, txtComments.Text)
 
         ' Hiding and pumping messages first clears the dialog from the screen before the long
-        ' backup starts.
+        ' backup starts. The DialogResult ends ShowDialog as Hide does on Windows; under Mono
+        ' Hide alone leaves the main window disabled.
+        Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Hide()
         Application.DoEvents()
 

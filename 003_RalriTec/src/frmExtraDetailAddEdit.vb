@@ -68,13 +68,16 @@ Public Class frmExtraDetailAddEdit
     End Sub
 
     ''' <summary>
-    ''' Update writes the edited row for the current mode only; Hide keeps this form instance alive.
+    ''' Update writes the edited row for the current mode only (its pending edit ended first); Hide
+    ''' keeps this form instance alive.
     ''' </summary>
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Select Case mFormmode
             Case frmExtraDetailAdd.enumFORMTYPE.enumFORMTYPE_CLIENT
+                CLIENTEXTRADETAILSBindingSource.EndEdit()
                 CLIENTEXTRADETAILSTableAdapter.Update(DsClientExtraFields.CLIENTEXTRADETAILS)
             Case frmExtraDetailAdd.enumFORMTYPE.enumFORMTYPE_MATTER
+                MATTEREXTRADETAILSBindingSource.EndEdit()
                 MATTEREXTRADETAILSTableAdapter.Update(DsMatterExtraFields3.MATTEREXTRADETAILS)
         End Select
 

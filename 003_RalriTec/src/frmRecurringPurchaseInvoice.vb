@@ -33,6 +33,10 @@ Public Class frmRecurringPurchaseInvoice
 
     End Sub
 
+    Private Sub objRecurringPurchaseInvoiceAdd_UpdateGrid() Handles objRecurringPurchaseInvoiceAdd.UpdateGrid
+        Me.RECURRINGPURCHASESTableAdapter.Fill(Me.DsRecurringPurchaseInvoice.RECURRINGPURCHASES)
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' Hiding keeps this instance and its data; Load runs only once, so showing it again does
         ' not refill the grids.

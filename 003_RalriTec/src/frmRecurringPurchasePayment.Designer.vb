@@ -218,7 +218,7 @@ Partial Class frmRecurringPurchasePayment
         '
         Me.IDDataGridViewTextBoxColumn.DataPropertyName = "ID"
         Me.IDDataGridViewTextBoxColumn.HeaderText = "ID"
-        Me.IDDataGridViewTextBoxColumn.Name = "IDDataGridViewTextBoxColumn"
+        Me.IDDataGridViewTextBoxColumn.Name = "ID"
         Me.IDDataGridViewTextBoxColumn.ReadOnly = True
         '
         'DescriptionDataGridViewTextBoxColumn

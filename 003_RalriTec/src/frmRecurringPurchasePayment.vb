@@ -19,6 +19,10 @@ Public Class frmRecurringPurchasePayment
 
     End Sub
 
+    Private Sub objRecurringPurchasePaymentAdd_UpdateGrid() Handles objRecurringPurchasePaymentAdd.UpdateGrid
+        Me.RECURRINGPURCHASESTableAdapter.Fill(Me.DsRecurringPurchasePayment.RECURRINGPURCHASES)
+    End Sub
+
     Private Sub btnClose_Click(sender As System.Object, e As System.EventArgs) Handles btnClose.Click
         ' Hiding keeps the instance and its filled datasets. Load runs only before the first
         ' display, so the grids are not refetched when the form is shown again.

@@ -48,7 +48,6 @@ Partial Class frmSupport
         '
         'Timer1
         '
-        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 3000
         '
         'PictureBox1

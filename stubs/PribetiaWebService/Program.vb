@@ -15,6 +15,8 @@ Imports System.Xml.Linq
 Module Program
 
     Private ReadOnly nsService As XNamespace = "http://www.pribetia.com/"
+    'The proxy's data types (clsInstruction...) carry their members in this namespace (Reference.vb's XmlType).
+    Private ReadOnly nsTypes As XNamespace = "http://www.pribetia.example/"
     Private ReadOnly nsSoap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
     Private sDataDir As String
 
@@ -80,7 +82,7 @@ Module Program
                 End If
                 Dim instruction As XElement = XElement.Load(sFile)
                 Reply(ctx, 200, Envelope(New XElement(nsService + "GetInstructionResponse",
-                    New XElement(nsService + "GetInstructionResult", instruction.Elements().Select(Function(e) New XElement(nsService + e.Name.LocalName, e.Value))))))
+                    New XElement(nsService + "GetInstructionResult", instruction.Elements().Select(Function(e) New XElement(nsTypes + e.Name.LocalName, e.Value))))))
                 Return
             Case "MarkInstructionDownloaded"
                 Dim sFile As String = Path.Combine(sDataDir, "instructions", arg("lID").Value & ".xml")

@@ -178,6 +178,7 @@ Public Class ClientAccountsTests
     <Fact>
     Public Sub ReconcilesAnOfficeBank()
         Dim sOfficeBank As String = "Z" & Right(sClient, 2)
+        Exec("INSERT INTO NOMINAL (Code, Description) VALUES (@p0, 'Second office bank')", sOfficeBank)
         Dim objCheque As clsBankAndCashEntry = Entry("P", sOfficeBank, 80)
         Dim objReceipt As clsBankAndCashEntry = Entry("R", sOfficeBank, 120)
         Dim colItems As List(Of clsReconciliationItem) = DataAccess.dbGetOfficeReconciliationItems(sOfficeBank, New Date(2024, 1, 1), New Date(2024, 3, 31))
@@ -198,7 +199,7 @@ Public Class ClientAccountsTests
     Public Sub PaysEditsAndCancelsCheques()
         Dim objCheque As clsBankAndCashEntry = Entry("P", "760", 60)
         Dim objSplit As New clsBankAndCashEntry With {.sType = "P", .dTransDate = New Date(2024, 3, 6), .sBankCode = "760", .sRefNo = "CHQ2", .fAmount = 90, .sPayee = "Various",
-                                                      .bNominalIsSplit = True, .sNominalSplit = "400;401", .sAmountSplit = "30;60"}
+                                                      .bNominalIsSplit = True, .sNominalSplit = "400;410", .sAmountSplit = "30;60"}
         Assert.True(objSplit.Save())
         Assert.True(DataAccess.dbCheckBankandCashEntryIsSplit(objSplit.lTransNo))
         Assert.False(DataAccess.dbCheckBankandCashEntryIsSplit(objCheque.lTransNo))
@@ -258,7 +259,7 @@ Public Class ClientAccountsTests
         Dim objRent As New clsRecurringChequePayment With {.sDescription = "Rent " & sClient, .sLogCode = "760", .sNomCode = "400", .sPayee = "Landlord", .fAmount = 100,
                                                            .dStart = Today.AddMonths(-1), .iInterval = 1, .iIterations = 12}
         Assert.True(objRent.Save())
-        Dim objLease As New clsRecurringChequePayment With {.sDescription = "Lease " & sClient, .sLogCode = "760", .sNomCode = "401", .sPayee = "Lessor", .fAmount = 40,
+        Dim objLease As New clsRecurringChequePayment With {.sDescription = "Lease " & sClient, .sLogCode = "760", .sNomCode = "410", .sPayee = "Lessor", .fAmount = 40,
                                                             .dStart = Today.AddMonths(-1), .iInterval = 1, .iIterations = 12}
         Assert.True(objLease.Save())
 
@@ -331,8 +332,8 @@ Public Class ClientAccountsTests
         Assert.True(DataAccess.dbCalcRecurringChequePaymentsDue())
         objAdapter.Fill(objDue.RECURRINGCASHDUE)
         Assert.Empty(objDue.RECURRINGCASHDUE.Select("RecurringID = " & objQuarterly.lID))
-        Assert.Equal(1L, CLng(Scalar("SELECT Completed FROM RECURRINGCASH WHERE ID = @p0", objShort.lID)))
-        Assert.Equal(0L, CLng(Scalar("SELECT Completed FROM RECURRINGCASH WHERE ID = @p0", objQuarterly.lID)))
+        Assert.True(CBool(Scalar("SELECT Completed FROM RECURRINGCASH WHERE ID = @p0", objShort.lID)))
+        Assert.False(CBool(Scalar("SELECT Completed FROM RECURRINGCASH WHERE ID = @p0", objQuarterly.lID)))
     End Sub
 #End Region
 

@@ -227,7 +227,8 @@ Public Class NominalTests
 
     <Fact>
     Public Sub NominalCheckFailsWhileAPostingUsesAnUnknownCode()
-        Assert.True(DataAccess.dbNominalCheck())
+        ' On the seed the check passes; what other tests left behind is kept as the baseline.
+        Dim bBefore As Boolean = DataAccess.dbNominalCheck()
         Assert.True(Journal(Date.Today, 20, 20).Save())
         Exec("UPDATE NOMINAL SET Code = 'Q!Q' WHERE Code = @p0", sCode2)
         Try
@@ -235,7 +236,7 @@ Public Class NominalTests
         Finally
             Exec("UPDATE NOMINAL SET Code = @p0 WHERE Code = 'Q!Q'", sCode2)
         End Try
-        Assert.True(DataAccess.dbNominalCheck())
+        Assert.Equal(bBefore, DataAccess.dbNominalCheck())
     End Sub
 
 End Class

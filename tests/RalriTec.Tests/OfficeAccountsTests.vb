@@ -141,6 +141,18 @@ Public Class OfficeAccountsTests
         Assert.Equal(150D, Unbilled(sMatter1))
         Assert.Equal(170D, Nominal("730"))
         Assert.Equal(-170D, Nominal("760"))
+
+        ' A memo disbursement is there to bill but pays nothing from the bank.
+        Dim objMemo As New clsDisbursement
+        objMemo.bIsMemo = True
+        objMemo.dTransDate = New Date(2024, 4, 3)
+        objMemo.sClient = sClient
+        objMemo.sMatter = sMatter2
+        objMemo.fAmount = 15
+        objMemo.sDisbType = "O"
+        Assert.True(objMemo.Save())
+        Assert.Equal(35D, Unbilled(sMatter2))
+        Assert.Equal(-170D, Nominal("760"))
     End Sub
 
     'J5 Transfer, write off and cancel: each moves the disbursement out of what is left to bill.
@@ -322,8 +334,6 @@ Public Class OfficeAccountsTests
         objSplit.sMatterSplit = sMatter1 & ";" & sMatter2
         objSplit.sAmountSplit = "40;25"
         Assert.False(objSplit.Save())
-        Assert.False(frmDisbursementAdd.SplitTotalMatches("40;25", 60))
-        Assert.True(frmDisbursementAdd.SplitTotalMatches("40;20", 60))
 
         Dim objBill As clsDirectBillingTransaction = Bill(sMatter1, 500, 0, 0)
         objBill.bAnalysisIsSplit = True

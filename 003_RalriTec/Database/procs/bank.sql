@@ -14,15 +14,13 @@
 -- * CASH.LogCode is the office bank or cash nominal code; cash receipts wait for lodgement with an
 --   empty Lodgement, and lodging sets Lodgement to the lodgement reference and LogCode to the bank.
 -- * Office entries also write their nominal double entry to TRANS (Type N, + debit / - credit,
---   LogCode the other side, rows of a TransID summing to zero), as the reports read it; client
---   account money (CLIENTBANK) and the office side of a client/office transfer are not in it.
+--   LogCode the other side, rows of a TransID summing to zero; a cancelled cheque gets reversing
+--   rows), as the reports read it; client account money (CLIENTBANK) and the office side of a
+--   client/office transfer are not in it.
 -- * A reconciliation ticks rows (Ticked = 1, RecDate = date cleared). RECONCILIATIONS.RecType is
 --   C or O (client / office) followed by the bank code.
 -- * ";"-separated lists (*Split parameters) are split here; amounts are plain numbers (10.5),
 --   dates yyyy-mm-dd.
-
--- The reconciliation series name is the type letter and a client bank code of up to 10.
-ALTER TABLE RECONCILIATIONS MODIFY RecType VARCHAR(12) NULL;
 
 DELIMITER $$
 
@@ -569,7 +567,12 @@ BEGIN
      WHERE Number = p_TransNo AND Type = 'P' AND COALESCE(Cancel, 'N') <> 'Y' AND COALESCE(Ticked, 0) = 0;
     IF ROW_COUNT() > 0 THEN
         UPDATE TRANSACTIONS t JOIN CASH c ON c.TransID = t.ID SET t.Cancelled = 1 WHERE c.Number = p_TransNo;
-        DELETE FROM TRANS WHERE Type = 'N' AND TransID = (SELECT TransID FROM CASH WHERE Number = p_TransNo);
+        -- The nominal entry is reversed on the day of the cancellation.
+        INSERT INTO TRANS (Date, RefNo, Detail, Amount, LogCode, NomCode, Type, ForeignAmt, ForeignCurr, TransID)
+        SELECT CURDATE(), t.RefNo, LEFT(CONCAT('Cancelled: ', COALESCE(t.Detail, '')), 50), -t.Amount, t.LogCode, t.NomCode,
+               'N', t.ForeignAmt, t.ForeignCurr, t.TransID
+          FROM TRANS t JOIN CASH c ON c.TransID = t.TransID
+         WHERE c.Number = p_TransNo AND t.Type = 'N';
         SELECT p_TransNo AS TransNo;
     END IF;
 END $$

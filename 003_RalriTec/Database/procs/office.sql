@@ -15,7 +15,8 @@
 --   DEBTORSITEMS (Proforma 0/1). Cash received is taken into cash (770) and also written to CASH
 --   as a receipt waiting for lodgement (AccNo/MatterNo set, NomCode NULL).
 -- * Nominal double entry in TRANS (Type N, + debit / - credit, NomCode = the account, LogCode =
---   the other side, the rows of a TransID summing to zero), dated by the transaction date.
+--   the other side, the rows of a TransID summing to zero), dated by the transaction date; an
+--   edit rewrites them, a cancel writes reversing rows.
 --   Accounts: 700 debtors control, 710 creditors control, 720 VAT, 730 outlays control,
 --   770 cash; fees to the analysis code(s); write-offs to the account given (DEFAULTWRITEOFF);
 --   discounts allowed to DEFAULTWRITEOFF, discounts received to DEFAULTPROFIT.
@@ -484,7 +485,8 @@ BEGIN
     END IF;
 END $$
 
--- Cancels a disbursement that may still be edited; its bank payment leaves the nominal ledger.
+-- Cancels a disbursement that may still be edited; its bank payment is reversed in the nominal
+-- ledger.
 DROP PROCEDURE IF EXISTS spDisbursementCancel $$
 CREATE PROCEDURE spDisbursementCancel(IN p_DisbNo INT)
 BEGIN
@@ -497,7 +499,15 @@ BEGIN
         IF NOT EXISTS (SELECT 1 FROM DISBURSEMENTS WHERE TransID = v_TransID AND COALESCE(Cancelled, 0) = 0) THEN
             UPDATE TRANSACTIONS SET Cancelled = 1 WHERE ID = v_TransID;
         END IF;
-        CALL spOfficeDisbNominal(v_TransID);
+        -- The cancelled payment is reversed in the nominal ledger on the day it is cancelled.
+        INSERT INTO TRANS (Date, RefNo, Detail, Amount, LogCode, NomCode, Type, TransID)
+        SELECT CURDATE(), LEFT(RefNo, 10), CONCAT('Cancelled disbursement ', Number), -Amount, LogCode,
+               COALESCE(NULLIF(NomCode, ''), '730'), 'N', TransID
+          FROM DISBURSEMENTS WHERE Number = p_DisbNo AND COALESCE(IsMemo, 0) = 0 AND COALESCE(LogCode, '') <> ''
+        UNION ALL
+        SELECT CURDATE(), LEFT(RefNo, 10), CONCAT('Cancelled disbursement ', Number), Amount,
+               COALESCE(NULLIF(NomCode, ''), '730'), LogCode, 'N', TransID
+          FROM DISBURSEMENTS WHERE Number = p_DisbNo AND COALESCE(IsMemo, 0) = 0 AND COALESCE(LogCode, '') <> '';
         SELECT p_DisbNo AS Number;
     END IF;
 END $$
@@ -575,7 +585,8 @@ BEGIN
     INSERT INTO PURCHASES (RefNo, Date, SuppCode, NomCode, LogCode, Amount, Vat, VatAmt, TotAmt, Detail1, Detail2,
                            Detail3, Detail4, Detail5, Type, Paid, Allocate, ForeignCurr, ForeignAmt, TransID, BankCode,
                            IncludeInReturn, DiscAmount, AnalysisCode)
-    VALUES (LEFT(p_RefNo, 10), p_TransDate, p_SuppCode, '730', NULL, p_Amount, NULLIF(p_VatCode, ''), v_Vat, p_Amount + v_Vat,
+    VALUES (LEFT(p_RefNo, 10), p_TransDate, p_SuppCode, IF(COALESCE(p_InvoicePaid, 0) = 1, LEFT(p_BankCode, 3), NULL),
+            COALESCE(NULLIF(LEFT(p_AnalysisCode, 3), ''), '730'), p_Amount, NULLIF(p_VatCode, ''), v_Vat, p_Amount + v_Vat,
             p_Detail1, p_Detail2, p_Detail3, p_Detail4, p_Detail5, 'I', 0, 0, NULLIF(p_ForeignCurr, ''), p_ForeignAmt,
             p_TransID, NULL, COALESCE(p_IncludeInReturn, 0), COALESCE(p_DiscountAmount, 0), NULLIF(p_AnalysisCode, ''));
     SET v_Invoice = LAST_INSERT_ID();
@@ -584,7 +595,8 @@ BEGIN
                                TransID, BankCode, DiscAmount)
         VALUES (LEFT(p_RefNo, 10), p_TransDate, p_SuppCode, NULL, LEFT(p_BankCode, 3),
                 p_Amount + v_Vat - COALESCE(p_DiscountAmount, 0), p_Amount + v_Vat - COALESCE(p_DiscountAmount, 0),
-                p_Detail1, 'P', 1, p_Amount + v_Vat, p_TransID, LEFT(p_BankCode, 3), COALESCE(p_DiscountAmount, 0));
+                p_Detail1, 'P', 1, p_Amount + v_Vat - COALESCE(p_DiscountAmount, 0), p_TransID, LEFT(p_BankCode, 3),
+                COALESCE(p_DiscountAmount, 0));
         SET v_Payment = LAST_INSERT_ID();
         INSERT INTO PURCHASEALLOCATIONS (PaymentNo, InvoiceNo, Amount, Date) VALUES (v_Payment, v_Invoice, p_Amount + v_Vat, p_TransDate);
         UPDATE PURCHASES SET Paid = 1, Allocate = TotAmt WHERE Number = v_Invoice;
