@@ -603,7 +603,7 @@ BEGIN
     SELECT c.Number, c.Date, c.RefNo, c.Detail, c.Payee, c.Amount
     FROM CASH c LEFT JOIN TRANSACTIONS t ON t.ID = c.TransID
     WHERE c.Type = 'R' AND COALESCE(c.Cancel, 'N') <> 'Y' AND COALESCE(c.Lodgement, '') = ''
-      AND COALESCE(t.TransTypeID, 14) = 14
+      AND COALESCE(t.TransTypeID, 14) IN (4, 14)
     ORDER BY c.Number;
 END $$
 
