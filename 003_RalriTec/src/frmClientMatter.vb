@@ -147,11 +147,9 @@ Public Class frmClientMatter
         Me.Show()
     End Sub
     Private Sub FormatGrid()
-        ' DataGridView column names match without regard to case, so "matter" and "amount" find
-        ' the Matter and Amount columns.
         grdSplitClientMatter.Columns("Client").Width = 100
-        grdSplitClientMatter.Columns("matter").Width = 60
-        grdSplitClientMatter.Columns("amount").Width = 80
+        grdSplitClientMatter.Columns("Matter").Width = 60
+        grdSplitClientMatter.Columns("Amount").Width = 80
 
         ' "######0.00" gives two decimals with no group separators, so 1234.5 shows as 1234.50.
         grdSplitClientMatter.Columns("Amount").DefaultCellStyle.Format = "######0.00"

@@ -95,8 +95,8 @@ Public Class frmMatter
         ' The columns exist only after the grid is bound, so this must run after DataSource and
         ' DataMember are set.
         grdSplitClientMatter.Columns("Client").Width = 100
-        grdSplitClientMatter.Columns("matter").Width = 60
-        grdSplitClientMatter.Columns("amount").Width = 80
+        grdSplitClientMatter.Columns("Matter").Width = 60
+        grdSplitClientMatter.Columns("Amount").Width = 80
         grdSplitClientMatter.Columns("Amount").DefaultCellStyle.Format = "######0.00"
         grdSplitClientMatter.Columns("Amount").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
     End Sub

@@ -114,10 +114,10 @@ Partial Class frmRecurringChequePayment
         '
         'TabControl1
         '
+        Me.TabControl1.Font = New System.Drawing.Font("Trebuchet MS", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TabControl1.Controls.Add(Me.tabTemplates)
         Me.TabControl1.Controls.Add(Me.tabApplied)
         Me.TabControl1.Controls.Add(Me.tabPending)
-        Me.TabControl1.Font = New System.Drawing.Font("Trebuchet MS", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TabControl1.Location = New System.Drawing.Point(18, 19)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0

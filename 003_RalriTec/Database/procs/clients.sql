@@ -265,6 +265,30 @@ BEGIN
     SELECT Code FROM CLIENTTYPE WHERE Code = p_Code;
 END $$
 
+DROP PROCEDURE IF EXISTS spValidateCBCategory $$
+CREATE PROCEDURE spValidateCBCategory(IN p_Code VARCHAR(10))
+BEGIN
+    SELECT Code FROM CBCATEGORY WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateCurrency $$
+CREATE PROCEDURE spValidateCurrency(IN p_Code VARCHAR(5))
+BEGIN
+    SELECT Code FROM CURRENCY WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateDepartment $$
+CREATE PROCEDURE spValidateDepartment(IN p_Code VARCHAR(5))
+BEGIN
+    SELECT Code FROM DEPARTMENT WHERE Code = p_Code;
+END $$
+
+DROP PROCEDURE IF EXISTS spValidateOutlayAnal $$
+CREATE PROCEDURE spValidateOutlayAnal(IN p_Code VARCHAR(3))
+BEGIN
+    SELECT Code FROM OUTLAYANAL WHERE Code = p_Code;
+END $$
+
 DROP PROCEDURE IF EXISTS spValidateMatterType $$
 CREATE PROCEDURE spValidateMatterType(IN p_Code VARCHAR(5))
 BEGIN
