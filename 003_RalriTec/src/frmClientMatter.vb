@@ -316,6 +316,8 @@ Public Class frmClientMatter
         CompileSplitFields()
     End Sub
     Private Sub grdSplitClientMatter_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles grdSplitClientMatter.RowsRemoved
+        ' Mono raises RowsRemoved for the empty grid too as the form is disposed: nothing to recompute then.
+        If e.RowCount = 0 Then Exit Sub
         grdSplitClientMatter.DataSource = mobjSplitClientMatter
         grdSplitClientMatter.DataMember = "SplitClientMatter"
         CompileSplitFields()

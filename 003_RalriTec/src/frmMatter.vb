@@ -214,6 +214,8 @@ Public Class frmMatter
     End Sub
 
     Private Sub grdSplitClientMatter_RowsRemoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles grdSplitClientMatter.RowsRemoved
+        ' Mono raises RowsRemoved for the empty grid too as the form is disposed: nothing to recompute then.
+        If e.RowCount = 0 Then Exit Sub
         ' Totals are recomputed after a user deletes a split row.
         grdSplitClientMatter.CommitEdit(DataGridViewDataErrorContexts.RowDeletion)
         Call CompileSplitFields()

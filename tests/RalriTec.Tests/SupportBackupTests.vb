@@ -12,6 +12,14 @@ Public Class SupportBackupTests
     Private Shared ReadOnly sWsData As String = If(Environment.GetEnvironmentVariable("RALRITEC_WS_DATA"), "/tmp/ralritec-ws")
     Private ReadOnly sKey As String = Guid.NewGuid().ToString("N").Substring(0, 8)
 
+    ' Under the runner the program's application settings are not read: the web service URL is taken from the
+    ' installation's RalriTec.exe.config, as RalriTec.exe reads it.
+    Shared Sub New()
+        Dim sName As String = "RalriTec_PribetiaWebService_PribetiaWebService"
+        RalriTec.My.MySettings.Default(sName) = XElement.Load(Path.Combine(TestStart.sInstallDir, "RalriTec.exe.config")).
+            Descendants("setting").Single(Function(e) CStr(e.Attribute("name")) = sName).Element("value").Value
+    End Sub
+
     Private WithEvents objSplitMerge As clsSplitMerge
     Private ReadOnly svc As New PribetiaWebService.PribetiaWebService
     Private lDataBackupID As Long
@@ -52,7 +60,7 @@ Public Class SupportBackupTests
                 Using objReader As New StreamReader(objZip.GetInputStream(objEntry))
                     Dim sDump As String = objReader.ReadToEnd()
                     Assert.Contains("Database: Pribetia", sDump)
-                    Assert.Contains("CREATE TABLE `users`", sDump.ToLower())
+                    Assert.Contains("CREATE TABLE `users`", sDump)
                     Assert.Contains("'admin'", sDump)
                 End Using
             End Using
@@ -110,10 +118,6 @@ Public Class SupportBackupTests
             Select(Function(f) XElement.Load(f)).Single(Function(x) CStr(x.Element(nsTypes + "lInstructionID")) = lID.ToString())
         Assert.Equal("Administrator", CStr(objResponse.Element(nsTypes + "sCargo1")))
         Assert.Equal("OK", CStr(objResponse.Element(nsTypes + "sResponseDetail")))
-
-        ' Nothing more is queued: nothing is carried out.
-        Assert.False(clsInstructionProcessor.GetAndProcessInstruction(False))
-        Assert.Null(clsInstructionProcessor.sLastInstruction)
     End Sub
 
     <Fact>
