@@ -141,6 +141,9 @@ Public Class ClientAccountsTests
         Assert.Equal(200D, Balance(sMatter1, "D1"))
         Assert.Equal(130D, Balance(sMatter2, "C1"))
         Assert.Equal(50D, CDec(Scalar("SELECT Amount FROM CASH WHERE TransID = (SELECT TransID FROM CLIENTBANK WHERE Number = @p0) AND Type = 'R'", objClntToOff.lTransNo)))
+        ' The office side reaches the nominal ledger: office bank against debtors control.
+        Assert.Equal(50D, CDec(Scalar("SELECT SUM(Amount) FROM TRANS WHERE Type = 'N' AND NomCode = '760' AND TransID = (SELECT TransID FROM CLIENTBANK WHERE Number = @p0)", objClntToOff.lTransNo)))
+        Assert.Equal(-50D, CDec(Scalar("SELECT SUM(Amount) FROM TRANS WHERE Type = 'N' AND NomCode = '700' AND TransID = (SELECT TransID FROM CLIENTBANK WHERE Number = @p0)", objClntToOff.lTransNo)))
         Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM CLIENTBANK WHERE Bank IN (@p0, @p1) AND AccNo IS NULL AND Amount = 75", sBank1, sBank2)))
 
         ' A transfer side opens as a transfer, and an edit of its amount moves both sides.

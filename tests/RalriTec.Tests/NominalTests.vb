@@ -12,13 +12,20 @@ Public Class NominalTests
 
     ' Each test gets two nominal codes of its own (digits are not needed: codes are text).
     Public Sub New()
-        Dim sKey As String = Guid.NewGuid().ToString("N").ToUpper()
-        sCode1 = "X" & sKey.Substring(0, 2)
-        sCode2 = "Y" & sKey.Substring(2, 2)
+        sCode1 = UnusedCode("X")
+        sCode2 = UnusedCode("Y")
         Exec("INSERT INTO NOMINAL (Code, Description, Category, IsSystem) VALUES (@p0, 'Test expense', 'EXP', 0), (@p1, 'Test bank', 'ASSET', 0)", sCode1, sCode2)
     End Sub
 
 #Region "Helpers"
+    ' Nominal codes are three characters: each test takes one that no earlier test left behind.
+    Private Shared Function UnusedCode(ByVal sPrefix As String) As String
+        Do
+            Dim sCode As String = sPrefix & Guid.NewGuid().ToString("N").Substring(0, 2).ToUpper()
+            If CLng(Scalar("SELECT COUNT(*) FROM NOMINAL WHERE Code = @p0", sCode)) = 0 Then Return sCode
+        Loop
+    End Function
+
     Private Shared Function Command(ByVal sSQL As String, ByVal aValues() As Object) As SqlCommand
         Dim objCmd As New SqlCommand(sSQL, DataAccess.OpenDBConn())
         For i As Integer = 0 To aValues.Length - 1

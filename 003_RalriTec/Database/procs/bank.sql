@@ -109,7 +109,7 @@ END $$
 -- Writes the nominal double entry of one CASH row to TRANS (Type N, + debit / - credit, LogCode
 -- the other side, the rows of the TransID summing to zero): the bank or cash account (LogCode)
 -- against the analysis code, or against each code of a split analysis. Rows of an entry with no
--- analysis (the office side of a client/office transfer) are left out.
+-- analysis code are left out.
 DROP PROCEDURE IF EXISTS spBankCashNominal $$
 CREATE PROCEDURE spBankCashNominal(IN p_Number INT)
 BEGIN
@@ -292,6 +292,7 @@ CREATE PROCEDURE spClientTransferEdit(
     IN p_TransDateNew DATETIME, IN p_Detail1New VARCHAR(50), IN p_Detail2New VARCHAR(50), IN p_TypeNew VARCHAR(1))
 BEGIN
     DECLARE v_TransID INT DEFAULT NULL;
+    DECLARE v_Cash INT DEFAULT NULL;
     SELECT TransID INTO v_TransID FROM CLIENTBANK WHERE Number = p_TransNo;
 
     -- This side as a plain client transaction (the type of a transfer side stays).
@@ -324,6 +325,10 @@ BEGIN
                RefNo = COALESCE(LEFT(p_RefNoNew, 20), RefNo),
                Date = COALESCE(p_TransDateNew, Date)
          WHERE TransID = v_TransID;
+        SET v_Cash = (SELECT MIN(Number) FROM CASH WHERE TransID = v_TransID);
+        IF v_Cash IS NOT NULL THEN
+            CALL spBankCashNominal(v_Cash);
+        END IF;
         UPDATE TRANSACTIONS SET TransDate = COALESCE(p_TransDateNew, TransDate) WHERE ID = v_TransID;
     END IF;
 
@@ -403,8 +408,10 @@ BEGIN
                                   NULL, NULL, 0, NULL, NULLIF(p_ForeignCurr, ''), p_ForeignAmt, 1, NULL, NULL, v_First);
         CALL spBankCashLine(v_TransID, IF(COALESCE(p_Direction, 0) = 0, 'R', 'P'), p_TransDate, p_OfficeBank, LEFT(p_RefNo, 20),
                             p_Amount, NULL, 0, LEFT(CONCAT(IF(COALESCE(p_Direction, 0) = 0, 'Transfer from client ', 'Transfer to client '),
-                            p_Client, '/', p_Matter), 50), NULL, NULL, 0, NULL, NULL, NULLIF(p_ForeignCurr, ''), p_ForeignAmt,
+                            p_Client, '/', p_Matter), 50), NULL, '700', 0, NULL, NULL, NULLIF(p_ForeignCurr, ''), p_ForeignAmt,
                             p_Client, p_Matter, NULL, NULL, v_Cash);
+        -- The office side: the office bank against debtors control (700).
+        CALL spBankCashNominal(v_Cash);
     END IF;
     SELECT v_First AS TransNo;
 END $$
