@@ -1,4 +1,3 @@
-Imports Excel = Microsoft.Office.Interop.Excel
 ''' <summary>
 ''' Exports dbo.CLIENTS to a one-sheet Excel workbook, optionally filtered by fee earner and client
 ''' type.

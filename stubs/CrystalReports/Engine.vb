@@ -29,9 +29,7 @@
 ' Ignore, filters nothing. The heading shows the values set, unless Show="false". Tables are read through System.Data.SqlClient with the logon applied to
 ' them, at the location set on them (ReportsLib sets "<database>.dbo.<table>").
 
-Imports System.Data
 Imports System.Data.SqlClient
-Imports System.Drawing
 Imports System.Drawing.Printing
 Imports System.Globalization
 Imports System.IO

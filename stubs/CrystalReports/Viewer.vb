@@ -3,8 +3,6 @@
 ' toolbar (print, export, refresh, parameter panel, close), the report heading and a grid of the
 ' rows its ReportSource (a ReportDocument, or a report file name) reads from the database.
 
-Imports System.Drawing
-Imports System.Windows.Forms
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Xml.Linq
 Imports RalriTec
 Imports Xunit
 
