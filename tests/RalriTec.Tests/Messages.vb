@@ -1,5 +1,5 @@
-'Answers the program's message boxes (frmMessage, modal) as a user would press OK, so that a test can go
-'through a path that shows one; Shown holds the messages in the order they came.
+'Answers the program's message boxes (frmMessage, and MsgBox's own box) as a user would press OK, so that a
+'test can go through a path that shows one; Shown holds the messages of the frmMessage boxes in the order they came.
 Public Class Messages
     Implements IDisposable
 
@@ -19,10 +19,11 @@ Public Class Messages
             Return
         End Try
         For Each frm As Form In aForms
-            If TypeOf frm Is RalriTec.frmMessage AndAlso frm.Visible AndAlso frm.IsHandleCreated Then
+            Dim bMsgBox As Boolean = frm.GetType().Name = "MessageBoxForm"
+            If (TypeOf frm Is RalriTec.frmMessage OrElse bMsgBox) AndAlso frm.Visible AndAlso frm.IsHandleCreated Then
                 SyncLock objAnswered
                     If Not objAnswered.Add(frm) Then Continue For
-                    Shown.Add(frm.Controls.Find("lblMsg", True)(0).Text)
+                    If Not bMsgBox Then Shown.Add(frm.Controls.Find("lblMsg", True)(0).Text)
                 End SyncLock
                 Dim frmAnswer As Form = frm
                 frmAnswer.BeginInvoke(New MethodInvoker(Sub()

@@ -27,4 +27,45 @@ Public Class PrinoLinTests
         Assert.False(File.Exists(sFlag))
     End Sub
 
+    <Fact>
+    Public Sub ManifestSyncCopiesChangedFilesOnlyAndRefusesEntriesOutsideTheFolder()
+        PrinoLin.General.Initialize(TestStart.sInstallDir)
+        Dim sSub As String = "synctest-" & Guid.NewGuid().ToString("N")
+        Dim sMaster As String = Path.Combine(Path.GetTempPath(), sSub & "-master")
+        Dim sClient As String = Path.Combine(Application.StartupPath, sSub)
+        Directory.CreateDirectory(Path.Combine(sMaster, sSub))
+        Directory.CreateDirectory(sClient)
+        Try
+            File.WriteAllText(Path.Combine(sMaster, sSub, "new.txt"), "from the master")
+            File.WriteAllText(Path.Combine(sMaster, sSub, "same.txt"), "master copy")
+            File.WriteAllText(Path.Combine(sClient, "same.txt"), "client copy")
+            'Same time as the master's: the client copy is left as it is.
+            Dim dTime As New DateTime(2020, 1, 1, 12, 0, 0, DateTimeKind.Utc)
+            File.SetLastWriteTimeUtc(Path.Combine(sMaster, sSub, "same.txt"), dTime)
+            File.SetLastWriteTimeUtc(Path.Combine(sClient, "same.txt"), dTime)
+            File.WriteAllText(Path.Combine(sMaster, "clnt_manifest_v2.xml"),
+                "<Manifest><File FileName=""new.txt"" RelativeDir=""" & sSub & "\"" /><File FileName=""same.txt"" RelativeDir=""" & sSub & "\"" /></Manifest>")
+            PrinoLin.General.gobjConfigSettings.sMasterDir = sMaster & "\"
+
+            Dim frm As New PrinoLin.frmStartup
+            Dim sExec As String = "RalriTec.exe"
+            Assert.True(frm.updateClientFromMaster(sExec, "clnt_manifest_v2.xml"))
+            Assert.Equal("from the master", File.ReadAllText(Path.Combine(sClient, "new.txt")))
+            Assert.Equal("client copy", File.ReadAllText(Path.Combine(sClient, "same.txt")))
+
+            'An entry that climbs out of the client folder is refused, and nothing is copied there.
+            File.WriteAllText(Path.Combine(Path.GetTempPath(), sSub & ".txt"), "outside")
+            File.WriteAllText(Path.Combine(sMaster, "clnt_manifest_v2.xml"),
+                "<Manifest><File FileName=""" & sSub & ".txt"" RelativeDir=""..\"" /></Manifest>")
+            Using objMessages As New Messages
+                Assert.False(frm.updateClientFromMaster(sExec, "clnt_manifest_v2.xml"))
+            End Using
+            Assert.False(File.Exists(Path.Combine(Path.GetDirectoryName(Application.StartupPath), sSub & ".txt")))
+        Finally
+            Directory.Delete(sClient, True)
+            Directory.Delete(sMaster, True)
+            File.Delete(Path.Combine(Path.GetTempPath(), sSub & ".txt"))
+        End Try
+    End Sub
+
 End Class
