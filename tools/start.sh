@@ -5,4 +5,4 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 export DISPLAY="${DISPLAY:-:99}" MONO_IOMAP=all
 bash tools/services.sh start
-exec mono out/RalriTec.exe "$@"
+cd out && exec mono RalriTec.exe "$@"   # from its folder, as a shortcut starts it
