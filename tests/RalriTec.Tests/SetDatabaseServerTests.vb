@@ -1,3 +1,4 @@
+Imports System.IO
 Imports Xunit
 
 'SetDatabaseServer: the connection string values it shows and writes back.
@@ -17,6 +18,35 @@ Public Class SetDatabaseServerTests
 
         frm.SetConnectionStringValue("AttachDBFilename", Nothing)
         Assert.Null(frm.GetConnectionStringValue("AttachDBFilename"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheSettingsThatRalriTecThenReads()
+        'SetDatabaseServer edits the RalriTec.exe.config beside it: here, beside the running test host.
+        Dim sDir As String = Application.StartupPath
+        Dim aFiles As String() = {"RalriTec.exe", "RalriTec.exe.config"}
+        For Each sFile As String In aFiles
+            File.Copy(Path.Combine(TestStart.sInstallDir, sFile), Path.Combine(sDir, sFile), True)
+        Next
+        Try
+            Dim frm As New SetDatabaseServer.frmStartup
+            frm.InitForm()
+            frm.Controls.Find("txtDatabase", True)(0).Text = "PribetiaTwo"
+            frm.Controls.Find("txtmaster", True)(0).Text = "/srv/master/RalriTec.exe"
+            Using objMessages As New Messages
+                GetType(SetDatabaseServer.frmStartup).GetMethod("btnSave_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
+            End Using
+
+            Dim objConfig As New RalriTec.clsConfigSettings(sDir)
+            Assert.Contains("Database=PribetiaTwo;", objConfig.sConnectionString)
+            Assert.Contains("Data Source=127.0.0.1,1433;", objConfig.sConnectionString)
+            Assert.Equal("PribetiaTwo", objConfig.sReportDatabase)
+            Assert.Equal("/srv/master\", objConfig.sMasterDir)
+        Finally
+            For Each sFile As String In aFiles
+                File.Delete(Path.Combine(sDir, sFile))
+            Next
+        End Try
     End Sub
 
 End Class
