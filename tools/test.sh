@@ -6,10 +6,11 @@ cd "$(dirname "$0")/.."
 bash tools/build.sh || { echo "0 passed, 1 failed"; exit 1; }
 bash tools/services.sh start || { echo "0 passed, 1 failed"; exit 1; }
 bash tools/db.sh reset || { echo "0 passed, 1 failed"; exit 1; }   # the tests start from a fresh database
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all DISPLAY="${DISPLAY:-:99}"
 log=$(mktemp)
-mono "$runner" tests/RalriTec.Tests/bin/RalriTec.Tests.dll -parallel none 2>&1 | tee "$log"
+timeout 1800 mono "$runner" tests/RalriTec.Tests/bin/RalriTec.Tests.dll -parallel none 2>&1 | tee "$log"
 line=$(grep -E 'Total: [0-9]+' "$log" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line"); errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$line")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line"); skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$line")
