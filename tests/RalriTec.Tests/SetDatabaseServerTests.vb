@@ -36,6 +36,8 @@ Public Class SetDatabaseServerTests
             Using objMessages As New Messages
                 GetType(SetDatabaseServer.frmStartup).GetMethod("btnSave_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
             End Using
+            'Save ends with Application.Exit: its quit message is taken here, not by a later test's dialog.
+            Application.DoEvents()
 
             Dim objConfig As New RalriTec.clsConfigSettings(sDir)
             Assert.Contains("Database=PribetiaTwo;", objConfig.sConnectionString)

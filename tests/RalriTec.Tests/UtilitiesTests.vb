@@ -160,10 +160,15 @@ Public Class UtilitiesTests
 
     <Fact>
     Public Sub PeriodEndNominalBringsBalancesForwardAndClosesIncomeAndExpenditure()
-        Dim sBank As String = "B" & sKey.Substring(0, 2)
-        Dim sFees As String = "F" & sKey.Substring(0, 2)
-        Dim sRent As String = "R" & sKey.Substring(0, 2)
-        Dim sIandE As String = "I" & sKey.Substring(0, 2)
+        ' Nominal codes are three characters: four that no earlier run left behind.
+        Dim sSuffix As String
+        Do
+            sSuffix = Guid.NewGuid().ToString("N").Substring(0, 2).ToUpper()
+        Loop Until CLng(Scalar("SELECT COUNT(*) FROM NOMINAL WHERE Code IN (@p0, @p1, @p2, @p3)", "B" & sSuffix, "F" & sSuffix, "R" & sSuffix, "I" & sSuffix)) = 0
+        Dim sBank As String = "B" & sSuffix
+        Dim sFees As String = "F" & sSuffix
+        Dim sRent As String = "R" & sSuffix
+        Dim sIandE As String = "I" & sSuffix
         Exec("INSERT INTO NOMINAL (Code, Description, Category, IsSystem) VALUES (@p0, 'Bank', 'ASSET', 0), (@p1, 'Fees', 'INC', 0), (@p2, 'Rent', 'EXP', 0), (@p3, 'I and E', 'CAP', 0)", sBank, sFees, sRent, sIandE)
         ' Fees 500 received into the bank, rent 200 paid from it; one posting after the date.
         Exec("INSERT INTO TRANS (Date, RefNo, Detail, Amount, LogCode, NomCode, Type) VALUES " &
