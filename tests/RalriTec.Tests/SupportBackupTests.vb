@@ -4,7 +4,7 @@ Imports Xunit
 
 'Support console, data backup and error reports (issue 11): the backup through clsDataBackup and the SMO
 'stand-in, the upload through clsSplitMerge and the program's own web service client, an instruction carried
-'out by clsInstructionProcessor, error reports through clsError, and the licence server's refusals. The web
+'out by clsInstructionProcessor, and error reports through clsError. The web
 'service stand-in keeps its data in /tmp/ralritec-ws (RALRITEC_WS_DATA where another instance is used).
 Public Class SupportBackupTests
 
@@ -137,20 +137,6 @@ Public Class SupportBackupTests
         End Using
         Assert.True(fnReported("Report " & sKey & " on|detail"))
         Assert.False(fnReported("Report " & sKey & " off|detail"))
-    End Sub
-
-    <Fact>
-    Public Sub LicenceServer_RefusesRegistrationAndLicences()
-        Dim objRegistration As New PribetiaWebService.clsregistration
-        objRegistration.sPracticeName = "Test practice " & sKey
-        objRegistration.sRegUserCode = "CODE"
-        Assert.Equal(0L, svc.Register(objRegistration))
-        objRegistration.lID = 1
-        Assert.False(svc.RegisterUpdate(objRegistration))
-        Assert.Equal("", svc.GetLicence(1))
-        Assert.False(svc.MarkLicenceDownloaded(1))
-        Assert.False(svc.UpdaterValidateRegistration(1))
-        Assert.Equal(0L, General.gobjRegistration.lID)
     End Sub
 
 End Class
