@@ -135,7 +135,7 @@ Public Class Reconciliation
         curDifference.Value = CurrentReconciliation().Difference(fTicked)
     End Sub
 
-    Private Sub grdItems_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdItems.CurrentCellDirtyStateChanged
+    Private Sub grdItems_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdItems.CurrentCellDirtyStateChanged, grdItems.CellContentClick
         ' A tick is committed at once so the totals follow it.
         If TypeOf grdItems.CurrentCell Is DataGridViewCheckBoxCell Then
             grdItems.CommitEdit(DataGridViewDataErrorContexts.Commit)

@@ -308,6 +308,7 @@ Partial Class frmClientMatter
         '
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.grdSplitClientMatter.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.grdSplitClientMatter.AllowUserToAddRows = False
         DataGridViewCellStyle2 = New System.Windows.Forms.DataGridViewCellStyle()
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
@@ -686,7 +687,7 @@ Partial Class frmClientMatter
         Me.pnlClientControls.Controls.Add(Me.btnClientAdd)
         Me.pnlClientControls.Location = New System.Drawing.Point(122, 213)
         Me.pnlClientControls.Name = "pnlClientControls"
-        Me.pnlClientControls.Size = New System.Drawing.Size(582, 19)
+        Me.pnlClientControls.Size = New System.Drawing.Size(582, 23)
         Me.pnlClientControls.TabIndex = 6
         Me.pnlClientControls.Visible = False
         '
@@ -694,7 +695,7 @@ Partial Class frmClientMatter
         '
         Me.btnLedgerCardClient.Location = New System.Drawing.Point(141, 0)
         Me.btnLedgerCardClient.Name = "btnLedgerCardClient"
-        Me.btnLedgerCardClient.Size = New System.Drawing.Size(96, 19)
+        Me.btnLedgerCardClient.Size = New System.Drawing.Size(96, 23)
         Me.btnLedgerCardClient.TabIndex = 5
         Me.btnLedgerCardClient.Tag = "_CLIENTS:CLIENTLEDGERCARD_"
         Me.btnLedgerCardClient.Text = "Ledger Card"
@@ -704,7 +705,7 @@ Partial Class frmClientMatter
         '
         Me.btnClientArchive.Location = New System.Drawing.Point(59, 0)
         Me.btnClientArchive.Name = "btnClientArchive"
-        Me.btnClientArchive.Size = New System.Drawing.Size(66, 19)
+        Me.btnClientArchive.Size = New System.Drawing.Size(66, 23)
         Me.btnClientArchive.TabIndex = 4
         Me.btnClientArchive.Tag = "_CLIENTS:CLIENTARCHIVE_"
         Me.btnClientArchive.Text = "Archive"
@@ -714,7 +715,7 @@ Partial Class frmClientMatter
         '
         Me.btnClientDelete.Location = New System.Drawing.Point(513, 0)
         Me.btnClientDelete.Name = "btnClientDelete"
-        Me.btnClientDelete.Size = New System.Drawing.Size(66, 19)
+        Me.btnClientDelete.Size = New System.Drawing.Size(66, 23)
         Me.btnClientDelete.TabIndex = 3
         Me.btnClientDelete.Tag = "_CLIENTS:CLIENTDELETE_"
         Me.btnClientDelete.Text = "Delete"
@@ -724,7 +725,7 @@ Partial Class frmClientMatter
         '
         Me.btnClientView.Location = New System.Drawing.Point(442, 0)
         Me.btnClientView.Name = "btnClientView"
-        Me.btnClientView.Size = New System.Drawing.Size(66, 19)
+        Me.btnClientView.Size = New System.Drawing.Size(66, 23)
         Me.btnClientView.TabIndex = 2
         Me.btnClientView.Tag = "_CLIENTS:CLIENTVIEW_"
         Me.btnClientView.Text = "View"
@@ -734,7 +735,7 @@ Partial Class frmClientMatter
         '
         Me.btnClientEdit.Location = New System.Drawing.Point(370, 0)
         Me.btnClientEdit.Name = "btnClientEdit"
-        Me.btnClientEdit.Size = New System.Drawing.Size(66, 19)
+        Me.btnClientEdit.Size = New System.Drawing.Size(66, 23)
         Me.btnClientEdit.TabIndex = 1
         Me.btnClientEdit.Tag = "_CLIENTS:CLIENTEDIT_"
         Me.btnClientEdit.Text = "Edit"
@@ -744,7 +745,7 @@ Partial Class frmClientMatter
         '
         Me.btnClientAdd.Location = New System.Drawing.Point(302, 0)
         Me.btnClientAdd.Name = "btnClientAdd"
-        Me.btnClientAdd.Size = New System.Drawing.Size(66, 19)
+        Me.btnClientAdd.Size = New System.Drawing.Size(66, 23)
         Me.btnClientAdd.TabIndex = 0
         Me.btnClientAdd.Tag = "_CLIENTS:CLIENTADD_"
         Me.btnClientAdd.Text = "Add"
@@ -777,9 +778,9 @@ Partial Class frmClientMatter
         Me.pnlMatterControls.Controls.Add(Me.btnMatterView)
         Me.pnlMatterControls.Controls.Add(Me.btnMatterEdit)
         Me.pnlMatterControls.Controls.Add(Me.btnMatterAdd)
-        Me.pnlMatterControls.Location = New System.Drawing.Point(263, 198)
+        Me.pnlMatterControls.Location = New System.Drawing.Point(263, 187)
         Me.pnlMatterControls.Name = "pnlMatterControls"
-        Me.pnlMatterControls.Size = New System.Drawing.Size(441, 19)
+        Me.pnlMatterControls.Size = New System.Drawing.Size(441, 23)
         Me.pnlMatterControls.TabIndex = 103
         Me.pnlMatterControls.Visible = False
         '
@@ -788,7 +789,7 @@ Partial Class frmClientMatter
         Me.btnCancel1.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel1.Location = New System.Drawing.Point(372, 0)
         Me.btnCancel1.Name = "btnCancel1"
-        Me.btnCancel1.Size = New System.Drawing.Size(66, 19)
+        Me.btnCancel1.Size = New System.Drawing.Size(66, 23)
         Me.btnCancel1.TabIndex = 6
         Me.btnCancel1.Text = "Cancel"
         Me.btnCancel1.UseVisualStyleBackColor = True
@@ -798,7 +799,7 @@ Partial Class frmClientMatter
         Me.btnMatterDelete.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnMatterDelete.Location = New System.Drawing.Point(301, 0)
         Me.btnMatterDelete.Name = "btnMatterDelete"
-        Me.btnMatterDelete.Size = New System.Drawing.Size(66, 19)
+        Me.btnMatterDelete.Size = New System.Drawing.Size(66, 23)
         Me.btnMatterDelete.TabIndex = 7
         Me.btnMatterDelete.Tag = "_CLIENTS:MATTERDELETE_"
         Me.btnMatterDelete.Text = "Delete"
@@ -809,7 +810,7 @@ Partial Class frmClientMatter
         Me.btnMatterView.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnMatterView.Location = New System.Drawing.Point(229, 0)
         Me.btnMatterView.Name = "btnMatterView"
-        Me.btnMatterView.Size = New System.Drawing.Size(66, 19)
+        Me.btnMatterView.Size = New System.Drawing.Size(66, 23)
         Me.btnMatterView.TabIndex = 6
         Me.btnMatterView.Tag = "_CLIENTS:MATTERVIEW_"
         Me.btnMatterView.Text = "View"
@@ -820,7 +821,7 @@ Partial Class frmClientMatter
         Me.btnMatterEdit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnMatterEdit.Location = New System.Drawing.Point(157, 0)
         Me.btnMatterEdit.Name = "btnMatterEdit"
-        Me.btnMatterEdit.Size = New System.Drawing.Size(66, 19)
+        Me.btnMatterEdit.Size = New System.Drawing.Size(66, 23)
         Me.btnMatterEdit.TabIndex = 5
         Me.btnMatterEdit.Tag = "_CLIENTS:MATTEREDIT_"
         Me.btnMatterEdit.Text = "Edit"
@@ -831,7 +832,7 @@ Partial Class frmClientMatter
         Me.btnMatterAdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnMatterAdd.Location = New System.Drawing.Point(85, 0)
         Me.btnMatterAdd.Name = "btnMatterAdd"
-        Me.btnMatterAdd.Size = New System.Drawing.Size(66, 19)
+        Me.btnMatterAdd.Size = New System.Drawing.Size(66, 23)
         Me.btnMatterAdd.TabIndex = 4
         Me.btnMatterAdd.Tag = "_CLIENTS:MATTERADD_"
         Me.btnMatterAdd.Text = "Add"
@@ -845,14 +846,14 @@ Partial Class frmClientMatter
         Me.pnlMatterControls2.Controls.Add(Me.btnMatterArchive)
         Me.pnlMatterControls2.Location = New System.Drawing.Point(6, 210)
         Me.pnlMatterControls2.Name = "pnlMatterControls2"
-        Me.pnlMatterControls2.Size = New System.Drawing.Size(437, 21)
+        Me.pnlMatterControls2.Size = New System.Drawing.Size(437, 23)
         Me.pnlMatterControls2.TabIndex = 100
         '
         'btnAllocate
         '
         Me.btnAllocate.Location = New System.Drawing.Point(3, 0)
         Me.btnAllocate.Name = "btnAllocate"
-        Me.btnAllocate.Size = New System.Drawing.Size(66, 19)
+        Me.btnAllocate.Size = New System.Drawing.Size(66, 23)
         Me.btnAllocate.TabIndex = 104
         Me.btnAllocate.Tag = "_CLIENTS:MATTERALLOCATE_"
         Me.btnAllocate.Text = "Allocate"
@@ -862,7 +863,7 @@ Partial Class frmClientMatter
         '
         Me.btnTransfer.Location = New System.Drawing.Point(90, 0)
         Me.btnTransfer.Name = "btnTransfer"
-        Me.btnTransfer.Size = New System.Drawing.Size(66, 19)
+        Me.btnTransfer.Size = New System.Drawing.Size(66, 23)
         Me.btnTransfer.TabIndex = 103
         Me.btnTransfer.Tag = "_CLIENTS:MATTERARCHIVE_"
         Me.btnTransfer.Text = "Transfer"
@@ -872,7 +873,7 @@ Partial Class frmClientMatter
         '
         Me.btnLedgerCardMatter.Location = New System.Drawing.Point(261, 0)
         Me.btnLedgerCardMatter.Name = "btnLedgerCardMatter"
-        Me.btnLedgerCardMatter.Size = New System.Drawing.Size(96, 19)
+        Me.btnLedgerCardMatter.Size = New System.Drawing.Size(96, 23)
         Me.btnLedgerCardMatter.TabIndex = 102
         Me.btnLedgerCardMatter.Tag = "_CLIENTS:MATTERLEDGERCARD_"
         Me.btnLedgerCardMatter.Text = "Ledger Card"
@@ -882,7 +883,7 @@ Partial Class frmClientMatter
         '
         Me.btnMatterArchive.Location = New System.Drawing.Point(175, 0)
         Me.btnMatterArchive.Name = "btnMatterArchive"
-        Me.btnMatterArchive.Size = New System.Drawing.Size(66, 19)
+        Me.btnMatterArchive.Size = New System.Drawing.Size(66, 23)
         Me.btnMatterArchive.TabIndex = 101
         Me.btnMatterArchive.Tag = "_CLIENTS:MATTERARCHIVE_"
         Me.btnMatterArchive.Text = "Archive"

@@ -135,7 +135,7 @@ Public Class frmDirectBillngAdd
         bCalculating = False
     End Sub
 
-    Private Sub grdItems_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdItems.CurrentCellDirtyStateChanged
+    Private Sub grdItems_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdItems.CurrentCellDirtyStateChanged, grdItems.CellContentClick
         ' Tick boxes commit at once so the totals follow the click.
         If TypeOf grdItems.CurrentCell Is DataGridViewCheckBoxCell Then grdItems.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub

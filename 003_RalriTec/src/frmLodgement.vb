@@ -153,7 +153,7 @@ Partial Public Class frmLodgement
 
     End Sub
 
-    Private Sub grdLodgementItems_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles grdLodgementItems.CurrentCellDirtyStateChanged
+    Private Sub grdLodgementItems_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles grdLodgementItems.CurrentCellDirtyStateChanged, grdLodgementItems.CellContentClick
 
         If TypeOf grdLodgementItems.CurrentCell Is DataGridViewCheckBoxCell Then
 

@@ -128,6 +128,32 @@ Public Class ClientsTests
         Assert.Equal(1, ClientRows("U", sClient))
     End Sub
 
+    ' The client lookup list (frmClient, opened by a client lookup's "..."): each view lists its
+    ' clients, and Select hands back the one chosen.
+    <Fact>
+    Public Sub ClientLookupListShowsEachViewAndHandsBackTheChosenClient()
+        Dim sArchived As String = "L" & sKey
+        AddClient(sClient)
+        AddClient(sArchived, "Kelly")
+        Assert.True(DataAccess.dbClientSetArchiveStatus(sArchived, True))
+        Using objLookup As New ctlLookupClient, frm As New frmClient
+            frm.LoadForLookup(objLookup, "")
+            Dim grd As DataGridView = CType(frm.Controls.Find("grdClient", True)(0), DataGridView)
+            Dim cbo As ComboBox = CType(frm.Controls.Find("cboView", True)(0), ComboBox)
+            Dim Listed As Func(Of List(Of String)) = Function() grd.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+            Assert.Contains(sClient, Listed())
+            Assert.DoesNotContain(sArchived, Listed())
+            cbo.SelectedItem = "All"
+            Assert.Contains(sClient, Listed())
+            Assert.Contains(sArchived, Listed())
+            cbo.SelectedItem = "Archived"
+            Assert.DoesNotContain(sClient, Listed())
+            grd.CurrentCell = grd.Rows(Listed().IndexOf(sArchived)).Cells(0)
+            CType(frm.Controls.Find("btnSelect", True)(0), Button).PerformClick()
+            Assert.Equal(sArchived, objLookup.Client)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AlternativeAddressIsAddedEditedAndDeleted()
         AddClient(sClient)
