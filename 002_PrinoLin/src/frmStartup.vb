@@ -12,7 +12,7 @@ Public Class frmStartup
 
         ' Passed ByRef to updateClientFromMaster, which can replace it with a manifest entry
         ' marked ExecFile.
-        Dim sClientExecFile As String = Application.StartupPath & "\RalriTec.exe"
+        Dim sClientExecFile As String = IO.Path.Combine(Application.StartupPath, "RalriTec.exe")
 
         ' A string compared with Nothing in VB also matches an empty string, so an empty master
         ' setting skips the sync just like a missing one.

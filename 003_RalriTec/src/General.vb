@@ -52,6 +52,8 @@ Public Module General
 
         'always up and running
         If gobjConfigSettings Is Nothing Then gobjConfigSettings = New clsConfigSettings(sStartupPath)
+        'The TableAdapters read the connection string through My.Settings: the one the program reads itself.
+        My.Settings("PribetiaConnectionString") = gobjConfigSettings.sConnectionString
 
         If gobjVersion Is Nothing Then gobjVersion = New clsVersion
 

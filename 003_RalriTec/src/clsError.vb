@@ -17,10 +17,10 @@ Public Class clsError
         Me.lErrorNo = lErrorNo
         Me.sFullDescription = sDescription
         ' Text before the first "|" becomes the short description, with any SqlException prefix
-        ' removed, e.g. "System.Data.SqlClient.SqlException: Matter closed|x" gives "Matter
-        ' closed".
+        ' removed, e.g. "System.Data.SqlClient.SqlException: Matter closed|x" (Mono's text has
+        ' " (0x80131904)" before the colon) gives "Matter closed".
         If sDescription.Contains("|") Then          'U for user defined type errors
-            Me.sShortDescription = sDescription.Remove(sDescription.IndexOf("|")).Replace("System.Data.SqlClient.SqlException: ", "").TrimStart
+            Me.sShortDescription = sDescription.Remove(sDescription.IndexOf("|")).Replace("System.Data.SqlClient.SqlException: ", "").Replace("System.Data.SqlClient.SqlException (0x80131904): ", "").TrimStart
             Me.sType = "U"
         Else
             Me.sType = "S"

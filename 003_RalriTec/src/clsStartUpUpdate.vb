@@ -124,7 +124,8 @@ Public Class clsStartUpUpdate
                     objStartInfo.Arguments = sCommandLine.Substring(iSplit + 1).Trim
                 End If
             End If
-            objStartInfo.WorkingDirectory = sFolder()
+            'The folder is built with "\"; a process's working directory is not mapped by MONO_IOMAP.
+            objStartInfo.WorkingDirectory = sFolder().Replace("\"c, IO.Path.DirectorySeparatorChar)
             objStartInfo.UseShellExecute = False
 
             Using objProcess As Process = Process.Start(objStartInfo)

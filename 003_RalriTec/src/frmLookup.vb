@@ -690,7 +690,7 @@ Public Class frmLookup
 
     End Sub
 
-    Private Sub btnCurrencyUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCurrencyUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCurrencyUpdate.Click
 
         Dim bSaved As Boolean
 
@@ -712,7 +712,7 @@ Public Class frmLookup
 
         'reload the grid
         bSaved = SetupForm()
-        pnlVatRate.Enabled = False
+        pnlCurrency.Enabled = False
 
     End Sub
 

@@ -110,6 +110,11 @@ Public Class ClientsTests
         Dim ex As SqlException = Assert.Throws(Of SqlException)(Sub() DataAccess.dbClientDelete(objClient))
         Assert.Contains("has matters", ex.Message)
         Assert.True(New clsClient().Load(sClient))
+        ' The user is shown the database's own text.
+        Using objMessages As New Messages
+            General.LogError(ex)
+            Assert.Equal({"The client has matters and cannot be deleted"}, objMessages.Shown)
+        End Using
     End Sub
 
     ' The client list's archive filter: U unarchived, A archived, L all.

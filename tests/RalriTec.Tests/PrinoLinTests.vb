@@ -5,14 +5,16 @@ Imports Xunit
 'PrinoLin: the start-up updates of operation mode "Main" that it runs before starting RalriTec.exe.
 Public Class PrinoLinTests
 
+    ' An update for all versions (VersionNumber NULL) with no Path runs in the installation's upgrades folder.
     <Fact>
     Public Sub StartUpUpdateIsAppliedOnceAndMarkedInstalled()
-        Dim sFlag As String = Path.Combine(Path.GetTempPath(), "startupupdate-" & Guid.NewGuid().ToString("N"))
+        Dim sName As String = "startupupdate-" & Guid.NewGuid().ToString("N")
+        Dim sFlag As String = Path.Combine(TestStart.sInstallDir, "upgrades", sName)
+        Directory.CreateDirectory(Path.GetDirectoryName(sFlag))
         Using objConn As SqlConnection = RalriTec.DataAccess.OpenDBConn()
             Dim objCmd As New SqlCommand("INSERT INTO STARTUPUPDATES (VersionNumber, DeploymentType, OperationMode, Command, Path, UpdateName, UserPrompt, RequireRestart, ShowProgress, ShowProgressWidth) " &
-                                         "VALUES (0, 'FULL', 'Main', @p0, @p1, 'Test update', '', 1, 0, 400)", objConn)
-            objCmd.Parameters.AddWithValue("@p0", "touch " & sFlag)
-            objCmd.Parameters.AddWithValue("@p1", Path.GetTempPath())
+                                         "VALUES (NULL, 'FULL', 'Main', @p0, NULL, 'Test update', '', 1, NULL, NULL)", objConn)
+            objCmd.Parameters.AddWithValue("@p0", "touch " & sName)
             objCmd.ExecuteNonQuery()
         End Using
         PrinoLin.General.Initialize(TestStart.sInstallDir)

@@ -16,8 +16,6 @@ Public Class TestStart
         General.Initialize(sInstallDir)
         General.gobjGlobalFunctions = New clsGlobalFunctions
         General.gobjSystemSettings = New clsSystemSettings
-        'The TableAdapters' My.Settings: under the runner, Mono reads no application settings of the program.
-        RalriTec.My.MySettings.Default("PribetiaConnectionString") = General.gobjConfigSettings.sConnectionString
     End Sub
 
     Private Shared Function FindInstallDir() As String

@@ -127,6 +127,37 @@ Public Class UtilitiesTests
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM CLIENTTYPE WHERE TRIM(Code) = ''")))
     End Sub
 
+    ' Currencies have their own panel on the lookup form: its Update saves the currency added, then the
+    ' edit, and locks the panel again.
+    <Fact>
+    Public Sub CurrencyIsAddedAndEditedThroughTheLookupForm()
+        Dim sCode As String = "Z" & sKey.Substring(0, 2)
+        Using frm As New frmLookup
+            frm.Show()
+            frm.LookupGroup = ctlLookup.enumLookupGroup.LOOKUPGROUP_CURRENCY
+            Dim fnControl As Func(Of String, Control) = Function(sName) frm.Controls.Find(sName, True)(0)
+            Try
+                CType(fnControl("btnAdd"), Button).PerformClick()
+                fnControl("txtCurrencyCode").Text = sCode
+                fnControl("txtCurrencyDescription").Text = "Test Currency"
+                CType(fnControl("btnCurrencyUpdate"), Button).PerformClick()
+                Assert.Equal("Test Currency", Scalar("SELECT Description FROM CURRENCY WHERE Code = @p0", sCode))
+                Assert.False(fnControl("pnlCurrency").Enabled)
+
+                Dim grd As DataGridView = CType(fnControl("grdItems"), DataGridView)
+                grd.CurrentCell = grd.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = sCode).Cells(0)
+                CType(fnControl("btnEdit"), Button).PerformClick()
+                fnControl("txtCurrencyDescription").Text = "Test Currency Edited"
+                CType(fnControl("btnCurrencyUpdate"), Button).PerformClick()
+                Assert.Equal("Test Currency Edited", Scalar("SELECT Description FROM CURRENCY WHERE Code = @p0", sCode))
+                Assert.Contains(grd.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(1).Value) = "Test Currency Edited")
+                Assert.False(fnControl("pnlCurrency").Enabled)
+            Finally
+                Exec("DELETE FROM CURRENCY WHERE Code = @p0", sCode)
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub StaffMemberIsSavedWithRatesAndEdited()
         Dim sCode As String = "S" & sKey.Substring(0, 3)

@@ -21,7 +21,8 @@ END $$
 
 -- -----------------------------------------------------------------------------------------
 -- Start-up updates: those for this version or older, for the deployment type and operation
--- mode asked for (a NULL column applies to all), not yet installed on the host.
+-- mode asked for (a NULL column applies to all), not yet installed on the host. The callers read
+-- the version, the flags and the width as numbers: NULL comes back as 0.
 -- -----------------------------------------------------------------------------------------
 
 DROP PROCEDURE IF EXISTS spStartUpUpdatesLoad $$
@@ -31,11 +32,11 @@ CREATE PROCEDURE spStartUpUpdatesLoad(
     IN p_OperationMode  VARCHAR(20),
     IN p_HostName       VARCHAR(100))
 BEGIN
-    SELECT u.ID, u.VersionNumber AS VERSIONNUMBER, u.DeploymentType AS DEPLOYMENTTYPE,
+    SELECT u.ID, IFNULL(u.VersionNumber, 0) AS VERSIONNUMBER, u.DeploymentType AS DEPLOYMENTTYPE,
            u.OperationMode AS OPERATIONMODE, u.Command AS COMMAND, u.Path AS PATH,
            u.UpdateName AS UPDATENAME, u.UserPrompt AS USERPROMBT,
-           u.RequireRestart AS REQUIRERESTART, u.ShowProgress AS SHOWPROGRESS,
-           u.ShowProgressWidth AS SHOWPROGRESSWIDTH, u.InstallChecks AS INSTALLCHECKS
+           IFNULL(u.RequireRestart, 0) AS REQUIRERESTART, IFNULL(u.ShowProgress, 0) AS SHOWPROGRESS,
+           IFNULL(u.ShowProgressWidth, 0) AS SHOWPROGRESSWIDTH, u.InstallChecks AS INSTALLCHECKS
     FROM STARTUPUPDATES u
     WHERE (p_VersionNumber IS NULL OR u.VersionNumber IS NULL OR u.VersionNumber <= p_VersionNumber)
       AND (p_DeploymentType IS NULL OR u.DeploymentType IS NULL OR u.DeploymentType = p_DeploymentType)
