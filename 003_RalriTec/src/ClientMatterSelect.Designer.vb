@@ -52,7 +52,7 @@ Partial Class ClientMatterSelect
         'ClientMatterSelect
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.lblClientMatterDesc)
         Me.Controls.Add(Me.btnLookup)
         Me.Controls.Add(Me.txtClientMatter)

@@ -54,7 +54,7 @@ Partial Class ctlCurrencyBox
         'ctlCurrencyBox
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.txtForeignAmt)
         Me.Controls.Add(Me.txtForeignCurr)
         Me.Controls.Add(Me.TextBox1)

@@ -34,7 +34,7 @@ Partial Class ctlCustomise
         'ctlCustomise
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.btnCustomise)
         Me.Name = "ctlCustomise"
         Me.Size = New System.Drawing.Size(97, 28)

@@ -58,7 +58,7 @@ Partial Class ctlFind
         'ctlFind
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.cboFindField)
         Me.Controls.Add(Me.txtFindValue)

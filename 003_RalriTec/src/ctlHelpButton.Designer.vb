@@ -34,7 +34,7 @@ Partial Class ctlHelpButton
         'ctlHelpButton
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.btnHelp)
         Me.Name = "ctlHelpButton"
         Me.Size = New System.Drawing.Size(64, 27)

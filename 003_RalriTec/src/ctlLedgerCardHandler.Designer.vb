@@ -24,7 +24,7 @@ Partial Class ctlLedgerCardHandler
         'ctlLedgerCardHandler
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Name = "ctlLedgerCardHandler"
         Me.Size = New System.Drawing.Size(24, 22)
         Me.ResumeLayout(False)

@@ -177,7 +177,7 @@ Partial Class ctlLicenceDisplay
         'ctlLicenceDisplay
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Size = New System.Drawing.Size(450, 290)
         Me.Controls.Add(Me.txtStatus)
         Me.Controls.Add(Me.Label9)

@@ -59,7 +59,7 @@ Partial Class ctlLookup
         'ctlLookup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.btnLookupSplit)
         Me.Controls.Add(Me.btnLookup)
         Me.Controls.Add(Me.cboLookup)

@@ -53,7 +53,7 @@ Partial Class ctlLookupClient
     'ctlLookupClient
     '
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
     Me.Controls.Add(Me.lblClientName)
     Me.Controls.Add(Me.btnLookup)
     Me.Controls.Add(Me.txtClient)

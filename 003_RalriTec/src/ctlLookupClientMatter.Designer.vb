@@ -74,7 +74,7 @@ Partial Class ctlLookupClientMatter
     'ctlLookupClientMatter
     '
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
     Me.Controls.Add(Me.btnLookup)
     Me.Controls.Add(Me.txtRef)
     Me.Controls.Add(Me.btnSplitLookup)

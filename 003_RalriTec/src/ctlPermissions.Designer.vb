@@ -36,7 +36,7 @@ Partial Class ctlPermissions
     'ctlPermissions
     '
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
     Me.Controls.Add(Me.Label1)
     Me.Name = "ctlPermissions"
     Me.Size = New System.Drawing.Size(40, 36)

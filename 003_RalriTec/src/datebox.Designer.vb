@@ -35,7 +35,7 @@ Partial Class datebox
         'datebox
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.dtpDate)
         Me.Name = "datebox"
         Me.Size = New System.Drawing.Size(130, 23)
