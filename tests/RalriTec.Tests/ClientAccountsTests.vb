@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports RalriTec
 Imports Xunit
 
@@ -29,29 +28,6 @@ Public Class ClientAccountsTests
     End Sub
 
 #Region "Helpers"
-    Private Shared Function Command(ByVal sSQL As String, ByVal aValues() As Object) As SqlCommand
-        Dim objCmd As New SqlCommand(sSQL, DataAccess.OpenDBConn())
-        For i As Integer = 0 To aValues.Length - 1
-            objCmd.Parameters.AddWithValue("@p" & i, aValues(i))
-        Next
-        Return objCmd
-    End Function
-
-    Private Shared Sub Exec(ByVal sSQL As String, ByVal ParamArray aValues() As Object)
-        Using objCmd As SqlCommand = Command(sSQL, aValues)
-            objCmd.ExecuteNonQuery()
-            objCmd.Connection.Close()
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As Object
-        Using objCmd As SqlCommand = Command(sSQL, aValues)
-            Dim o As Object = objCmd.ExecuteScalar()
-            objCmd.Connection.Close()
-            Return o
-        End Using
-    End Function
-
     ' Receipts less payments on one client account of a matter.
     Private Function Balance(ByVal sMatter As String, ByVal sCorD As String) As Decimal
         Return CDec(Scalar("SELECT COALESCE(SUM(CASE WHEN Type = 'R' THEN Amount ELSE -Amount END), 0) FROM CLIENTBANK WHERE AccNo = @p0 AND MatterNo = @p1 AND CorD = @p2", sClient, sMatter, sCorD))

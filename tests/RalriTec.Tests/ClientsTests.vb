@@ -17,17 +17,6 @@ Public Class ClientsTests
     End Sub
 
 #Region "Helpers"
-    Private Shared Function Scalar(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As Object
-        Using objCmd As New SqlCommand(sSQL, DataAccess.OpenDBConn())
-            For i As Integer = 0 To aValues.Length - 1
-                objCmd.Parameters.AddWithValue("@p" & i, aValues(i))
-            Next
-            Dim o As Object = objCmd.ExecuteScalar()
-            objCmd.Connection.Close()
-            Return o
-        End Using
-    End Function
-
     Private Function AddClient(ByVal sCode As String, Optional ByVal sSurname As String = "Byrne") As clsClient
         Dim objClient As New clsClient
         objClient.sAccountNo = sCode

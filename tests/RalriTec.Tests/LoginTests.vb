@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports RalriTec
 Imports Xunit
 
@@ -11,17 +10,6 @@ Public Class LoginTests
     Private Const EMPTY_LICENCE As String = "<clsLicence><lID></lID><lRegistrationID></lRegistrationID><sSource></sSource><sDescription></sDescription><dIssue></dIssue><dExpiry></dExpiry><lMaxUsers></lMaxUsers><lBrowsers></lBrowsers><sModules></sModules><sHash></sHash></clsLicence>"
 
 #Region "Helpers"
-    Private Shared Function Scalar(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As Object
-        Using objCmd As New SqlCommand(sSQL, DataAccess.OpenDBConn())
-            For i As Integer = 0 To aValues.Length - 1
-                objCmd.Parameters.AddWithValue("@p" & i, aValues(i))
-            Next
-            Dim o As Object = objCmd.ExecuteScalar()
-            objCmd.Connection.Close()
-            Return o
-        End Using
-    End Function
-
     ' frmStartup as RalriTec.exe shows it: its Load runs the start (versions, updates, registration,
     ' licence, settings).
     Private Shared Sub StartProgram()

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports PribetiaAddin
 Imports RalriTec
 Imports Xunit
@@ -24,29 +23,6 @@ Public Class PurchasesTests
     End Sub
 
 #Region "Helpers"
-    Private Shared Function Command(ByVal sSQL As String, ByVal aValues() As Object) As SqlCommand
-        Dim objCmd As New SqlCommand(sSQL, DataAccess.OpenDBConn())
-        For i As Integer = 0 To aValues.Length - 1
-            objCmd.Parameters.AddWithValue("@p" & i, aValues(i))
-        Next
-        Return objCmd
-    End Function
-
-    Private Shared Sub Exec(ByVal sSQL As String, ByVal ParamArray aValues() As Object)
-        Using objCmd As SqlCommand = Command(sSQL, aValues)
-            objCmd.ExecuteNonQuery()
-            objCmd.Connection.Close()
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As Object
-        Using objCmd As SqlCommand = Command(sSQL, aValues)
-            Dim o As Object = objCmd.ExecuteScalar()
-            objCmd.Connection.Close()
-            Return o
-        End Using
-    End Function
-
     Private Function Invoice(ByVal fNet As Double, ByVal fVat As Double) As clsPurchaseInvoice
         Dim objInvoice As New clsPurchaseInvoice
         objInvoice.dTransDate = Date.Today

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
@@ -24,16 +23,6 @@ Public Class ReportsTests
     End Sub
 
 #Region "Helpers"
-    Private Shared Sub Exec(ByVal sSQL As String, ByVal ParamArray aValues() As Object)
-        Using objCmd As New SqlCommand(sSQL, DataAccess.OpenDBConn())
-            For i As Integer = 0 To aValues.Length - 1
-                objCmd.Parameters.AddWithValue("@p" & i, aValues(i))
-            Next
-            objCmd.ExecuteNonQuery()
-            objCmd.Connection.Close()
-        End Using
-    End Sub
-
     Private Function Bill(ByVal dDate As Date, ByVal fFees As Double) As clsDirectBillingTransaction
         Dim objBill As New clsDirectBillingTransaction
         objBill.dTransDate = dDate

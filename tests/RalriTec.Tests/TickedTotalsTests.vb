@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports RalriTec
 Imports Xunit
 
@@ -6,16 +5,6 @@ Imports Xunit
 'CurrentCellDirtyStateChanged for a check box cell; a click (or the space key) raises CellContentClick, with only
 'the cell's edited value toggled.
 Public Class TickedTotalsTests
-
-    Private Shared Sub Exec(ByVal sSQL As String, ByVal ParamArray aValues() As Object)
-        Using objCmd As New SqlCommand(sSQL, DataAccess.OpenDBConn())
-            For i As Integer = 0 To aValues.Length - 1
-                objCmd.Parameters.AddWithValue("@p" & i, aValues(i))
-            Next
-            objCmd.ExecuteNonQuery()
-            objCmd.Connection.Close()
-        End Using
-    End Sub
 
     Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal sName As String) As T
         Return CType(frm.Controls.Find(sName, True)(0), T)
