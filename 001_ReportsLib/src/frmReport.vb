@@ -1360,6 +1360,7 @@ Public Class frmReport
                     crExportOptions.ExportFormatType = CrystalDecisions.[Shared].ExportFormatType.RichText
                 Case Else
                     MessageBox.Show("Format not supported")
+                    Exit Sub
             End Select
 
             'Export the report
@@ -1378,5 +1379,14 @@ Public Class frmReport
     End Sub
     Private Sub frmReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+    End Sub
+
+    Private Sub frmReport_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If TypeOf CrystalReportViewer2.ReportSource Is ReportDocument Then
+            Dim doReportDocument As ReportDocument = DirectCast(CrystalReportViewer2.ReportSource, ReportDocument)
+            CrystalReportViewer2.ReportSource = Nothing
+            doReportDocument.Close()
+            doReportDocument.Dispose()
+        End If
     End Sub
 End Class
