@@ -53,6 +53,7 @@ Public Class DataAccess
 
         ' The reader is closed after the loop so that later commands can run on this connection.
         dr = sc.ExecuteReader()
+        Try
 
         Do While dr.Read()
 
@@ -67,7 +68,7 @@ Public Class DataAccess
             If Not dr.IsDBNull(dr.GetOrdinal("VERSIONNUMBER")) Then
                 objStartUpUpdate.fVersionNumber = dr("VERSIONNUMBER")
             Else
-                objStartUpUpdate.fVersionNumber = ""
+                objStartUpUpdate.fVersionNumber = 0
             End If
 
             ' Null text columns become empty strings, so callers can compare them without null
@@ -112,19 +113,19 @@ Public Class DataAccess
             If Not dr.IsDBNull(dr.GetOrdinal("REQUIRERESTART")) Then
                 objStartUpUpdate.bRestartRequired = dr("REQUIRERESTART")
             Else
-                objStartUpUpdate.bRestartRequired = ""
+                objStartUpUpdate.bRestartRequired = False
             End If
 
             If Not dr.IsDBNull(dr.GetOrdinal("SHOWPROGRESS")) Then
                 objStartUpUpdate.bShowProgress = dr("SHOWPROGRESS")
             Else
-                objStartUpUpdate.bShowProgress = ""
+                objStartUpUpdate.bShowProgress = False
             End If
 
             If Not dr.IsDBNull(dr.GetOrdinal("SHOWPROGRESSWIDTH")) Then
                 objStartUpUpdate.lShowProgressWidth = dr("SHOWPROGRESSWIDTH")
             Else
-                objStartUpUpdate.lShowProgressWidth = ""
+                objStartUpUpdate.lShowProgressWidth = 0
             End If
 
             ' Starts unapplied. Only updates flagged as applied later are recorded by
@@ -144,7 +145,9 @@ Public Class DataAccess
             objStartUpUpdateList.allStartUpUpdates.Add(objStartUpUpdate)
 
         Loop
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
         dr = Nothing
         Return True
     End Function
@@ -160,13 +163,18 @@ Public Class DataAccess
         Dim cn As SqlConnection = OpenDBConn()
         If cn Is Nothing Then
             General.MsgBox("Database connection not available")
+            Return False
         End If
-        Return dbStartUpUpdateLoad(cn, _
+        Try
+            Return dbStartUpUpdateLoad(cn, _
                                         fVersionNumber, _
                                         sDeploymentType, _
                                         sOperationMode, _
                                         sHostName, _
                                        objStartUpUpdateList)
+        Finally
+            cn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -205,8 +213,13 @@ Public Class DataAccess
         Dim cn As SqlConnection = OpenDBConn()
         If cn Is Nothing Then
             General.MsgBox("Database connection not available")
+            Return False
         End If
-        Return dbStartUpUpdateInstalledAdd(cn, sHostName, objStartUpUpdateList)
+        Try
+            Return dbStartUpUpdateInstalledAdd(cn, sHostName, objStartUpUpdateList)
+        Finally
+            cn.Close()
+        End Try
     End Function
 
 End Class
