@@ -23,7 +23,7 @@ Public Module General
         Dim nStartupVersion As Double
 
         versionInfo = System.Version.Parse(System.Diagnostics.FileVersionInfo.GetVersionInfo(ClientVersionFile).FileVersion)
-        nStartupVersion = Double.Parse(versionInfo.Major & "." & versionInfo.Minor)
+        nStartupVersion = Double.Parse(versionInfo.Major & "." & versionInfo.Minor, System.Globalization.CultureInfo.InvariantCulture)
 
         GetFileVersionInfo = nStartupVersion
 
