@@ -30,6 +30,7 @@ Public Class frmStartup
         If General.applyStartupUpdates("Main") Then
             General.MsgBox("PrinoLin will restart to complete upgrade.")
             Application.Restart()
+            Exit Sub
         End If
 
         Try
