@@ -118,12 +118,25 @@ Partial Public Class DataAccess
 
         'Check connection
         If objDBConn Is Nothing Then
-            ' Execution carries on after logging. This overload has no Try, so the exception from
+            ' Execution carries on after logging. This overload has no Catch, so the exception from
             ' running the command reaches the caller.
             LogError("Database connection not available")
         End If
 
-        Return dbSupplierLoad(objDBConn, objSupplier)
+        Try
+
+            Return dbSupplierLoad(objDBConn, objSupplier)
+
+        Finally
+
+            Try
+                objDBConn.Close()
+            Catch ex As Exception
+            Finally
+                objDBConn = Nothing
+            End Try
+
+        End Try
 
     End Function
 
@@ -288,11 +301,24 @@ Partial Public Class DataAccess
 
         'Check connection
         If objDBConn Is Nothing Then
-            ' This overload has no Try, so an exception from the call below reaches the caller.
+            ' This overload has no Catch, so an exception from the call below reaches the caller.
             LogError("Database connection not available")
         End If
 
-        Return dbNominalDelete(objDBConn, sNominalCode)
+        Try
+
+            Return dbNominalDelete(objDBConn, sNominalCode)
+
+        Finally
+
+            Try
+                objDBConn.Close()
+            Catch ex As Exception
+            Finally
+                objDBConn = Nothing
+            End Try
+
+        End Try
 
     End Function
 
@@ -377,7 +403,20 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbNominalLoad(objDBConn, objNominal)
+        Try
+
+            Return dbNominalLoad(objDBConn, objNominal)
+
+        Finally
+
+            Try
+                objDBConn.Close()
+            Catch ex As Exception
+            Finally
+                objDBConn = Nothing
+            End Try
+
+        End Try
 
     End Function
 
@@ -513,11 +552,13 @@ Partial Public Class DataAccess
 
         Try
 
-            ' Any exception is dropped without logging, and the function returns 0, the Double
+            ' Any exception is logged, and the function returns 0, the Double
             ' default. A failure therefore reads the same as a code with no row.
             Return dbGetVatRate(objDBConn, sVatCode)
 
         Catch ex As Exception
+
+            LogError(ex)
 
         Finally
 
