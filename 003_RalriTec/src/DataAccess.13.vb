@@ -74,27 +74,32 @@ Partial Public Class DataAccess
         Dim objDBConn As SqlClient.SqlConnection = OpenDBConn()
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
         Dim objCmd As New SqlClient.SqlCommand("spGetReports", objDBConn)
         objCmd.CommandType = CommandType.StoredProcedure
-        Dim objDR As SqlDataReader = objCmd.ExecuteReader()
+        Dim objDR As SqlDataReader = Nothing
+        Try
+            objDR = objCmd.ExecuteReader()
 
-        While objDR.Read
-            If objDR.IsDBNull(objDR.GetOrdinal("ReportName")) = False Then
-                objReportNode = New TreeNode()
-                objReportNode.Text = CStr(objDR("ReportName"))
-                lID = CType(objDR("ID"), Long)
-                objReportNode.Tag = lID
-                ' The nested call opens a second reader while this one is still open on the same
-                ' connection, so the connection must allow multiple active result sets.
-                bSuccess = dbGetReports(objDBConn, objReportNode, lID)
-                tvw.Nodes.Add(objReportNode)
-            End If
-        End While
-        objDR.Close()
-        objDR = Nothing
-        objDBConn.Close()
-        objDBConn = Nothing
+            While objDR.Read
+                If objDR.IsDBNull(objDR.GetOrdinal("ReportName")) = False Then
+                    objReportNode = New TreeNode()
+                    objReportNode.Text = CStr(objDR("ReportName"))
+                    lID = CType(objDR("ID"), Long)
+                    objReportNode.Tag = lID
+                    ' The nested call opens a second reader while this one is still open on the
+                    ' same connection, so the connection must allow multiple active result sets.
+                    bSuccess = dbGetReports(objDBConn, objReportNode, lID)
+                    tvw.Nodes.Add(objReportNode)
+                End If
+            End While
+        Finally
+            If objDR IsNot Nothing Then objDR.Close()
+            objDR = Nothing
+            objDBConn.Close()
+            objDBConn = Nothing
+        End Try
 
         Return True
     End Function
