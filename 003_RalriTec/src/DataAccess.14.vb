@@ -232,7 +232,7 @@ Partial Public Class DataAccess
             ' Each radio group has a heading and up to three captions, and each part is read
             ' independently of its ShowRad flag.
             objReportParameters.bShowRad1 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("ShowRad1"))), oData("ShowRad1"), False)
-            objReportParameters.sRad1Heading = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad1Heading"))), oData("Rad1Heading"), False)
+            objReportParameters.sRad1Heading = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad1Heading"))), oData("Rad1Heading"), Nothing)
             objReportParameters.sRad1Caption1 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad1Caption1"))), oData("Rad1Caption1"), Nothing)
             objReportParameters.sRad1Caption2 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad1Caption2"))), oData("Rad1Caption2"), Nothing)
             objReportParameters.sRad1Caption3 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad1Caption3"))), oData("Rad1Caption3"), Nothing)
@@ -240,14 +240,14 @@ Partial Public Class DataAccess
             objReportParameters.iRad1Default = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad1Default"))), oData("Rad1Default"), 0)
 
             objReportParameters.bShowRad2 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("ShowRad2"))), oData("ShowRad2"), False)
-            objReportParameters.sRad2Heading = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad2Heading"))), oData("Rad2Heading"), False)
+            objReportParameters.sRad2Heading = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad2Heading"))), oData("Rad2Heading"), Nothing)
             objReportParameters.sRad2Caption1 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad2Caption1"))), oData("Rad2Caption1"), Nothing)
             objReportParameters.sRad2Caption2 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad2Caption2"))), oData("Rad2Caption2"), Nothing)
             objReportParameters.sRad2Caption3 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad2Caption3"))), oData("Rad2Caption3"), Nothing)
             objReportParameters.iRad2Default = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad2Default"))), oData("Rad2Default"), 0)
 
             objReportParameters.bShowRad3 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("ShowRad3"))), oData("ShowRad3"), False)
-            objReportParameters.sRad3Heading = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad3Heading"))), oData("Rad3Heading"), False)
+            objReportParameters.sRad3Heading = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad3Heading"))), oData("Rad3Heading"), Nothing)
             objReportParameters.sRad3Caption1 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad3Caption1"))), oData("Rad3Caption1"), Nothing)
             objReportParameters.sRad3Caption2 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad3Caption2"))), oData("Rad3Caption2"), Nothing)
             objReportParameters.sRad3Caption3 = IIf(Not (oData.IsDBNull(oData.GetOrdinal("Rad3Caption3"))), oData("Rad3Caption3"), Nothing)
