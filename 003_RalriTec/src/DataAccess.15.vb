@@ -569,14 +569,22 @@ Partial Public Class DataAccess
 
     End Function
     ''' <summary>
-    ''' This wrapper has no Try. Any exception reaches the caller unlogged, including the one raised
-    ''' when OpenDBConn returns Nothing, and Close runs only after a normal return.
+    ''' This wrapper has no Catch. Any exception reaches the caller unlogged, including the one raised
+    ''' when OpenDBConn returns Nothing, and Close is always attempted.
     ''' </summary>
     Public Shared Function dbLedgerCard(sClient As String, sMatter As String, sOurRef As String, dAsAt As DateTime, bSuppressAllocated As Boolean) As Long
         Dim myConnection As SqlClient.SqlConnection = OpenDBConn()
         If myConnection Is Nothing Then LogError("Database connection not available")
-        dbLedgerCard = dbLedgerCard(myConnection, sClient, sMatter, sOurRef, dAsAt, bSuppressAllocated)
-        myConnection.Close()
+        Try
+            dbLedgerCard = dbLedgerCard(myConnection, sClient, sMatter, sOurRef, dAsAt, bSuppressAllocated)
+        Finally
+            Try
+                myConnection.Close()
+            Catch ex As Exception
+            Finally
+                myConnection = Nothing
+            End Try
+        End Try
     End Function
 
     ''' <summary>
@@ -623,11 +631,11 @@ Partial Public Class DataAccess
         objReports.Parameters.Add(sqlParam)
 
         ' Nothing from an empty result converts to 0. A NULL first column raises
-        ' InvalidCastException, which the wrapper swallows and returns 0.
+        ' InvalidCastException, which the wrapper logs and returns 0.
         dbClientBankLedger = (objReports.ExecuteScalar())
     End Function
     ''' <summary>
-    ''' The Catch is empty. Any failure, including an unparseable sDateFrom, is not logged and the
+    ''' Any failure, including an unparseable sDateFrom, is logged and the
     ''' function returns 0.
     ''' </summary>
     Public Shared Function dbClientBankLedger(sClient As String, sMatter As String, sDateFrom As String, dTo As Date) As Long
@@ -636,6 +644,7 @@ Partial Public Class DataAccess
         Try
             dbClientBankLedger = dbClientBankLedger(myConnection, sClient, sMatter, sDateFrom, dTo)
         Catch ex As Exception
+            LogError(ex)
         Finally
             Try
                 myConnection.Close()
@@ -647,7 +656,7 @@ Partial Public Class DataAccess
     End Function
 
     ''' <summary>
-    ''' This has the same shape as dbReportLoad, but failures are not logged and the function
+    ''' This has the same shape as dbReportLoad: failures are logged and the function
     ''' returns False.
     ''' </summary>
     Public Shared Function dbReportPrep(objReportParameters As clsReportParameters) As Boolean
@@ -656,6 +665,7 @@ Partial Public Class DataAccess
         Try
             dbReportPrep = dbReportPrep(myConnection, objReportParameters)
         Catch ex As Exception
+            LogError(ex)
         Finally
             Try
                 myConnection.Close()
