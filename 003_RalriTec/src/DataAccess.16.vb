@@ -608,7 +608,7 @@ Partial Public Class DataAccess
                     cmd.Parameters.Add(sqlParam)
                 End If
 
-                If objReportParameters.sFromFeeEarner <> Nothing Then
+                If objReportParameters.sFeeEarner <> Nothing Then
                     sqlParam = New SqlParameter("@FeeEarner", SqlDbType.NVarChar)
                     sqlParam.Value = objReportParameters.sFeeEarner
                     cmd.Parameters.Add(sqlParam)
