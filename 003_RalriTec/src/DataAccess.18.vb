@@ -98,10 +98,10 @@ Partial Public Class DataAccess
         End If
 
         Try
-            ' Exceptions are caught and dropped here, so a failure looks the same as a False
-            ' result.
+            ' Exceptions are caught and logged here, and a failure still returns False.
             Return dbCheckOurRefUnique(objDBConn)
         Catch ex As Exception
+            LogError(ex)
         Finally
             Try
                 objDBConn.Close()
@@ -155,6 +155,7 @@ Partial Public Class DataAccess
 
         drDB.Close()
         drDB = Nothing
+        Return True
     End Function
 
     Public Shared Function dbSystemSettingsLoad(ByRef objSystemSettings As clsSystemSettings) As Boolean
@@ -164,10 +165,11 @@ Partial Public Class DataAccess
         End If
 
         Try
-            ' Exceptions from the load are caught and dropped, and the connection is closed either
+            ' Exceptions from the load are caught and logged, and the connection is closed either
             ' way.
             Return dbSystemSettingsLoad(objDBConn, objSystemSettings)
         Catch ex As Exception
+            LogError(ex)
         Finally
             Try
                 objDBConn.Close()
@@ -213,8 +215,12 @@ Partial Public Class DataAccess
     Public Shared Function dbCheckClientBankOverdrawn(ByVal sClient As String, ByVal sMatter As String, ByVal sCorD As String, ByVal fAmount As Double) As Boolean
         Dim objDBConn As SqlConnection = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
-        ' There is no Try here, so database errors reach the caller.
-        Return dbCheckClientBankOverdrawn(objDBConn, sClient, sMatter, sCorD, fAmount)
+        ' There is no Catch here, so database errors reach the caller.
+        Try
+            Return dbCheckClientBankOverdrawn(objDBConn, sClient, sMatter, sCorD, fAmount)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
 
     End Function
 
@@ -234,7 +240,11 @@ Partial Public Class DataAccess
     Public Shared Function dbCheckSupplierCodeUnique(ByVal sSupplierCode As String) As Boolean
         Dim objDBConn As SqlConnection = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
-        Return dbCheckSupplierCodeUnique(objDBConn, sSupplierCode)
+        Try
+            Return dbCheckSupplierCodeUnique(objDBConn, sSupplierCode)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     Public Shared Function dbCheckNominalCodeUnique(ByRef objDBConn As SqlClient.SqlConnection, ByVal sNominalCode As String) As Boolean
@@ -253,7 +263,11 @@ Partial Public Class DataAccess
     Public Shared Function dbCheckNominalCodeUnique(ByVal sNominalCode As String) As Boolean
         Dim objDBConn As SqlConnection = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
-        Return dbCheckNominalCodeUnique(objDBConn, sNominalCode)
+        Try
+            Return dbCheckNominalCodeUnique(objDBConn, sNominalCode)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
 
@@ -315,6 +329,13 @@ Partial Public Class DataAccess
         Catch ex As Exception
             LogError(ex)
         Finally
+            Try
+                objDBConn.Close()
+            Catch ex As Exception
+
+            Finally
+                objDBConn = Nothing
+            End Try
         End Try
     End Function
 
@@ -373,6 +394,13 @@ Partial Public Class DataAccess
         Catch ex As Exception
             LogError(ex)
         Finally
+            Try
+                objDBConn.Close()
+            Catch ex As Exception
+
+            Finally
+                objDBConn = Nothing
+            End Try
         End Try
     End Function
 
@@ -436,7 +464,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbAccrualLoad(objDBConn, objAccrual)
+        Try
+            Return dbAccrualLoad(objDBConn, objAccrual)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
 
     End Function
 
@@ -481,7 +513,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbUserGridFieldsLoad(objDBConn, objctlCustomise)
+        Try
+            Return dbUserGridFieldsLoad(objDBConn, objctlCustomise)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     Public Shared Function dbUserGridFieldsSave(ByRef objDBConn As SqlClient.SqlConnection, ByRef objctlCustomise As ctlCustomise) As Boolean
@@ -529,7 +565,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbUserGridFieldsSave(objDBConn, objctlCustomise)
+        Try
+            Return dbUserGridFieldsSave(objDBConn, objctlCustomise)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     'Extra detail fields
@@ -571,7 +611,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbExtraDetailFieldLoad(objDBConn, objExtraDetailField)
+        Try
+            Return dbExtraDetailFieldLoad(objDBConn, objExtraDetailField)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     'Currency
@@ -613,7 +657,11 @@ Partial Public Class DataAccess
         If (objDBConn Is Nothing) Then
             LogError("Database connection not available")
         End If
-        Return dbGetAllCurrencies(objDBConn)
+        Try
+            Return dbGetAllCurrencies(objDBConn)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
     'Transfer of a matter between clients
     Public Shared Function dbMatterTransfer(ByRef objDBConn As SqlClient.SqlConnection, ByVal sMatterNo As String, ByVal sOldClient As String, ByVal sNewClient As String) As Boolean
@@ -643,9 +691,13 @@ Partial Public Class DataAccess
     Public Shared Function dbMatterTransfer(ByVal sMatterNo As String, ByVal sOldClient As String, ByVal sNewClient As String) As Boolean
         Dim objDBConn As SqlConnection = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
-        ' There is no Try here, so an exception from the transfer reaches the caller.
-        Dim bAns As Boolean = dbMatterTransfer(objDBConn, sMatterNo, sOldClient, sNewClient)
-        objDBConn.Close()
+        ' There is no Catch here, so an exception from the transfer reaches the caller.
+        Dim bAns As Boolean
+        Try
+            bAns = dbMatterTransfer(objDBConn, sMatterNo, sOldClient, sNewClient)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
         Return bAns
     End Function
 
