@@ -197,7 +197,11 @@ Partial Public Class DataAccess
         ' reach the caller.
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbClientAdd(objDBConn, objClient)
+        Try
+            Return dbClientAdd(objDBConn, objClient)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -246,7 +250,11 @@ Partial Public Class DataAccess
         ' Errors from the call below are not caught here and reach the caller.
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbClientEdit(objDBConn, objClient)
+        Try
+            Return dbClientEdit(objDBConn, objClient)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -300,6 +308,8 @@ Partial Public Class DataAccess
             objReader.Close()
             objReader = Nothing
             Return False
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
         End Try
 
     End Function
@@ -315,7 +325,11 @@ Partial Public Class DataAccess
         ' failure. The two cases are not told apart.
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbClientLoad(objDBConn, objClient)
+        Try
+            Return dbClientLoad(objDBConn, objClient)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -353,7 +367,11 @@ Partial Public Class DataAccess
         ' Errors from the call below are not caught here and reach the caller.
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbClientDelete(objDBConn, objClient)
+        Try
+            Return dbClientDelete(objDBConn, objClient)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
 
     End Function
 
@@ -390,7 +408,11 @@ Partial Public Class DataAccess
         objDBConn = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbSupplierDelete(objDBConn, objSupplier)
+        Try
+            Return dbSupplierDelete(objDBConn, objSupplier)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
 
     End Function
 
@@ -445,7 +467,11 @@ Partial Public Class DataAccess
         objDBConn = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbMatterAdd(objDBConn, objMatter)
+        Try
+            Return dbMatterAdd(objDBConn, objMatter)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -491,7 +517,11 @@ Partial Public Class DataAccess
         objDBConn = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbMatterEdit(objDBConn, objMatter)
+        Try
+            Return dbMatterEdit(objDBConn, objMatter)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -526,7 +556,11 @@ Partial Public Class DataAccess
         objDBConn = OpenDBConn()
         If objDBConn Is Nothing Then LogError("Database connection not available")
 
-        Return dbMatterDelete(objDBConn, objMatter)
+        Try
+            Return dbMatterDelete(objDBConn, objMatter)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
 End Class
