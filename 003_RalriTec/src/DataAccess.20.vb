@@ -159,7 +159,15 @@ Partial Public Class DataAccess
         If (dbConn Is Nothing) Then
             General.LogError("Database connection not available")
         End If
-        Return dbClientAddressAdd(dbConn, objClientAddress)
+        Try
+            Return dbClientAddressAdd(dbConn, objClientAddress)
+        Finally
+            Try
+                dbConn.Close()
+            Catch ex As Exception
+            End Try
+            dbConn = Nothing
+        End Try
     End Function
     Public Shared Function dbClientAddressEdit(ByRef objDBConn As SqlConnection, ByRef objClientAddress As clsClientAddress) As Boolean
         Dim dbcmd As New SqlCommand("spClientAddressEdit", objDBConn)
@@ -191,7 +199,15 @@ Partial Public Class DataAccess
         If (dbConn Is Nothing) Then
             General.LogError("Database connection not available")
         End If
-        Return dbClientAddressEdit(dbConn, objClientAddress)
+        Try
+            Return dbClientAddressEdit(dbConn, objClientAddress)
+        Finally
+            Try
+                dbConn.Close()
+            Catch ex As Exception
+            End Try
+            dbConn = Nothing
+        End Try
     End Function
 
 
@@ -229,9 +245,11 @@ Partial Public Class DataAccess
                 Return False
             End If
         Catch ex As Exception
+            General.LogError(ex.ToString)
+            Return False
+        Finally
             dr.Close()
             dr = Nothing
-            Return False
         End Try
     End Function
     Public Shared Function dbClientAddressLoad(ByRef objClientAddress As clsClientAddress) As Boolean
@@ -240,7 +258,15 @@ Partial Public Class DataAccess
         If (dbConn Is Nothing) Then
             General.LogError("Database connection not available")
         End If
-        Return dbClientAddressLoad(dbConn, objClientAddress)
+        Try
+            Return dbClientAddressLoad(dbConn, objClientAddress)
+        Finally
+            Try
+                dbConn.Close()
+            Catch ex As Exception
+            End Try
+            dbConn = Nothing
+        End Try
     End Function
     Public Shared Function dbClientAddressDelete(ByRef objDBConn As SqlConnection, ByRef objClientAddress As clsClientAddress) As Boolean
         Dim dbcmd As New SqlCommand("spClientAddressDelete", objDBConn)
@@ -258,7 +284,15 @@ Partial Public Class DataAccess
         If (dbConn Is Nothing) Then
             General.LogError("Database connection not available")
         End If
-        Return dbClientAddressDelete(dbConn, objClientAddress)
+        Try
+            Return dbClientAddressDelete(dbConn, objClientAddress)
+        Finally
+            Try
+                dbConn.Close()
+            Catch ex As Exception
+            End Try
+            dbConn = Nothing
+        End Try
     End Function
     ''' <summary>
     ''' Replaces the combo's data source with a fresh list built for sAccountNo.
@@ -275,13 +309,16 @@ Partial Public Class DataAccess
         data.Add(New clsComboListItem("0", "Default"))
 
         Dim dr As SqlDataReader = dbcmd.ExecuteReader()
-        While dr.Read()
-            ' ID goes through ToString, so any key type works. FullAddress goes through CStr,
-            ' which throws on a NULL value.
-            data.Add(New clsComboListItem(dr("ID").ToString, CStr(dr("FullAddress"))))
-        End While
-        dr.Close()
-        dr = Nothing
+        Try
+            While dr.Read()
+                ' ID goes through ToString, so any key type works. FullAddress goes through CStr,
+                ' which throws on a NULL value.
+                data.Add(New clsComboListItem(dr("ID").ToString, CStr(dr("FullAddress"))))
+            End While
+        Finally
+            dr.Close()
+            dr = Nothing
+        End Try
 
         ' These names must match public properties of clsComboListItem for binding to find them.
         ' Setting them before DataSource makes the first bind use them.
@@ -298,7 +335,15 @@ Partial Public Class DataAccess
         If (dbConn Is Nothing) Then
             General.LogError("Database connection not available")
         End If
-        Return dbGetClientAddresses(dbConn, cbo, sAccountNo)
+        Try
+            Return dbGetClientAddresses(dbConn, cbo, sAccountNo)
+        Finally
+            Try
+                dbConn.Close()
+            Catch ex As Exception
+            End Try
+            dbConn = Nothing
+        End Try
     End Function
     ''' <summary>
     ''' Resolves a reference to a client and matter through spValidateRef. sClient, sMatter,
@@ -391,7 +436,15 @@ Partial Public Class DataAccess
         If (dbConn Is Nothing) Then
             General.LogError("Database connection not available")
         End If
-        Return dbRecurringJournalTransAdd(dbConn, objRecurringJournalTransaction)
+        Try
+            Return dbRecurringJournalTransAdd(dbConn, objRecurringJournalTransaction)
+        Finally
+            Try
+                dbConn.Close()
+            Catch ex As Exception
+            End Try
+            dbConn = Nothing
+        End Try
     End Function
     ''' <summary>
     ''' This follows the same return rules as the purchase version: no rows gives False, and DBNull
