@@ -71,8 +71,12 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed by this method.
-        x = dbMatterLoad(objDBConn, objMatter)
+        ' The connection from OpenDBConn is passed on and is closed by this method once the call ends.
+        Try
+            x = dbMatterLoad(objDBConn, objMatter)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
         Return x
 
     End Function
@@ -228,9 +232,13 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed here. An exception from
+        ' The connection from OpenDBConn is passed on and is closed here once the call ends. An exception from
         ' the call reaches the caller unlogged.
-        x = dbDisbursementAdd(objDBConn, objDisbursement)
+        Try
+            x = dbDisbursementAdd(objDBConn, objDisbursement)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
         Return x
 
     End Function
@@ -393,8 +401,12 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed here.
-        x = dbLinkedDisbursementAdd(objDBConn, objDisbursement)
+        ' The connection from OpenDBConn is passed on and is closed here once the call ends.
+        Try
+            x = dbLinkedDisbursementAdd(objDBConn, objDisbursement)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
         Return x
 
     End Function
@@ -512,8 +524,12 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed here.
-        x = dbLinkedDisbursementEdit(objDBConn, objDisbursement)
+        ' The connection from OpenDBConn is passed on and is closed here once the call ends.
+        Try
+            x = dbLinkedDisbursementEdit(objDBConn, objDisbursement)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
         Return x
 
     End Function
@@ -662,8 +678,12 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed here.
-        x = dbLinkedDisbursementMultAdd(objDBConn, objDisbursement)
+        ' The connection from OpenDBConn is passed on and is closed here once the call ends.
+        Try
+            x = dbLinkedDisbursementMultAdd(objDBConn, objDisbursement)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
         Return x
 
     End Function
@@ -748,7 +768,7 @@ Partial Public Class DataAccess
         objDBCommParms.Add(objDBCommParm)
 
         ' @ForeignAmt float
-        objDBCommParm = New SqlParameter("@ForeignAmt", SqlDbType.Money)
+        objDBCommParm = New SqlParameter("@ForeignAmt", SqlDbType.Float)
         objDBCommParm.Value = objCashReceived.fForeignAmt
         objDBCommParms.Add(objDBCommParm)
 
@@ -791,6 +811,7 @@ Partial Public Class DataAccess
         Catch ex As Exception
             LogError(ex)
         Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
         End Try
 
         Return x
@@ -905,6 +926,7 @@ Partial Public Class DataAccess
         Catch ex As Exception
             LogError(ex)
         Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
         End Try
 
         Return x
