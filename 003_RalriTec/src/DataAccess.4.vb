@@ -110,10 +110,15 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             General.LogError("Database connection not available")
+            Return (False)
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed in this method.
-        Return (DataAccess.dbClientTransAdd(objDBConn, objClientTran))
+        ' The connection from OpenDBConn is passed on and is closed once the call returns.
+        Try
+            Return (DataAccess.dbClientTransAdd(objDBConn, objClientTran))
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+        End Try
     End Function
 
     '##SUMMARY Adds a Client Multiple Transaction to the database
@@ -179,10 +184,15 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             General.LogError("Database connection not available")
+            Return (False)
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed in this method.
-        Return (DataAccess.dbClientMultTransAdd(objDBConn, objClientMultTran))
+        ' The connection from OpenDBConn is passed on and is closed once the call returns.
+        Try
+            Return (DataAccess.dbClientMultTransAdd(objDBConn, objClientMultTran))
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+        End Try
     End Function
 
     'Add a Bank to Bank transfer transaction
@@ -234,10 +244,15 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             General.LogError("Database connection not available")
+            Return (False)
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed in this method.
-        Return (DataAccess.dbClientTransferBankToBankAdd(objDBConn, objClientTransferBankToBank))
+        ' The connection from OpenDBConn is passed on and is closed once the call returns.
+        Try
+            Return (DataAccess.dbClientTransferBankToBankAdd(objDBConn, objClientTransferBankToBank))
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+        End Try
     End Function
 
     'Add a Client to Client transfer transaction
@@ -295,10 +310,15 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             General.LogError("Database connection not available")
+            Return (False)
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed in this method.
-        Return (DataAccess.dbClientTransferMattToMattAdd(objDBConn, objClientTransferMattToMatt))
+        ' The connection from OpenDBConn is passed on and is closed once the call returns.
+        Try
+            Return (DataAccess.dbClientTransferMattToMattAdd(objDBConn, objClientTransferMattToMatt))
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+        End Try
     End Function
 
     'Add a Client to Office transfer transaction
@@ -355,10 +375,15 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             General.LogError("Database connection not available")
+            Return (False)
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed in this method.
-        Return (DataAccess.dbClientTransferClntToOffAdd(objDBConn, objClientTransferClntToOff))
+        ' The connection from OpenDBConn is passed on and is closed once the call returns.
+        Try
+            Return (DataAccess.dbClientTransferClntToOffAdd(objDBConn, objClientTransferClntToOff))
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+        End Try
     End Function
 
     'Add a Current to Deposit transfer transaction
@@ -414,10 +439,15 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             General.LogError("Database connection not available")
+            Return (False)
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed in this method.
-        Return (DataAccess.dbClientTransferCurrToDepAdd(objDBConn, objClientTransferCurrToDep))
+        ' The connection from OpenDBConn is passed on and is closed once the call returns.
+        Try
+            Return (DataAccess.dbClientTransferCurrToDepAdd(objDBConn, objClientTransferCurrToDep))
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+        End Try
     End Function
 
     'Add a Bank and Cash Entry transaction
@@ -503,10 +533,15 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             General.LogError("Database connection not available")
+            Return (False)
         End If
 
-        ' The connection from OpenDBConn is passed on and is not closed in this method.
-        Return (DataAccess.dbBankAndCashEntryAdd(objDBConn, objBankandCashEntry))
+        ' The connection from OpenDBConn is passed on and is closed once the call returns.
+        Try
+            Return (DataAccess.dbBankAndCashEntryAdd(objDBConn, objBankandCashEntry))
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+        End Try
     End Function
 
     'Add a Purchase Invoice entry transaction
