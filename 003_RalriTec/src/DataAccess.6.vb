@@ -53,7 +53,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbGetDisbClientMatter(objDBConn, lTransNo, sClient, sMatter)
+        Try
+            Return dbGetDisbClientMatter(objDBConn, lTransNo, sClient, sMatter)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -90,7 +94,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbGetCashReceivedClientMatterAndAmount(objDBConn, lTransNo, sClient, sMatter, fAmount)
+        Try
+            Return dbGetCashReceivedClientMatterAndAmount(objDBConn, lTransNo, sClient, sMatter, fAmount)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -184,7 +192,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        Return dbDisbursementMultAdd(objDBConn, objDisbursement)
+        Try
+            Return dbDisbursementMultAdd(objDBConn, objDisbursement)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
     End Function
 
     ''' <summary>
