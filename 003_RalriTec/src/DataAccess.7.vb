@@ -241,7 +241,7 @@ Partial Public Class DataAccess
     End Function
 
     ''' <summary>
-    ''' This wrapper has no Try, so exceptions from running the procedure or reading columns reach
+    ''' This wrapper has no Catch, so exceptions from running the procedure or reading columns reach
     ''' the caller.
     ''' </summary>
     Public Shared Function dbStaffLoad(ByRef objStaff As clsStaff) As Boolean
@@ -250,7 +250,15 @@ Partial Public Class DataAccess
             General.LogError("Database connection not available")
         End If
 
-        Return dbStaffLoad(objDBConn, objStaff)
+        Try
+            Return dbStaffLoad(objDBConn, objStaff)
+        Finally
+            Try
+                objDBConn.Close()
+            Catch e As Exception
+            End Try
+            objDBConn = Nothing
+        End Try
 
     End Function
 
@@ -394,7 +402,15 @@ Partial Public Class DataAccess
             General.LogError("Database connection not available")
         End If
 
-        Return dbVatRateLoad(objDBConn, objVatRate)
+        Try
+            Return dbVatRateLoad(objDBConn, objVatRate)
+        Finally
+            Try
+                objDBConn.Close()
+            Catch e As Exception
+            End Try
+            objDBConn = Nothing
+        End Try
 
     End Function
 #End Region
@@ -618,7 +634,15 @@ Partial Public Class DataAccess
             General.LogError("Database connection not available")
         End If
 
-        Return dbCurrencyLoad(objDBConn, objCurrency)
+        Try
+            Return dbCurrencyLoad(objDBConn, objCurrency)
+        Finally
+            Try
+                objDBConn.Close()
+            Catch e As Exception
+            End Try
+            objDBConn = Nothing
+        End Try
 
     End Function
 
@@ -753,7 +777,7 @@ Partial Public Class DataAccess
     End Function
 
     ''' <summary>
-    ''' Exceptions propagate to the caller, since this wrapper has no Try.
+    ''' Exceptions propagate to the caller, since this wrapper has no Catch.
     ''' </summary>
     Public Shared Function dbDisbursementLoad(ByRef objDisbursement As clsDisbursement) As Boolean
         Dim objDBConn As SqlConnection = OpenDBConn()
@@ -761,7 +785,15 @@ Partial Public Class DataAccess
             General.LogError("Database connection not available")
         End If
 
-        Return dbDisbursementLoad(objDBConn, objDisbursement)
+        Try
+            Return dbDisbursementLoad(objDBConn, objDisbursement)
+        Finally
+            Try
+                objDBConn.Close()
+            Catch e As Exception
+            End Try
+            objDBConn = Nothing
+        End Try
 
     End Function
 
