@@ -116,8 +116,8 @@ Partial Public Class DataAccess
 
     End Function
     ''' <summary>
-    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is not
-    ''' closed in this method.
+    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is
+    ''' closed before returning.
     ''' </summary>
     Public Shared Function dbDisbursementEdit(ByRef objDisbursement As clsDisbursement) As Boolean
 
@@ -127,9 +127,14 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        dbDisbursementEdit = dbDisbursementEdit(objDBConn, objDisbursement)
+        Try
+            dbDisbursementEdit = dbDisbursementEdit(objDBConn, objDisbursement)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
     End Function
@@ -213,8 +218,8 @@ Partial Public Class DataAccess
 
     End Function
     ''' <summary>
-    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is not
-    ''' closed in this method.
+    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is
+    ''' closed before returning.
     ''' </summary>
     Public Shared Function dbCashReceivedEdit(ByRef objCashReceived As clsCashReceived) As Boolean
 
@@ -224,9 +229,14 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        dbCashReceivedEdit = dbCashReceivedEdit(objDBConn, objCashReceived)
+        Try
+            dbCashReceivedEdit = dbCashReceivedEdit(objDBConn, objCashReceived)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
     End Function
@@ -328,8 +338,8 @@ Partial Public Class DataAccess
 
     End Function
     ''' <summary>
-    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is not
-    ''' closed in this method.
+    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is
+    ''' closed before returning.
     ''' </summary>
     Public Shared Function dbCashReceivedLoad(ByRef objCashReceived As clsCashReceived) As Boolean
 
@@ -339,9 +349,14 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        dbCashReceivedLoad = dbCashReceivedLoad(objDBConn, objCashReceived)
+        Try
+            dbCashReceivedLoad = dbCashReceivedLoad(objDBConn, objCashReceived)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
     End Function
@@ -467,8 +482,8 @@ Partial Public Class DataAccess
 
     End Function
     ''' <summary>
-    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is not
-    ''' closed in this method.
+    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is
+    ''' closed before returning.
     ''' </summary>
     Public Shared Function dbClientTransLoad(ByRef objClientTran As clsClientTran) As Boolean
 
@@ -478,9 +493,14 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        dbClientTransLoad = dbClientTransLoad(objDBConn, objClientTran)
+        Try
+            dbClientTransLoad = dbClientTransLoad(objDBConn, objClientTran)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
     End Function
@@ -605,8 +625,8 @@ Partial Public Class DataAccess
 
     End Function
     ''' <summary>
-    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is not
-    ''' closed in this method.
+    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is
+    ''' closed before returning.
     ''' </summary>
     Public Shared Function dbClientTransEdit(ByRef objClientTran As clsClientTran) As Boolean
 
@@ -616,9 +636,14 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        dbClientTransEdit = dbClientTransEdit(objDBConn, objClientTran)
+        Try
+            dbClientTransEdit = dbClientTransEdit(objDBConn, objClientTran)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
     End Function
@@ -713,8 +738,8 @@ Partial Public Class DataAccess
     End Function
 
     ''' <summary>
-    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is not
-    ''' closed in this method.
+    ''' Opens a connection with OpenDBConn and hands it to the overload above. The connection is
+    ''' closed before returning.
     ''' </summary>
     Public Shared Function dbBankandCashEntryLoad(ByRef objBankandCashEntry As clsBankAndCashEntry) As Boolean
 
@@ -724,9 +749,14 @@ Partial Public Class DataAccess
 
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        dbBankandCashEntryLoad = dbBankandCashEntryLoad(objDBConn, objBankandCashEntry)
+        Try
+            dbBankandCashEntryLoad = dbBankandCashEntryLoad(objDBConn, objBankandCashEntry)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
     End Function
