@@ -204,6 +204,7 @@ Partial Public Class DataAccess
 
         objDataReader = objAddCmd.ExecuteReader()
 
+        Try
         While objDataReader.Read
 
             objStartUpUpdate = New clsStartUpUpdate
@@ -217,7 +218,7 @@ Partial Public Class DataAccess
             If Not objDataReader.IsDBNull(objDataReader.GetOrdinal("VERSIONNUMBER")) Then
                 objStartUpUpdate.fVersionNumber = CDbl(objDataReader("VERSIONNUMBER"))
             Else
-                objStartUpUpdate.fVersionNumber = CDbl("")
+                objStartUpUpdate.fVersionNumber = 0
             End If
 
             If Not objDataReader.IsDBNull(objDataReader.GetOrdinal("DEPLOYMENTTYPE")) Then
@@ -259,20 +260,20 @@ Partial Public Class DataAccess
             If Not objDataReader.IsDBNull(objDataReader.GetOrdinal("REQUIRERESTART")) Then
                 objStartUpUpdate.bRestartRequired = CBool(objDataReader("REQUIRERESTART"))
             Else
-                objStartUpUpdate.bRestartRequired = CBool("")
+                objStartUpUpdate.bRestartRequired = False
             End If
 
 
             If Not objDataReader.IsDBNull(objDataReader.GetOrdinal("SHOWPROGRESS")) Then
                 objStartUpUpdate.bShowProgress = CBool(objDataReader("SHOWPROGRESS"))
             Else
-                objStartUpUpdate.bShowProgress = CBool("")
+                objStartUpUpdate.bShowProgress = False
             End If
 
             If Not objDataReader.IsDBNull(objDataReader.GetOrdinal("SHOWPROGRESSWIDTH")) Then
                 objStartUpUpdate.lShowProgressWidth = CLng(objDataReader("SHOWPROGRESSWIDTH"))
             Else
-                objStartUpUpdate.lShowProgressWidth = CLng("")
+                objStartUpUpdate.lShowProgressWidth = 0
             End If
 
             ' Every loaded update starts as not applied. dbStartUpUpdateInstalledAdd records only
@@ -296,17 +297,19 @@ Partial Public Class DataAccess
 
         End While
 
+        Finally
         ' The reader is closed before returning because a connection without MARS allows only one
         ' open reader, and later commands on the same connection need it free.
         objDataReader.Close()
         objDataReader = Nothing
+        End Try
 
         Return True
 
     End Function
 
     ''' <summary>
-    ''' Unlike the cash-receipt wrappers, this has no Try block, so exceptions reach the caller.
+    ''' Unlike the cash-receipt wrappers, this catches no exceptions, so they reach the caller.
     ''' </summary>
     Public Shared Function dbStartUpUpdateLoad(ByVal fVersionNumber As Double, ByVal sDeploymentType As String, ByVal sOperationMode As String, ByVal sHostName As String, ByRef objStartUpUpdateList As clsStartUpUpdateList) As Boolean
 
@@ -316,9 +319,14 @@ Partial Public Class DataAccess
         objDBConn = OpenDBConn()
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        bResult = dbStartUpUpdateLoad(objDBConn, fVersionNumber, sDeploymentType, sOperationMode, sHostName, objStartUpUpdateList)
+        Try
+            bResult = dbStartUpUpdateLoad(objDBConn, fVersionNumber, sDeploymentType, sOperationMode, sHostName, objStartUpUpdateList)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
         Return bResult
@@ -369,9 +377,14 @@ Partial Public Class DataAccess
         objDBConn = OpenDBConn()
         If objDBConn Is Nothing Then
             LogError("Database connection not available")
+            Return False
         End If
 
-        bResult = dbStartUpUpdateInstalledAdd(objDBConn, sHostName, objStartUpUpdateList)
+        Try
+            bResult = dbStartUpUpdateInstalledAdd(objDBConn, sHostName, objStartUpUpdateList)
+        Finally
+            objDBConn.Close()
+        End Try
 
 
         Return bResult
@@ -419,7 +432,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        bResult = dbVersionLoad(objDBConn, objVersion)
+        Try
+            bResult = dbVersionLoad(objDBConn, objVersion)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
 
 
         Return bResult
@@ -508,7 +525,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        bResult = dbLawSocietyFormLoad(objDBConn, objLawSocietyForm)
+        Try
+            bResult = dbLawSocietyFormLoad(objDBConn, objLawSocietyForm)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
 
 
         Return bResult
@@ -833,12 +854,14 @@ Partial Public Class DataAccess
 
                 End If
 
+            Else
+                bAddEntry = False
             End If
 
 
 
-            ' Rows merged into an existing CheckBox group are not added again. Every other row
-            ' adds the entry built above.
+            ' Rows merged into an existing CheckBox group, and rows of no known Type, are not
+            ' added. Every other row adds the entry built above.
             If bAddEntry Then
                 objLawSocietyFormEntryList.Add(objLawSocietyFormEntry)
             End If
@@ -866,7 +889,11 @@ Partial Public Class DataAccess
             LogError("Database connection not available")
         End If
 
-        bResult = dbLawSocietyFormEntryLoad(objDBConn, lFormId, objLawSocietyFormEntryList)
+        Try
+            bResult = dbLawSocietyFormEntryLoad(objDBConn, lFormId, objLawSocietyFormEntryList)
+        Finally
+            If objDBConn IsNot Nothing Then objDBConn.Close()
+        End Try
 
 
         Return bResult
