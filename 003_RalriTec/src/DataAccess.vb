@@ -51,7 +51,7 @@ Partial Public Class DataAccess
     End Function
 
     ''' <summary>
-    ''' Opens and closes its own connection for a single check. Any failure returns False and is not
+    ''' Opens and closes its own connection for a single check. Any failure returns False and is
     ''' logged.
     ''' </summary>
     Public Overloads Shared Function dbValidateLogin(ByVal sUsername As String, ByVal sPassword As String) As Boolean
@@ -66,6 +66,7 @@ Partial Public Class DataAccess
         Try
             dbValidateLogin = dbValidateLogin(objDBConn, sUsername, sPassword)
         Catch e As Exception
+            General.LogError(e)
         Finally
             ' Close has its own Try so that a missing connection cannot raise an error out of the
             ' Finally.
@@ -111,6 +112,8 @@ Partial Public Class DataAccess
             reader.Close()
             reader = Nothing
             Return False
+        Finally
+            If Not reader Is Nothing Then reader.Close()
         End Try
     End Function
     ''' <summary>
@@ -241,11 +244,12 @@ Partial Public Class DataAccess
         End If
 
         Try
-            ' Failures here are not logged and return False, the same as a code that is not
+            ' Failures here are logged and return False, the same as a code that is not
             ' unique.
             dbCheckClientCodeUnique = dbCheckClientCodeUnique(objDBConn, sAccountNo)
 
         Catch e As Exception
+            General.LogError(e)
         Finally
             Try
                 objDBConn.Close()
