@@ -89,9 +89,9 @@ Public Class clsDataBackup
         End If
         ' Both keys are 8 characters long. For example, "Initial Catalog=Pribetia;" gives Pribetia.
         nIdx = nIdx + IIf(nIdx > 0, 8, 0)
-        ' A ';' must follow the name. Otherwise the length passed to Substring is negative and the
-        ' exception is raised outside the Try.
+        ' The name ends at the next ';', or at the end of the string when no ';' follows it.
         nIdx2 = sConnectionString.IndexOf(";", nIdx)
+        If nIdx2 < 0 Then nIdx2 = sConnectionString.Length
         sDBName = sConnectionString.Substring(nIdx, nIdx2 - nIdx)
 
         'connect to SQL database
@@ -153,7 +153,7 @@ Public Class clsDataBackup
     Public Function SendBackup(ByVal sComments As String) As Boolean
         ' Counts only the fragments the server accepted during this send.
         lFragmentsSent = 0
-        ' Exceptions are swallowed here, and the function then returns its default value, False.
+        ' Exceptions are stored in sError, and the function returns False.
         Try
 
             ' Every fragment must carry this server-assigned ID. Zero means no ID was issued.
@@ -180,7 +180,8 @@ Public Class clsDataBackup
 
             Return True
         Catch ex As Exception
-
+            sError = ex.Message
+            Return False
         End Try
     End Function
     Private WithEvents objSplitMerge As clsSplitMerge
