@@ -114,7 +114,7 @@ Public Class clsRegistryCheck
                     Dim strDesiredValue As String = sProperty
 
                     If Not String.IsNullOrEmpty(strActualValue) And _
-                       Not String.IsNullOrEmpty(strActualValue) Then
+                       Not String.IsNullOrEmpty(strDesiredValue) Then
 
                         With Me
                             Select Case sOperator
@@ -145,6 +145,8 @@ Public Class clsRegistryCheck
 
             End If
         Catch ex As Exception
+        Finally
+            rkReg.Close()
         End Try
 
         Return blnReturn
