@@ -44,15 +44,17 @@ Public Class clsTimeEntry
         sTimeUnitssplit = ""
         sValueSplit = ""
         sDetailSplit = ""
+        Dim sSep As String = ""
         For Each ti As clsTimeItem In colTimeItems
-            sClientSplit += IIf(sClientSplit <> "", ";", "") & ti.sClient
-            sMatterSplit += IIf(sMatterSplit <> "", ";", "") & ti.sMatter
-            sWorkTypeSplit += IIf(sWorkTypeSplit <> "", ";", "") & ti.sWorkType
-            sRateCodeSplit += IIf(sRateCodeSplit <> "", ";", "") & ti.sRateCode
-            sRateAmountSplit += IIf(sRateAmountSplit <> "", ";", "") & ti.fRateAmount
-            sTimeUnitssplit += IIf(sTimeUnitssplit <> "", ";", "") & ti.fTimeUnits
-            sValueSplit += IIf(sValueSplit <> "", ";", "") & ti.fValue
-            sDetailSplit += IIf(sDetailSplit <> "", ";", "") & ti.sDetail
+            sClientSplit += sSep & ti.sClient
+            sMatterSplit += sSep & ti.sMatter
+            sWorkTypeSplit += sSep & ti.sWorkType
+            sRateCodeSplit += sSep & ti.sRateCode
+            sRateAmountSplit += sSep & ti.fRateAmount
+            sTimeUnitssplit += sSep & ti.fTimeUnits
+            sValueSplit += sSep & ti.fValue
+            sDetailSplit += sSep & ti.sDetail
+            sSep = ";"
         Next
         Return True
     End Function
