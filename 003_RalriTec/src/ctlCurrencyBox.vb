@@ -24,7 +24,7 @@ Public Class ctlCurrencyBox
             ' In nudge-fix mode, a value set from code becomes the reference for the check on
             ' leaving the box. With 100.00, the value 99.98 is accepted and 99.97 is rejected.
             If bNudgeFix Then _NudgeFixValue = value
-            TextBox1.Text = Format(_Value, "#######0.00")
+            TextBox1.Text = _Value.ToString("#######0.00", Globalization.CultureInfo.InvariantCulture)
         End Set
     End Property
 
@@ -36,8 +36,8 @@ Public Class ctlCurrencyBox
     ''' </summary>
     Private Sub objfrmCurrencyConverter_CalcDone(ByVal sForeignCurr As String, ByVal fForeignAmt As Double, ByVal fLocalAmt As Double) Handles objfrmCurrencyConverter.CalcDone
         txtForeignCurr.Text = sForeignCurr
-        txtForeignAmt.Text = Format(fForeignAmt, "######0.00")
-        TextBox1.Text = Format(fLocalAmt, "######0.00")
+        txtForeignAmt.Text = fForeignAmt.ToString("######0.00", Globalization.CultureInfo.InvariantCulture)
+        TextBox1.Text = fLocalAmt.ToString("######0.00", Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Public Property IsReadOnly() As Boolean
@@ -78,7 +78,9 @@ Public Class ctlCurrencyBox
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         If e.KeyChar = Chr(Keys.Enter) Then
             ' Commits the value without reformatting the text or raising BoxLostFocus.
-            _Value = Val(TextBox1.Text)
+            If Not (bNudgeFix AndAlso _NudgeFixValue <> 0 AndAlso Math.Abs(Val(TextBox1.Text) - _NudgeFixValue) > 0.025) Then
+                _Value = Val(TextBox1.Text)
+            End If
         End If
 
         'prevent more than one decimal point
@@ -108,14 +110,14 @@ Public Class ctlCurrencyBox
                 If Math.Abs(Val(TextBox1.Text) - _NudgeFixValue) > 0.025 Then
                     MsgBox("Invalid value")
                     ' Restores the last accepted value and skips BoxLostFocus.
-                    TextBox1.Text = Format(_Value, "######0.00")
+                    TextBox1.Text = _Value.ToString("######0.00", Globalization.CultureInfo.InvariantCulture)
                     Exit Sub
                 End If
             End If
         End If
         ' Val reads a dot as the decimal separator and gives 0 for empty text.
         _Value = Val(TextBox1.Text)
-        TextBox1.Text = Format(_Value, "######0.00")
+        TextBox1.Text = _Value.ToString("######0.00", Globalization.CultureInfo.InvariantCulture)
         RaiseEvent BoxLostFocus()
     End Sub
 
