@@ -89,6 +89,7 @@ Public Class ctlCustomise
     ''' "Code;Name", "True;False" and "80;120".
     ''' </summary>
     Private Function CompileSplitFields() As Boolean
+        If colGridFields Is Nothing Then Return False
         sFieldSplit = ""
         sVisibleSplit = ""
         sWidthSplit = ""
