@@ -1,3 +1,5 @@
+Imports System.Text.RegularExpressions
+
 ''' <summary>
 ''' Shows a dropdown of grid column headers. Choosing one sorts the grid by it, and typing filters
 ''' the grid's BindingSource once typing pauses.
@@ -188,9 +190,9 @@ Public Class ctlFind
 
 
                     Else
-                        ' This is a prefix match. "*" is bracketed so it is matched literally, so
-                        ' "A*B" gives LIKE 'A[*]B%'.
-                        sFilter += cboFindField.Text & " LIKE  '" & txtFindValue.Text.ToString.Replace("*", "[*]").Replace("'", "''") & "%'"
+                        ' This is a prefix match. "*", "%", "[" and "]" are bracketed so they are matched
+                        ' literally, so "A*B" gives LIKE 'A[*]B%'.
+                        sFilter += cboFindField.Text & " LIKE  '" & Regex.Replace(txtFindValue.Text.ToString, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
                     End If
                 End If
                 bindSource = Grid.DataSource
