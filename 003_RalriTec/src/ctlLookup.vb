@@ -351,6 +351,7 @@ Public Class ctlLookup
         Dim ds As DataSet
 
         con = DataAccess.OpenDBConn()
+        Try
         ' Default query, used only when LookupGroup has no case below.
         com = New SqlClient.SqlDataAdapter("select [Code], [Name] from STAFF", con)
         ds = New DataSet
@@ -447,8 +448,11 @@ Public Class ctlLookup
         cboLookup.ValueMember = "CodeField"
         cboLookup.DisplayMember = "DisplayField"
 
-        con.Close()
-        con = Nothing
+        Finally
+            If com IsNot Nothing Then com.Dispose()
+            If con IsNot Nothing Then con.Close()
+            con = Nothing
+        End Try
 
     End Sub
     ''' <summary>
