@@ -39,12 +39,16 @@ Public Class ctlPermissions
         Case "MENUSTRIP"
           With CType(objControl, MenuStrip)
             ' Sub-items are processed even when their top-level item is hidden.
-            For Each objMenuItem In .Items
-              If objMenuItem.Tag <> "" Then
-                objMenuItem.Visible = gobjUser.sPermissions.Contains(CStr(objMenuItem.Tag))
-              End If
-              If objMenuItem.HasDropDownItems Then
-                SetVisibility(objMenuItem)
+            ' Separators and other items that are not menu items are skipped.
+            For Each objTopItem As ToolStripItem In .Items
+              If TypeOf objTopItem Is ToolStripMenuItem Then
+                objMenuItem = CType(objTopItem, ToolStripMenuItem)
+                If objMenuItem.Tag <> "" Then
+                  objMenuItem.Visible = gobjUser.sPermissions.Contains(CStr(objMenuItem.Tag))
+                End If
+                If objMenuItem.HasDropDownItems Then
+                  SetVisibility(objMenuItem)
+                End If
               End If
             Next
           End With
