@@ -58,8 +58,12 @@ Public Class frmAccrual
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' Uses the number last copied by a cell click or a refresh. If nothing was copied, the
-        ' text is empty and Val gives 0.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If Me.grdAccrual.SelectedRows IsNot Nothing AndAlso Me.grdAccrual.SelectedRows.Count > 0 AndAlso Me.grdAccrual.SelectedRows.Item(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = CLng(Val(Me.grdAccrual.SelectedRows.Item(0).Cells("TransNo").Value))
+        Else
+            Exit Sub
+        End If
         objfrmAccrualAdd = New frmAccrualAdd(Val(txtSelectedTransNo.Text), False)
     End Sub
 
