@@ -82,6 +82,7 @@ Public Class frmAnalysisSplit
         Me.Show()
 
         ' Add any initialization after the InitializeComponent() call.
+        mobjSplitAnalysis = New SplitAnalysis
 
     End Sub
 
@@ -150,16 +151,16 @@ Public Class frmAnalysisSplit
     End Sub
 
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
+        ' Rebuilt first so the total checked below and the two split properties hold the latest
+        ' edits, also after a row was deleted, before UpdateControl handlers read them.
+        Me.CompileSplitFields()
+
         ' A 0.01 tolerance keeps rounding noise from blocking a split that matches to the penny.
         If Math.Abs(Me.curTotal.Value - Me.curChecksumTotal.Value) > 0.01 Then
             clsMessage.ShowWarning("Invalid analysis split", "The analysis split total must match with the amount entered on the transaction screen")
             Exit Sub
         End If
 
-
-        ' Rebuilt here so the two split properties hold the latest edits before UpdateControl
-        ' handlers read them.
-        Me.CompileSplitFields()
         Me.Hide()
         RaiseEvent UpdateControl()
     End Sub
