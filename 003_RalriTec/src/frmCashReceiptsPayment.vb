@@ -67,7 +67,7 @@ Public Class frmCashReceiptsPayment
             ' This check only warns. The receipt list still loads afterwards.
             Dim receipts As List(Of clsSaleRecipt) = DataAccess.dbGetUnallocatedSaleRecipts(dteNFromDate.DateValue, dteNToDate.DateValue, msClient, msMatter)
             For Each receipt As clsSaleRecipt In receipts
-                If receipt.Type = "I" And receipt.TotalAmount < 0 Then
+                If receipt.Type = "I" And receipt.TotalAmount < 0 And Math.Abs(receipt.TotalAmount) > Math.Abs(receipt.Allocated) Then
                     MessageBox.Show("Unallocated credit notes exist! It is recommended that you go back and allocate these credit notes before proceeding with cash receipt allocations.", "Credit Notes Allocation!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     ' Exit For keeps this to one warning, however many credit notes match.
                     Exit For
@@ -148,10 +148,14 @@ Public Class frmCashReceiptsPayment
             End If
         Next
         Me.grdCashReceiptsPayment.DataSource = saleRecipts
-        ' Clearing these WithEvents fields unhooks their UpdateGrid handlers. A window opened
-        ' earlier no longer refreshes this list after any refresh.
-        objCashReceiptsAllocate = Nothing
-        objCashReceiptsDeAllocate = Nothing
+        ' Clearing these WithEvents fields unhooks their UpdateGrid handlers. They are cleared
+        ' only once their window is disposed, so an open window keeps refreshing this list.
+        If objCashReceiptsAllocate IsNot Nothing AndAlso objCashReceiptsAllocate.IsDisposed Then
+            objCashReceiptsAllocate = Nothing
+        End If
+        If objCashReceiptsDeAllocate IsNot Nothing AndAlso objCashReceiptsDeAllocate.IsDisposed Then
+            objCashReceiptsDeAllocate = Nothing
+        End If
 
         ' Columns(3) is DATE1 (TRANSDATE), because the grid's column order starts with INVNO,
         ' ACCNO, MATTERNO. The list therefore shows the newest items first.
