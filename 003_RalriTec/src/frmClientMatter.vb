@@ -566,7 +566,7 @@ Public Class frmClientMatter
             If iFirstRow <> 0 Then
                 grdClient.FirstDisplayedScrollingRowIndex = iFirstRow
             End If
-            If iSelectedRow <> 0 Then
+            If iSelectedRow <> 0 AndAlso iSelectedRow < grdClient.Rows.Count Then
                 grdClient.Rows(iSelectedRow).Selected = True
             End If
         End If
@@ -613,7 +613,7 @@ Public Class frmClientMatter
             If iFirstRow <> 0 Then
                 grdMatter.FirstDisplayedScrollingRowIndex = iFirstRow
             End If
-            If iSelectedRow <> 0 Then
+            If iSelectedRow <> 0 AndAlso iSelectedRow < grdMatter.Rows.Count Then
                 grdMatter.Rows(iSelectedRow).Selected = True
             End If
         End If
@@ -699,7 +699,7 @@ Public Class frmClientMatter
         ' AccountNo='AB''C'. The filter stays on the binding source across the fill below.
         MATTERSBindingSource.Filter = "AccountNo='" & txtSelectedClient.Text.Replace("'", "''") & "'"
         MATTERSTableAdapter.ClearBeforeFill = True
-        MATTERSTableAdapter.FillByArchivedStatus(Me.MatterDataSet2.MATTERS, "U")
+        MATTERSTableAdapter.FillByArchivedStatus(Me.MatterDataSet2.MATTERS, If(mbInitDone, cboMatterArchiveStatus.SelectedValue.ToString, "U"))
         txtSelectedMatter.Text = ""
         If grdMatter.SelectedRows IsNot Nothing AndAlso grdMatter.SelectedRows.Count > 0 AndAlso grdMatter.SelectedRows(0) IsNot Nothing Then
             txtSelectedMatter.Text = grdMatter.SelectedRows(0).Cells("MatterNo").Value
