@@ -79,6 +79,12 @@ Public Class frmClientTransaction
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If grdClientTrans.SelectedRows IsNot Nothing AndAlso grdClientTrans.SelectedRows.Count > 0 AndAlso grdClientTrans.SelectedRows(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = grdClientTrans.SelectedRows(0).Cells(0).Value
+        Else
+            Exit Sub
+        End If
         objfrmClientTransactionAdd = New frmClientTransactionAdd(Val(txtSelectedTransNo.Text), False)
     End Sub
 
@@ -97,8 +103,10 @@ Public Class frmClientTransaction
         ' (ClearBeforeFill) and the grid loses both.
         Dim dCurrentScrollingRow As Integer = grdClientTrans.FirstDisplayedScrollingRowIndex
         Dim lSelectedRow As Long
+        Dim oSelectedTransNo As Object = Nothing
         If grdClientTrans.SelectedRows IsNot Nothing AndAlso grdClientTrans.SelectedRows.Count > 0 AndAlso grdClientTrans.SelectedRows(0) IsNot Nothing Then
             lSelectedRow = grdClientTrans.SelectedRows(0).Index
+            oSelectedTransNo = grdClientTrans.SelectedRows(0).Cells(0).Value
         Else
             lSelectedRow = 0
         End If
@@ -113,6 +121,12 @@ Public Class frmClientTransaction
         ' When the index is 0 or nothing was selected, the grid keeps its default selection after
         ' the refill.
         If lSelectedRow > 0 Then
+            For Each oRow As System.Windows.Forms.DataGridViewRow In grdClientTrans.Rows
+                If oSelectedTransNo IsNot Nothing AndAlso Object.Equals(oRow.Cells(0).Value, oSelectedTransNo) Then
+                    lSelectedRow = oRow.Index
+                    Exit For
+                End If
+            Next
             grdClientTrans.FirstDisplayedScrollingRowIndex = dCurrentScrollingRow
             grdClientTrans.Rows(lSelectedRow).Selected = True
         End If
