@@ -9,6 +9,7 @@ Public Class frmClientTransfer
     Private WithEvents objfrmClientTransferMattToMattAdd As frmClientTransferMattToMattAdd
     Private WithEvents objfrmClientTransferClntToOffAdd As frmClientTransferClntToOffAdd
     Private WithEvents objfrmClientTransferCurrToDepAdd As frmClientTransferCurrToDepAdd
+    Private iCurrToDepDirection As Integer
     Private WithEvents objfrmClientTransactionAdd As frmClientTransactionAdd
 
     Public Sub New()
@@ -63,15 +64,23 @@ Public Class frmClientTransfer
 
     Private Sub CurrentToDepositToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrentToDepositToolStripMenuItem.Click
         objfrmClientTransferCurrToDepAdd = New frmClientTransferCurrToDepAdd
+        iCurrToDepDirection = 0
         objfrmClientTransferCurrToDepAdd.LoadForm(0)
     End Sub
 
     Private Sub DepositToCurrentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DepositToCurrentToolStripMenuItem.Click
         objfrmClientTransferCurrToDepAdd = New frmClientTransferCurrToDepAdd
+        iCurrToDepDirection = 1
         objfrmClientTransferCurrToDepAdd.LoadForm(1)
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If Me.grdClientTransfer.SelectedRows IsNot Nothing AndAlso Me.grdClientTransfer.SelectedRows.Count > 0 AndAlso Me.grdClientTransfer.SelectedRows(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = CLng(Val(Me.grdClientTransfer.SelectedRows(0).Cells("TransNo").Value))
+        Else
+            Exit Sub
+        End If
         objfrmClientTransactionAdd = New frmClientTransactionAdd(Val(txtSelectedTransNo.Text), False)
     End Sub
 
@@ -146,9 +155,8 @@ Public Class frmClientTransfer
     Private Sub objfrmClientTransferCurrToDepAdd_OpenAgain() Handles objfrmClientTransferCurrToDepAdd.OpenAgain
         objfrmClientTransferCurrToDepAdd = Nothing
         objfrmClientTransferCurrToDepAdd = New frmClientTransferCurrToDepAdd
-        ' This always reopens with 0, the value the Current to Deposit item uses, whatever
-        ' direction the previous form was loaded with.
-        objfrmClientTransferCurrToDepAdd.LoadForm(0)
+        ' This reopens with the direction the previous form was loaded with.
+        objfrmClientTransferCurrToDepAdd.LoadForm(iCurrToDepDirection)
     End Sub
 
     Private Sub objfrmClientTransferCurrToDepAdd_UpdateGrid() Handles objfrmClientTransferCurrToDepAdd.UpdateGrid
