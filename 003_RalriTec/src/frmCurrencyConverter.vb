@@ -62,8 +62,9 @@ Public Class frmCurrencyConverter
     End Sub
 
     Private Sub TextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.LostFocus
-        ' CLng rounds to a whole number before formatting, so "12.6" is shown as "13.00".
-        TextBox1.Text = Format(CLng(Val(TextBox1.Text)), "######0.00")
+        ' Shows the amount with two decimals and a dot, which Val reads back, so "12.6" is shown
+        ' as "12.60" in any culture.
+        TextBox1.Text = Val(TextBox1.Text).ToString("######0.00", Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
