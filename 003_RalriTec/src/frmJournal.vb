@@ -34,7 +34,12 @@ Public Class frmJournal
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
 
-        ' Val gives 0 when no row has been clicked yet.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If Me.grdJournal.SelectedRows IsNot Nothing AndAlso Me.grdJournal.SelectedRows.Count > 0 AndAlso Me.grdJournal.SelectedRows(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = Me.grdJournal.SelectedRows(0).Cells("TransID").Value
+        Else
+            Exit Sub
+        End If
         objfrmJournalAdd = New frmJournalAdd(Val(txtSelectedTransNo.Text), False)
 
     End Sub
@@ -69,8 +74,10 @@ Public Class frmJournal
         ' the grid loses both.
         Dim lngFirstDispRow As Long = grdJournal.FirstDisplayedScrollingRowIndex
         Dim lngSelectedRow As Long
+        Dim objSelectedTransID As Object = Nothing
         If Me.grdJournal.SelectedRows IsNot Nothing AndAlso Me.grdJournal.SelectedRows.Count > 0 AndAlso Me.grdJournal.SelectedRows(0) IsNot Nothing Then
             lngSelectedRow = Me.grdJournal.SelectedRows(0).Index
+            objSelectedTransID = Me.grdJournal.SelectedRows(0).Cells("TransID").Value
         End If
 
 
@@ -82,15 +89,20 @@ Public Class frmJournal
         ' of interest at the top of the screen.
         grdJournal.Sort(grdJournal.Columns(0), ListSortDirection.Descending)
 
-        ' A Long used as a condition is False at zero, so nothing is restored when the top row was
-        ' first.
-        If lngFirstDispRow Then
+        ' Only a positive index is restored, so nothing is restored when the top row was
+        ' first or the grid was empty.
+        If lngFirstDispRow > 0 Then
             grdJournal.FirstDisplayedScrollingRowIndex = lngFirstDispRow
         End If
-        ' Restores by row position, not TransID, so after refill and sort this row may hold
-        ' another journal.
-        If lngSelectedRow Then
-            grdJournal.Rows.Item(lngSelectedRow).Selected = True
+        ' Restores by TransID, not row position, so the same journal stays selected after
+        ' refill and sort. A top-row selection is left to the grid, which selects the newest.
+        If lngSelectedRow > 0 Then
+            For Each objRow As System.Windows.Forms.DataGridViewRow In grdJournal.Rows
+                If Object.Equals(objRow.Cells("TransID").Value, objSelectedTransID) Then
+                    objRow.Selected = True
+                    Exit For
+                End If
+            Next
         End If
 
         objfrmJournalAdd = Nothing
