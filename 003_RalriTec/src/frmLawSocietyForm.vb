@@ -569,6 +569,8 @@ Public Class frmLawSocietyForm
             ' Remove the label and textbox from the label and text box collections
             udtLawSocietyFormEntryExtra.LabelExtra.Remove(ctlLabel)
             udtLawSocietyFormEntryExtra.TextBoxExtra.Remove(ctlTextBox)
+            ctlLabel.Dispose()
+            ctlTextBox.Dispose()
 
             PositionAllControls()
         End If
@@ -614,6 +616,7 @@ Public Class frmLawSocietyForm
                 ' Remove the button from the panel
                 pnlEntries.Controls.Remove(ctlBtn)
                 udtLawSocietyFormEntryCheckBoxItem.ButtonShowForm = Nothing
+                ctlBtn.Dispose()
 
             End If
 
@@ -996,8 +999,13 @@ Public Class frmLawSocietyForm
             ' Runs on success, on error and after the in-use exit. The document is closed after
             ' Save, or without saving if an error came first.
             If doc IsNot Nothing Then
-                ' Close the Word document
-                doc.Close()
+                Try
+                    ' Close the Word document; False (wdDoNotSaveChanges) keeps Word from asking
+                    ' about changes an error left unsaved
+                    doc.Close(False)
+                Catch
+                    ' Word is still quit below
+                End Try
                 doc = Nothing
             End If
 
