@@ -119,7 +119,7 @@ Public Class frmLedgerCard
         Me.Cursor = Cursors.WaitCursor
 
         ' Make sure the format is valid
-        If Not "123".Contains(sFormat) Then
+        If sFormat Is Nothing OrElse sFormat.Length <> 1 OrElse Not "123".Contains(sFormat) Then
             sFormat = "1"
         End If
 
@@ -206,7 +206,9 @@ Public Class frmLedgerCard
     Private Sub txtClient_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtClient.TextChanged
 
         bBlockWarnClient = False
+        Dim iCaret As Integer = txtClient.SelectionStart
         txtClient.Text = txtClient.Text.ToUpper
+        txtClient.SelectionStart = iCaret
 
         ' Client and matter entry are exclusive: clearing the client empties and re-enables the
         ' matter box, any client text disables it.
