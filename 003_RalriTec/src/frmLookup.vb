@@ -315,6 +315,7 @@ Public Class frmLookup
                 pnlStaff.Enabled = True
                 txtStaffCode.Text = ""
                 txtStaffName.Text = ""
+                txtStaffComments.Text = ""
                 curStaffRate1.Value = 0
                 curStaffRate2.Value = 0
                 curStaffCost.Value = 0
@@ -412,7 +413,7 @@ Public Class frmLookup
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_THIRDPARTY
                         sTableName = "THIRDPARTY"
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_WORKTYPE
-                        sTableName = "WORKTYPE"
+                        sTableName = "WORKTYPES"
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_CLIENTBANK
                         sTableName = "BANK"
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_POSTINGDETAIL
