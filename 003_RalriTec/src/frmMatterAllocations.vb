@@ -118,6 +118,8 @@ Public Class frmMatterAllocations
         Dim bRes As Boolean
         Dim sMsg As String
 
+        If colAllocationItems Is Nothing Then Exit Sub
+
         ' Totals are recalculated from the current items before they are checked.
         RefreshTots()
 
