@@ -1,7 +1,7 @@
 Public Class frmNominalBudget
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim bOK As Boolean
+        Dim bOK As Boolean = True
         Try
             ' Cell indexes follow the designer's column order: 0 Code, 1 Description, 2 Last year,
             ' 3 Budget, 4 to 15 the months. Reordering columns shifts them.
@@ -23,9 +23,13 @@ Public Class frmNominalBudget
                 oNominal.fMonth12 = oRow.Cells(15).Value
                 ' An exception ends the loop; budgets already passed to SaveBudget are not undone
                 ' here.
-                bOK = oNominal.SaveBudget
+                If Not oNominal.SaveBudget Then bOK = False
             Next
-            clsMessage.ShowInfo("Action successful", "The budget was saved")
+            If bOK Then
+                clsMessage.ShowInfo("Action successful", "The budget was saved")
+            Else
+                clsMessage.ShowWarning("Action failed", "Budget was not saved successfully")
+            End If
         Catch ex As Exception
             clsMessage.ShowWarning("Action failed", "Budget was not saved successfully")
         End Try
