@@ -357,7 +357,7 @@ Partial Class frmPurchasePayment
         '
         'btnAllocate
         '
-        Me.btnAllocate.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnAllocate.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnAllocate.Location = New System.Drawing.Point(22, 544)
         Me.btnAllocate.Name = "btnAllocate"
         Me.btnAllocate.Size = New System.Drawing.Size(75, 23)
