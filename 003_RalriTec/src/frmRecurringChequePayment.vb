@@ -71,9 +71,13 @@ Public Class frmRecurringChequePayment
         'calc and then fill grid
         Dim booResult As Boolean
 
-        ' The result is not checked, so the grid is refilled even when the calculation fails.
+        ' The grid is refilled only when the calculation succeeds.
         booResult = DataAccess.dbCalcRecurringChequePaymentsDue()
-        Me.RECURRINGCASHDUETableAdapter.Fill(Me.DsRECURRINGCASHDUE.RECURRINGCASHDUE)
+        If booResult = True Then
+            Me.RECURRINGCASHDUETableAdapter.Fill(Me.DsRECURRINGCASHDUE.RECURRINGCASHDUE)
+        Else
+            clsMessage.ShowWarning("Action failed", "Cheque payments due could not be calculated")
+        End If
 
         Me.Cursor = Cursors.Default
     End Sub
