@@ -428,6 +428,7 @@ Partial Public Class frmReports
             End If
 
             If blnReportOK = False Then
+                Me.Cursor = Cursors.Default
                 Call clsMessage.ShowError("Action failed", "Report preprocessing did not complete successfully.")
                 Exit Sub
             End If
@@ -458,6 +459,7 @@ Partial Public Class frmReports
             rdsLedgerCard.ShowLedger()
             rdsLedgerCard = Nothing
             rfsReportFileSelection = Nothing
+            Me.Cursor = Cursors.Default
 
             Exit Sub
         End If
