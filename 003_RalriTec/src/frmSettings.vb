@@ -340,7 +340,7 @@ Public Class frmSettings
     End Sub
 
     Private Sub txtLinkStatus_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtLinkStatus.KeyPress
-        If e.KeyChar <> "1" And e.KeyChar > "2" And e.KeyChar <> Chr(8) Then e.Handled = True
+        If (e.KeyChar < "0" Or e.KeyChar > "2") And e.KeyChar <> Chr(8) Then e.Handled = True
     End Sub
 
     Private Sub btnClientDetailsRemove_Click(sender As Object, e As EventArgs) Handles btnClientDetailsRemove.Click
