@@ -51,10 +51,15 @@ Public Class frmStartup
                 .Verb = "runas"
             End With
 
-            proc = Process.Start(procStartInfo)
+            Try
+                proc = Process.Start(procStartInfo)
+            Catch ex As System.ComponentModel.Win32Exception
+                ' Elevation was refused; no new process was started.
+            End Try
 
             'End the prelauncher process
             Application.ExitThread()
+            Exit Sub
         End If
 
         ' Check that the remote server has a current release
@@ -89,6 +94,7 @@ Public Class frmStartup
 
             ' Relaunch the application. We have completed the sequence's startup updates.
             Application.Restart()
+            Exit Sub
 
         End If
 
@@ -238,7 +244,7 @@ Public Class frmStartup
             Dim sSourceFile As String
             Dim sDestinationFile As String
 
-            sSourceFile = sMaster & "PrinoLin.exe"
+            sSourceFile = Path.Combine(sMaster, "PrinoLin.exe")
             sDestinationFile = Application.StartupPath & "\PrinoLin.exe"
             Dim dMasterUpdated As DateTime = My.Computer.FileSystem.GetFileInfo(sSourceFile).LastWriteTimeUtc
             Dim dClientUpdated As DateTime = My.Computer.FileSystem.GetFileInfo(sDestinationFile).LastWriteTimeUtc
