@@ -71,7 +71,9 @@ Public Class frmSupplier
     Private Sub grdSupplier_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdSupplier.CellClick
         ' Cells(0) is the Code column. Reordering the grid columns changes what is read here, in
         ' Delete and in RefreshSuppliers.
-        txtSelectedCode.Text = grdSupplier.SelectedRows(0).Cells(0).Value
+        If grdSupplier.SelectedRows.Count > 0 Then
+            txtSelectedCode.Text = grdSupplier.SelectedRows(0).Cells(0).Value
+        End If
     End Sub
 
 
@@ -149,6 +151,11 @@ Public Class frmSupplier
         ' library path stops here too.
         If strReportLibrary = Nothing Then
             clsMessage.ShowError("An unexpected error has been encountered", "Cannot find Reports Library")
+            Exit Sub
+        End If
+
+        If grdSupplier.SelectedRows.Count = 0 Then
+            clsMessage.ShowWarning("Invalid supplier", "Please select the supplier to print")
             Exit Sub
         End If
 
