@@ -42,12 +42,16 @@ Public Class frmSupport
 
         End If
 
-        Timer1.Enabled = True
+        Timer1.Enabled = Me.Visible
 
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Hide()
+    End Sub
+
+    Private Sub frmSupport_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        Timer1.Enabled = Me.Visible
     End Sub
 
     Private Sub frmSupport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
