@@ -44,7 +44,7 @@ Public Class frmUsers
     End Sub
 
     Private Sub grdUserGroups_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdUserGroups.CellClick
-        If grdUserGroups.SelectedRows IsNot Nothing Then
+        If grdUserGroups.SelectedRows.Count > 0 Then
             Me.USERSTableAdapter.Fill(Me.DsUsersNew.USERS, Val(CStr(grdUserGroups.SelectedRows(0).Cells("ID").Value)))
         End If
 
