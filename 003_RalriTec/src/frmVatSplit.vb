@@ -75,6 +75,7 @@ Public Class frmVatSplit
 
         ' Add any initialization after the InitializeComponent() call.
         Me.Show()
+        mobjSplitVat = New SplitVat()
 
     End Sub
     Public Sub AddLookupValueToSplitGrid()
@@ -140,10 +141,10 @@ Public Class frmVatSplit
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
 
         'accept and raise event to pass data back to caller form
+        CompileSplitFields()
         If curTotal.Value <> curChecksumTotal.Value Then
             clsMessage.ShowWarning("Invalid amount split", "Total of vat split does not match with checksum total.")
         Else
-            CompileSplitFields()
             ' Hidden rather than closed, so the caller's UpdateControl handler can still read
             ' VatCodeSplit and AmountSplit.
             Me.Hide()
