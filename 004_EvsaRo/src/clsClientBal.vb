@@ -71,9 +71,9 @@ Public Class clsClientBal
         End If
 
         sFormat = dbGetSettingString("LEDGERCARDFORMAT")
-        ' sFormat picks the file ledgermatter<sFormat>.rpt. A setting not found inside "123" falls
-        ' back to 1.
-        If Not ("123").Contains(sFormat) Then sFormat = "1"
+        ' sFormat picks the file ledgermatter<sFormat>.rpt. A setting other than a single 1, 2 or 3
+        ' falls back to 1.
+        If Len(sFormat) <> 1 OrElse Not ("123").Contains(sFormat) Then sFormat = "1"
 
         Try
             ' The client-ledger-only view always uses format 1. It passes FromDate only when an
