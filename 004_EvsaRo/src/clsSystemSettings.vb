@@ -32,7 +32,7 @@ Public Class clsSystemSetting
         End Get
 
         Set(value As Double)
-            Me.psCurrentValue = value
+            Me.psCurrentValue = value.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
         End Set
     End Property
