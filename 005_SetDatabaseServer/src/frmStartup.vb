@@ -12,7 +12,7 @@ Public Class frmStartup
         Try
             Dim directoryInfo As New DirectoryInfo(sPath)
             Dim directorySecurity As New DirectorySecurity(sPath, AccessControlSections.Access)
-            directorySecurity.AddAccessRule(New FileSystemAccessRule(New System.Security.Principal.SecurityIdentifier(System.Security.Principal.WellKnownSidType.BuiltinUsersSid, Nothing), FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
+            directorySecurity.AddAccessRule(New FileSystemAccessRule(New System.Security.Principal.SecurityIdentifier(System.Security.Principal.WellKnownSidType.BuiltinUsersSid, Nothing), FileSystemRights.ReadAndExecute, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
             directoryInfo.SetAccessControl(directorySecurity)
             directorySecurity = Nothing
             directoryInfo = Nothing
@@ -42,7 +42,7 @@ Public Class frmStartup
             txtAttachDBFileName.Text = Nothing
         End If
 
-        chkIntegratedSecurity.Checked = IIf(sIntegSecurity.ToUpper = "TRUE", True, False)
+        chkIntegratedSecurity.Checked = (sIntegSecurity IsNot Nothing AndAlso sIntegSecurity.ToUpper = "TRUE")
     End Function
 
     Public Function GetConnectionStringValue(ByVal sKey As String) As String
@@ -103,6 +103,14 @@ Public Class frmStartup
             bSuccess = SetConnectionStringValue("AttachDBFilename", txtAttachDBFileName.Text)
         Else
             bSuccess = SetConnectionStringValue("AttachDBFilename", Nothing)
+        End If
+
+        Dim sIntegSecurity As String = GetConnectionStringValue("Integrated Security")
+        If sIntegSecurity <> Nothing Then
+            bSuccess = SetConnectionStringValue("Integrated Security", sIntegSecurity.ToLower())
+        End If
+        If Not sConnectionString.EndsWith(";") Then
+            sConnectionString &= ";"
         End If
 
         If chkIntegratedSecurity.Checked = True Then
