@@ -464,8 +464,7 @@ Partial Public Class DataAccess
         Command.Parameters.Add(New SqlParameter("@OutlaysAmount", SqlDbType.Money)).Value = objCashReceived.fOutlaysAmount
         Command.Parameters.Add(New SqlParameter("@DiscountAmount", SqlDbType.Money)).Value = objCashReceived.fDiscountAmount
         Command.Parameters.Add(New SqlParameter("@ForeignCurr", SqlDbType.NVarChar)).Value = objCashReceived.sForeignCurr
-        ' Here the foreign amount is sent as Money, held to four decimal places.
-        Command.Parameters.Add(New SqlParameter("@ForeignAmt", SqlDbType.Money)).Value = objCashReceived.fForeignAmt
+        Command.Parameters.Add(New SqlParameter("@ForeignAmt", SqlDbType.Float)).Value = objCashReceived.fForeignAmt
 
         lRes = CLng(Command.ExecuteScalar())
 
