@@ -252,7 +252,7 @@ Public Module General
         ' Version.Parse throws if the file has no FileVersion or it is malformed.
         app_version = Version.Parse(sApplicationversion)
 
-        ReturnVal = System.Double.Parse(app_version.Major & "." & app_version.Minor)
+        ReturnVal = System.Double.Parse(app_version.Major & "." & app_version.Minor, System.Globalization.CultureInfo.InvariantCulture)
 
         Return ReturnVal
 
