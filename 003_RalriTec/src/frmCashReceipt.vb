@@ -34,7 +34,12 @@ Public Class frmCashReceipt
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' Val gives 0 for empty text, so with no row chosen the entry number is 0.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If Not grdCashReceipt.SelectedRows Is Nothing AndAlso grdCashReceipt.SelectedRows.Count > 0 AndAlso Not grdCashReceipt.SelectedRows(0) Is Nothing Then
+            txtSelectedTransNo.Text = CStr(grdCashReceipt.SelectedRows(0).Cells(0).Value)
+        Else
+            Exit Sub
+        End If
         Dim lngCashBookEntryNo As Long = CLng(Val(txtSelectedTransNo.Text))
         If dbCheckBankandCashEntryIsSplit(lngCashBookEntryNo) = True Then
             Call clsMessage.ShowWarning("Edit not allowed here", "This cash receipt is split and cannot be edited")
@@ -80,9 +85,11 @@ Public Class frmCashReceipt
 
         Dim intFirstRow As Integer = grdCashReceipt.FirstDisplayedScrollingRowIndex
         Dim lngSelectedRow As Long
+        Dim objSelectedTransNo As Object = Nothing
 
         If Not grdCashReceipt.SelectedRows Is Nothing AndAlso grdCashReceipt.SelectedRows.Count > 0 AndAlso Not grdCashReceipt.SelectedRows(0) Is Nothing Then
             lngSelectedRow = grdCashReceipt.SelectedRows(0).Index
+            objSelectedTransNo = grdCashReceipt.SelectedRows(0).Cells(0).Value
         Else
             lngSelectedRow = 0
         End If
@@ -90,14 +97,20 @@ Public Class frmCashReceipt
         ' Refresh the form
         VwCashReceiptTableAdapter.Fill(CashReceiptDataSet1.vwCashReceipt)
 
-        ' Number descending is reapplied after Fill. The row is restored by position, not by its
-        ' Number.
+        ' Number descending is reapplied after Fill. The row is restored by its Number, as a new
+        ' receipt at the top moves the others down.
         grdCashReceipt.Sort(grdCashReceipt.Columns(0), System.ComponentModel.ListSortDirection.Descending)
 
         'Scroll the grid to the original row
         If lngSelectedRow > 0 Then
             ' Row 0 is also the value used when nothing was selected, so restoring only runs for a
             ' later row. Scrolling comes first so that selecting does not scroll again.
+            For Each objRow As DataGridViewRow In grdCashReceipt.Rows
+                If Object.Equals(objRow.Cells(0).Value, objSelectedTransNo) Then
+                    lngSelectedRow = objRow.Index
+                    Exit For
+                End If
+            Next
             grdCashReceipt.FirstDisplayedScrollingRowIndex = intFirstRow
             grdCashReceipt.Rows(CInt(lngSelectedRow)).Selected = True
         End If
