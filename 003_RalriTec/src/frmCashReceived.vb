@@ -60,8 +60,12 @@ Public Class frmCashReceived
         objfrmCashReceivedAdd = New frmCashReceivedAdd(CLng(Val(txtSelectedTransNo.Text)), True)
     End Function
     Private Sub btnEdit_Click(sender As System.Object, e As System.EventArgs) Handles btnEdit.Click
-        ' Uses whatever number was last copied into the box, unlike doView, which reads the
-        ' selected row first.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If grdCashReceived.SelectedRows IsNot Nothing AndAlso grdCashReceived.SelectedRows.Count > 0 AndAlso grdCashReceived.SelectedRows(0) IsNot Nothing Then
+            txtSelectedTransNo.Text = CStr(CLng(Val(grdCashReceived.SelectedRows(0).Cells("TransNo").Value)))
+        Else
+            Exit Sub
+        End If
         objfrmCashReceivedAdd = New frmCashReceivedAdd(CLng(Val(txtSelectedTransNo.Text)), False)
     End Sub
 
