@@ -33,8 +33,12 @@ Partial Public Class frmChequePayment
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Dim lngTransNo As Long
-        ' Val returns 0 for empty or non-numeric text, so the transaction number is 0 until a row
-        ' has been clicked.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If Not grdChequePayment.SelectedRows Is Nothing AndAlso grdChequePayment.SelectedRows.Count > 0 AndAlso Not grdChequePayment.SelectedRows(0) Is Nothing Then
+            txtSelectedTransNo.Text = CStr(grdChequePayment.SelectedRows(0).Cells(0).Value)
+        Else
+            Exit Sub
+        End If
         lngTransNo = Val(txtSelectedTransNo.Text)
 
         If DataAccess.dbCheckBankandCashEntryIsSplit(lngTransNo) Then
@@ -80,22 +84,30 @@ Partial Public Class frmChequePayment
         ' Fill resets the scroll position, so the first visible row is captured before reloading.
         lngIndex = grdChequePayment.FirstDisplayedScrollingRowIndex
         Dim lngRowIndex As Long
+        Dim objSelectedTransNo As Object = Nothing
 
         If Not grdChequePayment.SelectedRows Is Nothing AndAlso grdChequePayment.SelectedRows.Count > 0 AndAlso Not grdChequePayment.SelectedRows(0) Is Nothing Then
             lngRowIndex = grdChequePayment.SelectedRows(0).Index
+            objSelectedTransNo = grdChequePayment.SelectedRows(0).Cells(0).Value
         Else
             lngRowIndex = 0
         End If
 
         ' ClearBeforeFill is set, so this replaces the rows rather than appending to them. The
-        ' descending sort on column 0 is reapplied so the saved row index refers to the same
-        ' ordering as before.
+        ' descending sort on column 0 is reapplied, and the selected row is found again by its
+        ' number, as a new payment at the top moves the others down.
         VwChequePaymentTableAdapter.Fill(ChequePaymentDataSet1.vwChequePayment)
         grdChequePayment.Sort(grdChequePayment.Columns(0), System.ComponentModel.ListSortDirection.Descending)
 
         ' Row 0 is not reselected explicitly; it is left to the grid's default selection after the
         ' reload.
         If lngRowIndex > 0 Then
+            For Each objRow As DataGridViewRow In grdChequePayment.Rows
+                If Object.Equals(objRow.Cells(0).Value, objSelectedTransNo) Then
+                    lngRowIndex = objRow.Index
+                    Exit For
+                End If
+            Next
             grdChequePayment.FirstDisplayedScrollingRowIndex = lngIndex
             grdChequePayment.Rows(lngRowIndex).Selected = True
 
