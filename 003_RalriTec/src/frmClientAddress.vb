@@ -105,7 +105,7 @@ Public Class frmClientAddress
                 End If
 
             Catch ex As Exception
-                ' Failures are only logged; the user gets no message.
+                ' LogError records the failure and shows it to the user as "Action failed".
                 General.LogError(ex)
             End Try
         End If
