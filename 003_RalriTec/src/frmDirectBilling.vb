@@ -47,7 +47,12 @@ Public Class frmDirectBilling
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' Val yields 0 when no row has been picked and the box is empty.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If Me.grdDirectBilling.SelectedRows IsNot Nothing AndAlso Me.grdDirectBilling.SelectedRows.Count > 0 AndAlso Me.grdDirectBilling.SelectedRows(0) IsNot Nothing Then
+            Me.txtSelectedTransNo.Text = Me.grdDirectBilling.SelectedRows(0).Cells(0).Value
+        Else
+            Exit Sub
+        End If
         Me.objfrmDirectBillingAdd = New RalriTec.frmDirectBillngAdd(
             Val(txtSelectedTransNo.Text), False)
     End Sub
