@@ -38,8 +38,12 @@ Partial Public Class frmPurchaseInvoice
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' With no row clicked the text is empty, so Val gives 0 and the add form gets transaction
-        ' number 0.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If grdPurchaseInvoice.SelectedRows.Count > 0 Then
+            txtSelectedTransNo.Text = CStr(grdPurchaseInvoice.SelectedRows(0).Cells(0).Value)
+        Else
+            Exit Sub
+        End If
         objfrmPurchaseInvoiceAdd = New frmPurchaseInvoiceAdd(CLng(Val(txtSelectedTransNo.Text)), False)
     End Sub
 
