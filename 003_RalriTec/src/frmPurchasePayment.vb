@@ -29,7 +29,12 @@ Partial Public Class frmPurchasePayment
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' Val of an empty box gives 0, so Edit with no row picked passes number 0.
+        ' Copies the number of the row selected now. If no row is selected, nothing is opened.
+        If grdPurchasePayment.SelectedRows.Count > 0 Then
+            txtSelectedTransNo.Text = grdPurchasePayment.SelectedRows(0).Cells(0).Value
+        Else
+            Exit Sub
+        End If
         objfrmPurchasePaymentAdd = New frmPurchasePaymentAdd(Val(txtSelectedTransNo.Text), False)
 
     End Sub
