@@ -43,7 +43,11 @@ Public Class frmRecurringJournal
         Me.Cursor = Cursors.WaitCursor
         ' The due list is recalculated on the server first, so the fill below must come after it.
         Dim blnCreated As Boolean = DataAccess.dbCalcRecurringJournalsDue()
-        Me.RECURRINGJOURNALDUETableAdapter.Fill(Me.DsRecurringJournalDue.RECURRINGJOURNALDUE)
+        If blnCreated Then
+            Me.RECURRINGJOURNALDUETableAdapter.Fill(Me.DsRecurringJournalDue.RECURRINGJOURNALDUE)
+        Else
+            clsMessage.ShowWarning("Action failed", "Journals due could not be calculated")
+        End If
         Me.Cursor = Cursors.Default
     End Sub
 
