@@ -84,7 +84,11 @@ Public Class frmRecurringPurchaseInvoice
         ' The calculation must run before the fill so the grid shows freshly computed due rows.
         Dim result As Boolean = DataAccess.dbCalcRecurringPurchaseInvsDue
 
-        Me.RECURRINGPURCHASESDUETableAdapter.Fill(Me.DsRecurringPurchaseInvsPending.RECURRINGPURCHASESDUE)
+        If result Then
+            Me.RECURRINGPURCHASESDUETableAdapter.Fill(Me.DsRecurringPurchaseInvsPending.RECURRINGPURCHASESDUE)
+        Else
+            clsMessage.ShowWarning("Action failed", "Invoices due could not be calculated")
+        End If
 
         Me.Cursor = Cursors.Default
 
