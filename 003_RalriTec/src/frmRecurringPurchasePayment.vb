@@ -54,7 +54,11 @@ Public Class frmRecurringPurchasePayment
         ' The due list is recalculated before the refill so the pending grid reads freshly
         ' computed rows.
         Dim bResult As Boolean = DataAccess.dbCalcRecurringPurchasePaysDue()
-        Me.RECURRINGPURCHASESDUETableAdapter.Fill(Me.DsRecurringPurchasePaysPending.RECURRINGPURCHASESDUE)
+        If bResult Then
+            Me.RECURRINGPURCHASESDUETableAdapter.Fill(Me.DsRecurringPurchasePaysPending.RECURRINGPURCHASESDUE)
+        Else
+            clsMessage.ShowWarning("Action failed", "Payments due could not be calculated")
+        End If
 
         Me.Cursor = Cursors.Default
 
