@@ -143,6 +143,16 @@ Public Class PurchasesTests
         Dim objLoaded As New clsPurchaseInvoice(objInvoice.lTransNo)
         Assert.True(objLoaded.bAnalysisIsSplit)
         Assert.Equal("400;410", objLoaded.sAnalysisCodeSplit)
+
+        ' The VAT split window refuses a split that no longer adds up once a row is deleted.
+        Using objMessages As New Messages, frm As New frmVatSplit(300, "S;Z", "158.7;141.3")
+            Dim bAccepted As Boolean
+            AddHandler frm.UpdateControl, Sub() bAccepted = True
+            CType(CType(frm.Controls.Find("grdSplitVat", True)(0), DataGridView).Rows(1).DataBoundItem, DataRowView).Delete()
+            CType(frm.Controls.Find("btnAccept", True)(0), Button).PerformClick()
+            Assert.False(bAccepted)
+            Assert.Contains("Total of vat split does not match with checksum total.", objMessages.Shown)
+        End Using
     End Sub
 
     <Fact>
@@ -254,6 +264,16 @@ Public Class PurchasesTests
         objEntry.fControlTimeUnits = 1.5
         Assert.True(objEntry.Save())
         Assert.Equal(180D, CDec(Scalar("SELECT Value FROM `TIME` WHERE AccNo = @p0 AND Matter = @p1", sClient, sMatter)))
+
+        ' An item with no detail keeps its place: the next item's detail stays with that item.
+        objEntry = New clsTimeEntry With {.dTrans = Date.Today, .sRef = "T2", .sStaff = "ADM", .sPostedby = "ADMIN", .fControlTimeUnits = 1.5}
+        For Each fUnits As Double In {1, 0.5}
+            objEntry.colTimeItems.Add(New clsTimeItem With {.sClient = sClient, .sMatter = sMatter, .sWorkType = "ATT", .sRateCode = "1",
+                                      .fRateAmount = 120, .fTimeUnits = fUnits, .fValue = 120 * fUnits, .sDetail = If(fUnits = 1, "", "Letter")})
+        Next
+        Assert.True(objEntry.Save())
+        Assert.Equal("Letter", Scalar("SELECT Detail FROM `TIME` WHERE AccNo = @p0 AND Units = 0.5", sClient))
+        Assert.Equal("", Scalar("SELECT COALESCE(Detail, '') FROM `TIME` WHERE AccNo = @p0 AND Units = 1", sClient))
     End Sub
 
 End Class

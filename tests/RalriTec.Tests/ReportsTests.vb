@@ -244,6 +244,19 @@ Public Class ReportsTests
         Assert.Equal(3800D, Num(objRow("Balance")))
     End Sub
 
+    'Matters owing office money while holding client money, for the fee earner chosen on the screen.
+    <Fact>
+    Public Sub MatterDrCrKeepsToTheChosenFeeEarner()
+        Bill(New Date(2001, 4, 5), 100)
+        ClientMoney(New Date(2001, 4, 9), "R", 500)
+        Dim objParams = Prep(frmReports.enumREPORTPREPROCESS.enumREPORTPREPROCESS_MATTERDRCR, New Date(1900, 1, 1), New Date(2001, 4, 30))
+        For Each sFeeEarner As String In {"ADM", "XYZ"}
+            objParams.sFeeEarner = sFeeEarner
+            Assert.True(DataAccess.dbReportPrep(objParams))
+            Assert.Equal(If(sFeeEarner = "ADM", 1, 0), Rows("matterdrcr").Where(Function(r) r("Client") = sClient).Count)
+        Next
+    End Sub
+
     'Ledger card: the matter's entries in date order with the office and client balances running;
     'the client-ledger-only card starts from an opening balance.
     <Fact>
