@@ -590,7 +590,7 @@ Partial Public Class frmReports
         rfsReportFileSelection.lFromTransNo = objReportParameters.lFromTransNo
         rfsReportFileSelection.lToTransNo = objReportParameters.lToTransNo
 
-        '#12197 Set CutOffLimit for Report
+        'Set CutOffLimit for Report
         rfsReportFileSelection.bShowCutOffLimit = objReportParameters.bShowCutoffLimit
         rfsReportFileSelection.fCutOffLimit = objReportParameters.fCutoffLimit
 

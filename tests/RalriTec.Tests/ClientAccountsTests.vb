@@ -1,7 +1,7 @@
 Imports RalriTec
 Imports Xunit
 
-'Accounts > Client Accounts and Accounts > Bank and Cash Entries (issue 7): client transactions,
+'Accounts > Client Accounts and Accounts > Bank and Cash Entries: client transactions,
 'transfers, reconciliations, cheque payments, cash receipts, lodgements and recurring cheque
 'payments, through the program's classes and DataAccess against the database.
 Public Class ClientAccountsTests

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports RalriTec
 Imports Xunit
 
-'Client > Clients, Client > Ledger Card (issue 5): clients and matters, their archive status,
+'Client > Clients, Client > Ledger Card: clients and matters, their archive status,
 'matter transfer, alternative addresses, extra detail fields, matter allocations and the ledger
 'card data, through clsClient / clsMatter / clsClientAddress and DataAccess against the database.
 Public Class ClientsTests

@@ -1,7 +1,7 @@
 Imports RalriTec
 Imports Xunit
 
-'The start and the login (issue 4): the login check, the code's own 30-day demo licence at the first
+'The start and the login: the login check, the code's own 30-day demo licence at the first
 'start and the version check, through frmStartup, clsLicence, clsVersion and DataAccess against the
 'database.
 Public Class LoginTests

@@ -1,7 +1,7 @@
 Imports RalriTec
 Imports Xunit
 
-'Accounts > Nominal Ledger and Utilities > Nominal Check (issue 8): nominal accounts and budgets,
+'Accounts > Nominal Ledger and Utilities > Nominal Check: nominal accounts and budgets,
 'journals, accruals and prepayments, recurring journals, the nominal check, through the program's
 'classes and DataAccess against the database.
 Public Class NominalTests

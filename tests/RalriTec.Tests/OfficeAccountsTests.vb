@@ -1,7 +1,7 @@
 Imports RalriTec
 Imports Xunit
 
-'Accounts > Office Accounts (issue 6): disbursements, linked disbursements, direct billing, cash
+'Accounts > Office Accounts: disbursements, linked disbursements, direct billing, cash
 'received, sale allocations, proforma billing and proforma cash received, through the program's
 'classes and DataAccess against the database.
 Public Class OfficeAccountsTests

@@ -2,7 +2,7 @@ Imports PribetiaAddin
 Imports RalriTec
 Imports Xunit
 
-'Accounts > Purchase Ledger, Non Creditors and Time Recording (issue 9): suppliers and non
+'Accounts > Purchase Ledger, Non Creditors and Time Recording: suppliers and non
 'creditors, purchase invoices, supplier payments and their allocation, recurring invoices and
 'payments, time recording, through the program's classes and DataAccess against the database.
 Public Class PurchasesTests

@@ -4,7 +4,7 @@ Imports CrystalDecisions.Shared
 Imports RalriTec
 Imports Xunit
 
-'Reports (issue 12): the report catalog, the pre-processing of each report family through
+'Reports: the report catalog, the pre-processing of each report family through
 'DataAccess.dbReportPrep (spReportPP*) and the ledger cards, read back through the report files
 '(003_RalriTec/reports) the way frmReport reads them: the tables at the report logon, the parameter
 'values set, the rows exported. Postings go through the program's own classes, dated in 2001 so that

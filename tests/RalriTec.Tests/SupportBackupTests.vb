@@ -2,7 +2,7 @@ Imports System.IO
 Imports RalriTec
 Imports Xunit
 
-'Support console, data backup and error reports (issue 11): the backup through clsDataBackup and the SMO
+'Support console, data backup and error reports: the backup through clsDataBackup and the SMO
 'stand-in, the upload through clsSplitMerge and the program's own web service client, an instruction carried
 'out by clsInstructionProcessor, and error reports through clsError. The web
 'service stand-in keeps its data in /tmp/ralritec-ws (RALRITEC_WS_DATA where another instance is used).

@@ -1,7 +1,7 @@
 Imports RalriTec
 Imports Xunit
 
-'Ticked totals (issue 19): a tick in Lodgements, Reconciliation and Direct Billing moves the totals at once. Mono raises no
+'Ticked totals: a tick in Lodgements, Reconciliation and Direct Billing moves the totals at once. Mono raises no
 'CurrentCellDirtyStateChanged for a check box cell; a click (or the space key) raises CellContentClick, with only
 'the cell's edited value toggled.
 Public Class TickedTotalsTests

@@ -1,7 +1,7 @@
 Imports RalriTec
 Imports Xunit
 
-'Utilities (issue 10): settings, lookup lists, the period end routine, users, groups and permissions,
+'Utilities: settings, lookup lists, the period end routine, users, groups and permissions,
 'through clsAllSystemSettings, the list item classes, clsStaff, clsUser / clsUserGroup and DataAccess
 'against the database.
 Public Class UtilitiesTests
