@@ -269,8 +269,8 @@ Partial Public Class ctlLookupClientMatter
     If bResult Then
       Client = sClient
       Matter = sMatter
-      ' Rewrites the entry as client/matter, so "AB" becomes "AB/". This raises TextChanged, which
-      ' refreshes _ClientMatter and Changed.
+      ' Rewrites the entry as client/matter, so "AB" becomes "AB/<its only matter>". This raises
+      ' TextChanged, which refreshes _ClientMatter and Changed.
       txtClientMatter.Text = String.Concat(sClient, "/", sMatter)
       lblClientMatter.Text = sName
     Else
