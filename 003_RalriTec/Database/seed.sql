@@ -3,7 +3,7 @@
 -- and procs/*.sql. (The report catalog rows are written by procs/reports.sql.)
 --
 -- Login: user "admin", password "admin" (the code compares the password as typed, and new users
--- start with their lower-cased user ID as password), with every permission.
+-- start with a random password until one is set from the users list), with every permission.
 -- Licence: an EMPTY licence record. frmStartup then starts the program's own 30-day demo and saves
 -- it; nothing here is a licence or passes the licence check.
 

@@ -16,15 +16,16 @@ Public Class clsUser
     End Sub
 
     ''' <summary>
-    ''' Both constructors for a new user set the initial password to the lower-cased user ID. They
-    ''' differ only in whether the group is given by ID or by name.
+    ''' Both constructors for a new user set a random initial password that no one is told, so the
+    ''' user's password is then set with frmUserPassword. They differ only in whether the group is
+    ''' given by ID or by name.
     ''' </summary>
     Public Sub New(ByVal sUserID As String, ByVal lGroupID As Long, ByVal sName As String, ByVal bBrowser As Boolean)
         Me.sUserID = sUserID
         Me.lGroupID = lGroupID
         Me.sName = sName
         Me.bBrowser = bBrowser
-        Me.sPassword = sUserID.ToLower
+        Me.sPassword = Guid.NewGuid().ToString("N")
     End Sub
 
     Public Sub New(ByVal sUserID As String, ByVal sGroupName As String, ByVal sName As String, ByVal bBrowser As Boolean)
@@ -32,7 +33,7 @@ Public Class clsUser
         Me.sGroupName = sGroupName
         Me.sName = sName
         Me.bBrowser = bBrowser
-        Me.sPassword = sUserID.ToLower
+        Me.sPassword = Guid.NewGuid().ToString("N")
     End Sub
 
     Public Function Load() As Boolean

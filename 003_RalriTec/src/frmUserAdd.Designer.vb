@@ -71,7 +71,7 @@ Partial Class frmUserAdd
         Me.Label3.Location = New System.Drawing.Point(12, 90)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(283, 13)
-        Me.Label3.Text = "The new user's password is the user ID in lower case."
+        Me.Label3.Text = "Set the new user's password with Password on the users list."
         '
         'btnOK
         '

@@ -23,7 +23,7 @@ Public Class clsUser
         Me.sName = sName
         Me.bBrowser = bBrowser
 
-        Me.sPassword = sUserID.ToLower
+        Me.sPassword = Guid.NewGuid().ToString("N")
 
     End Sub
 
@@ -33,7 +33,7 @@ Public Class clsUser
         Me.sName = sName
         Me.bBrowser = bBrowser
 
-        Me.sPassword = sUserID.ToLower
+        Me.sPassword = Guid.NewGuid().ToString("N")
 
     End Sub
 

@@ -26,14 +26,17 @@ Public Class LoginTests
         Dim sUser As String = "L" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Assert.True(New clsUser(sUser, 1L, "Login Test", False).SaveNew())
         Try
-            ' A new user's password is the user ID in lower case.
-            Assert.True(DataAccess.dbValidateLogin(sUser, sUser.ToLower))
-            Assert.False(DataAccess.dbValidateLogin(sUser, "wrong"))
-            Assert.False(DataAccess.dbValidateLogin(sUser, ""))
-            Assert.False(DataAccess.dbValidateLogin(sUser & "X", sUser.ToLower))
-
+            ' A new user's password is not the user ID; the user logs in once a password is set.
+            Assert.False(DataAccess.dbValidateLogin(sUser, sUser.ToLower))
             Dim objUser As New clsUser(sUser)
             Assert.Equal("Login Test", objUser.sName)
+            objUser.sPassword = "s3cret"
+            Assert.True(DataAccess.dbUserSetPassword(objUser))
+
+            Assert.True(DataAccess.dbValidateLogin(sUser, "s3cret"))
+            Assert.False(DataAccess.dbValidateLogin(sUser, "wrong"))
+            Assert.False(DataAccess.dbValidateLogin(sUser, ""))
+            Assert.False(DataAccess.dbValidateLogin(sUser & "X", "s3cret"))
         Finally
             Call New clsUser(sUser).Delete()
         End Try
