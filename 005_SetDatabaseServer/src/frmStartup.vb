@@ -114,9 +114,9 @@ Public Class frmStartup
         End If
 
         If chkIntegratedSecurity.Checked = True Then
-            sConnectionString = sConnectionString.Replace("Integrated Security=false;User ID=italaxuser;pwd=;", "Integrated Security=true;")
+            sConnectionString = sConnectionString.Replace("Integrated Security=false;", "Integrated Security=true;")
         Else
-            sConnectionString = sConnectionString.Replace("Integrated Security=true;", "Integrated Security=false;User ID=italaxuser;pwd=;")
+            sConnectionString = sConnectionString.Replace("Integrated Security=true;", "Integrated Security=false;")
         End If
 
     End Function

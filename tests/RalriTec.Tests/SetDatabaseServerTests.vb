@@ -18,6 +18,16 @@ Public Class SetDatabaseServerTests
 
         frm.SetConnectionStringValue("AttachDBFilename", Nothing)
         Assert.Null(frm.GetConnectionStringValue("AttachDBFilename"))
+
+        ' Clearing integrated security writes no login of its own; ticking it again sets it back.
+        Dim chkIntegrated As CheckBox = CType(frm.Controls.Find("chkIntegratedSecurity", True)(0), CheckBox)
+        frm.sConnectionString = "Data Source=127.0.0.1,1433;Database=Pribetia;Integrated Security=true;"
+        chkIntegrated.Checked = True
+        chkIntegrated.Checked = False
+        Assert.Equal("false", frm.GetConnectionStringValue("Integrated Security"))
+        Assert.Null(frm.GetConnectionStringValue("User ID"))
+        chkIntegrated.Checked = True
+        Assert.Equal("true", frm.GetConnectionStringValue("Integrated Security"))
     End Sub
 
     <Fact>
