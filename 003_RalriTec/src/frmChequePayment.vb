@@ -127,6 +127,9 @@ Partial Public Class frmChequePayment
         If clsMessage.ShowQuestion("Confirm action", "Are you sure you wish to cancel this cheque ?") Then
             Try
                 Dim lngTransNo As Long
+                If Not grdChequePayment.SelectedRows Is Nothing AndAlso grdChequePayment.SelectedRows.Count > 0 AndAlso Not grdChequePayment.SelectedRows(0) Is Nothing Then
+                    txtSelectedTransNo.Text = CStr(grdChequePayment.SelectedRows(0).Cells(0).Value)
+                End If
                 lngTransNo = Val(txtSelectedTransNo.Text)
 
                 If DataAccess.dbBankandCashEntryCancel(lngTransNo) Then

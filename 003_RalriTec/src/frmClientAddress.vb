@@ -91,6 +91,9 @@ Public Class frmClientAddress
     ''' Delete selected address record
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If grdClient.SelectedRows IsNot Nothing AndAlso grdClient.SelectedRows.Count > 0 AndAlso grdClient.SelectedRows(0) IsNot Nothing Then
+            txtSelectedItem.Text = grdClient.SelectedRows(0).Cells(0).Value
+        End If
         ' Val reads only leading digits and gives 0 for an empty box.
         Dim objClientAddress As clsClient = New clsClientAddress(CLng(Val(txtSelectedItem.Text)))
 

@@ -193,8 +193,17 @@ Public Class ClientAccountsTests
         Assert.Equal(65.0, New clsBankAndCashEntry(objCheque.lTransNo).fAmount)
 
         Assert.True(DataAccess.dbValidateBankandCashEntryEdit(objCheque.lTransNo))
-        Assert.True(DataAccess.dbBankandCashEntryCancel(objCheque.lTransNo))
+        ' Cancel Cheque cancels the row selected now, though no click put its number in the box.
+        Using objMessages As New Messages
+            Using frm As New frmChequePayment
+                Dim grd As DataGridView = CType(frm.Controls.Find("grdChequePayment", True)(0), DataGridView)
+                grd.CurrentCell = grd.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Convert.ToString(r.Cells(0).Value) = CStr(objCheque.lTransNo)).Cells(0)
+                CType(frm.Controls.Find("btnCancelCheque", True)(0), Button).PerformClick()
+                frm.Hide()
+            End Using
+        End Using
         Assert.False(DataAccess.dbValidateBankandCashEntryEdit(objCheque.lTransNo))
+        Assert.Equal("N", Scalar("SELECT Cancel FROM CASH WHERE Number = @p0", objSplit.lTransNo))
         ' A cheque is cancelled once only.
         Assert.False(DataAccess.dbBankandCashEntryCancel(objCheque.lTransNo))
     End Sub

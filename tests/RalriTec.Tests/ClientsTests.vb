@@ -166,6 +166,25 @@ Public Class ClientsTests
 
         Assert.True(objLoaded.Delete())
         Assert.Null(New clsClientAddress(objAddress.lID).sAccountNo)
+
+        ' Delete removes the address selected now, though no click put its ID in the box.
+        Dim aAddresses As clsClientAddress() = {New clsClientAddress With {.sAccountNo = sClient, .sSurname = "Byrne", .sAddress1 = "Town House"},
+                                                New clsClientAddress With {.sAccountNo = sClient, .sSurname = "Byrne", .sAddress1 = "Farm"}}
+        For Each objEach As clsClientAddress In aAddresses
+            Assert.True(objEach.Add())
+        Next
+        Using objMessages As New Messages
+            Using frm As New frmClientAddress
+                Dim lBoxed As Long = CLng(Val(frm.Controls.Find("txtSelectedItem", True)(0).Text))
+                Dim lTarget As Long = If(aAddresses(0).lID = lBoxed, aAddresses(1).lID, aAddresses(0).lID)
+                Dim grd As DataGridView = CType(frm.Controls.Find("grdClient", True)(0), DataGridView)
+                grd.CurrentCell = grd.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Convert.ToString(r.Cells(0).Value) = CStr(lTarget)).Cells(0)
+                CType(frm.Controls.Find("btnDelete", True)(0), Button).PerformClick()
+                frm.Hide()
+                Assert.Null(New clsClientAddress(lTarget).sAccountNo)
+                Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM CLIENTADDRESS WHERE AccountNo = @p0", sClient)))
+            End Using
+        End Using
     End Sub
 #End Region
 

@@ -16,6 +16,7 @@ Public Class TestStart
         General.Initialize(sInstallDir)
         General.gobjGlobalFunctions = New clsGlobalFunctions
         General.gobjSystemSettings = New clsSystemSettings
+        General.gobjUser = New clsUser("admin") ' as the login sets it; read by the grids' Customise
     End Sub
 
     Private Shared Function FindInstallDir() As String
