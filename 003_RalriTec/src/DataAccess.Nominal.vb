@@ -634,11 +634,13 @@ Partial Public Class DataAccess
 
         Try
 
-            ' Exceptions are dropped without logging, and the function then returns Nothing
-            ' instead of a list. Callers must test for Nothing before iterating.
+            ' Exceptions are logged, and the function then returns Nothing instead of a list.
+            ' Callers must test for Nothing before iterating.
             Return dbGetUnbilledDisbs(objDBConn, sClient, sMatter)
 
         Catch ex As Exception
+
+            LogError(ex)
 
         Finally
 
