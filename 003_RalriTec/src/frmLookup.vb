@@ -413,7 +413,7 @@ Public Class frmLookup
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_THIRDPARTY
                         sTableName = "THIRDPARTY"
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_WORKTYPE
-                        sTableName = "WORKTYPES"
+                        sTableName = "WORKTYPE"
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_CLIENTBANK
                         sTableName = "BANK"
                     Case ctlLookup.enumLookupGroup.LOOKUPGROUP_POSTINGDETAIL

@@ -244,7 +244,7 @@ Public Class frmStartup
             Dim sSourceFile As String
             Dim sDestinationFile As String
 
-            sSourceFile = Path.Combine(sMaster, "PrinoLin.exe")
+            sSourceFile = sMaster & "PrinoLin.exe"
             sDestinationFile = Application.StartupPath & "\PrinoLin.exe"
             Dim dMasterUpdated As DateTime = My.Computer.FileSystem.GetFileInfo(sSourceFile).LastWriteTimeUtc
             Dim dClientUpdated As DateTime = My.Computer.FileSystem.GetFileInfo(sDestinationFile).LastWriteTimeUtc

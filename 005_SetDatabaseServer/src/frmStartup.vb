@@ -12,7 +12,7 @@ Public Class frmStartup
         Try
             Dim directoryInfo As New DirectoryInfo(sPath)
             Dim directorySecurity As New DirectorySecurity(sPath, AccessControlSections.Access)
-            directorySecurity.AddAccessRule(New FileSystemAccessRule(New System.Security.Principal.SecurityIdentifier(System.Security.Principal.WellKnownSidType.BuiltinUsersSid, Nothing), FileSystemRights.ReadAndExecute, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
+            directorySecurity.AddAccessRule(New FileSystemAccessRule(New System.Security.Principal.SecurityIdentifier(System.Security.Principal.WellKnownSidType.BuiltinUsersSid, Nothing), FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
             directoryInfo.SetAccessControl(directorySecurity)
             directorySecurity = Nothing
             directoryInfo = Nothing
