@@ -117,7 +117,7 @@ Partial Public Class DataAccess
         Try
             Return (DataAccess.dbClientTransAdd(objDBConn, objClientTran))
         Finally
-            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+            objDBConn.Dispose()
         End Try
     End Function
 
@@ -191,7 +191,7 @@ Partial Public Class DataAccess
         Try
             Return (DataAccess.dbClientMultTransAdd(objDBConn, objClientMultTran))
         Finally
-            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+            objDBConn.Dispose()
         End Try
     End Function
 
@@ -251,7 +251,7 @@ Partial Public Class DataAccess
         Try
             Return (DataAccess.dbClientTransferBankToBankAdd(objDBConn, objClientTransferBankToBank))
         Finally
-            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+            objDBConn.Dispose()
         End Try
     End Function
 
@@ -317,7 +317,7 @@ Partial Public Class DataAccess
         Try
             Return (DataAccess.dbClientTransferMattToMattAdd(objDBConn, objClientTransferMattToMatt))
         Finally
-            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+            objDBConn.Dispose()
         End Try
     End Function
 
@@ -382,7 +382,7 @@ Partial Public Class DataAccess
         Try
             Return (DataAccess.dbClientTransferClntToOffAdd(objDBConn, objClientTransferClntToOff))
         Finally
-            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+            objDBConn.Dispose()
         End Try
     End Function
 
@@ -446,7 +446,7 @@ Partial Public Class DataAccess
         Try
             Return (DataAccess.dbClientTransferCurrToDepAdd(objDBConn, objClientTransferCurrToDep))
         Finally
-            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+            objDBConn.Dispose()
         End Try
     End Function
 
@@ -540,7 +540,7 @@ Partial Public Class DataAccess
         Try
             Return (DataAccess.dbBankAndCashEntryAdd(objDBConn, objBankandCashEntry))
         Finally
-            If objDBConn IsNot Nothing Then objDBConn.Dispose()
+            objDBConn.Dispose()
         End Try
     End Function
 
